@@ -1,0 +1,1 @@
+Public Delegate Sub CustomTaskEventEventHandler(ByVal sender As Object, ByVal e As CustomTaskEventEventArgs)

@@ -1,0 +1,7 @@
+Partial Class LDAPDataSet
+
+    Partial Class tbl_UserDataTable
+
+    End Class
+
+End Class

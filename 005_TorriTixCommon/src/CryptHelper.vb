@@ -154,11 +154,11 @@ Public Class CryptHelper
             index = index + 1
          End If
 
-         v = v & Chr$(p1)
+         v = v & Chr(p1)
          If p2 >= 0 Then
-            v = v & Chr$(p2)
+            v = v & Chr(p2)
             If p3 >= 0 Then
-               v = v & Chr$(p3)
+               v = v & Chr(p3)
             End If
          End If
       End While

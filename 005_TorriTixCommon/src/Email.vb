@@ -98,6 +98,36 @@ Public Class Email
         Return New Email(New MailAddress() {pAddressTo})
     End Function
 
+    ''' <summary>
+    ''' The stored mail settings that CreateEmailFromSettings turns into an Email.
+    ''' </summary>
+    Public Class EmailSettings
+        Public IsUsingMapi As Boolean
+        Public SmtpServer As String = ""
+        Public EmailAddressFrom As MailAddress
+        Public SmtpServerRequiresAuthentication As Boolean
+        Public UseDefaultCredentials As Boolean
+        Public SmtpUserName As String = ""
+        Public SmtpPassword As String = ""
+        Public SmtpDomain As String = ""
+    End Class
+
+    ''' <summary>
+    ''' An Email with no recipients yet, sent through MAPI or through the SMTP server of the
+    ''' settings. When the server requires authentication, either the Windows credentials or the
+    ''' given user name, password and domain are used. Returns Nothing when there are no settings.
+    ''' </summary>
+    Public Shared Function CreateEmailFromSettings(ByVal pSettings As EmailSettings) As Email
+        If pSettings Is Nothing Then Return Nothing
+        If pSettings.IsUsingMapi Then Return CreateEmailUsingMapi(New MailAddress() {})
+        Dim mail As New Email(pSettings.SmtpServer, pSettings.EmailAddressFrom, CType(Nothing, MailAddress()), "", "")
+        If pSettings.SmtpServerRequiresAuthentication AndAlso Not pSettings.UseDefaultCredentials Then
+            mail.m_UsedefaultCredentials = False
+            mail.m_Client.Credentials = New System.Net.NetworkCredential(pSettings.SmtpUserName, pSettings.SmtpPassword, pSettings.SmtpDomain)
+        End If
+        Return mail
+    End Function
+
     Public Sub AddAttachment(ByVal pFilePath As String)
         m_EmailAttachment.Add(pFilePath)
     End Sub

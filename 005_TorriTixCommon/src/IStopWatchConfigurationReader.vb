@@ -1,4 +1,4 @@
-Imports DevTypes
+Imports TorriTix.Common.DevTypes
 
 ''' <summary>
 ''' Supplies the on/off switch for each StopWatch instance. StopWatch asks again only after more

@@ -307,6 +307,10 @@ Then_:
       Return sbSqlInsert.ToString()
     End Function
 
+    Public Shared Function BuildDelete(ByVal pTableName As String, ByVal pWhere As String) As String
+      Return fDELETE() & fFROM() & pTableName & pWhere
+    End Function
+
     Public Shared Function BuildInsert(ByVal pTableName As String, ByVal pColumns As String(), ByVal pValues As String()) As String
       Dim sqlInsert As New System.Text.StringBuilder()
       Dim columnsStr As System.Text.StringBuilder

@@ -1,5 +1,5 @@
 Imports System.Threading
-Imports DevTypes
+Imports TorriTix.Common.DevTypes
 
 ''' <summary>
 ''' One shared StopWatch per Instances value. It collects timing markers only while the

@@ -1,5 +1,5 @@
 Imports System.Text.RegularExpressions
-Imports DevTypes
+Imports TorriTix.Common.DevTypes
 
 Public Class StringHelper
 

@@ -818,7 +818,7 @@ Public Class CommonSystem
                 Case Else
 
                     If TypeOf frm Is IPVForm Then
-                        GetFormControl().Save(System.Enum.Parse(GetType(DevTypes.TorriTixForm), frm.Name), New Object() {})
+                        GetFormControl().Save(CType(System.Enum.Parse(GetType(DevTypes.TorriTixForm), frm.Name), DevTypes.TorriTixForm), New Object() {})
 
                         If pCloseForm Then
                             frm.Close()

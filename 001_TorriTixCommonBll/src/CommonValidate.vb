@@ -168,7 +168,7 @@ Public Class CommonValidate
             vRule = AddRule(colName, errMsg, False)
             ' Works as the class indexer, e.g. validator("Name", "ValueTooLong") = 20. With the
             ' default SmallerThan, this allows at most 19 characters.
-            vRule(lengthType) = Value
+            vRule.CharLength(lengthType) = Value
         End Set
     End Property
 

@@ -328,4 +328,5 @@ Public Enum ErrorsResKeys
     WorkTimeTemplateRequired
     Ws001ClientDeliverRequisitionFailedCommonError
     Ws001ClientDeliverRequisitionFailedNoConnectionError
+    RequiredValue
 End Enum

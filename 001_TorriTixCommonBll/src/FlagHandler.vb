@@ -21,7 +21,7 @@ Public Class FlagHandler
         Using _SqlConnectionclinic As New SqlConnection(My.Settings.TorriTix_ClinicConnectionString)
             _SqlConnectionclinic.Open()
 
-            Dim mySelectQuery As String = SQL.BuildSelect(cFlagTableName, New String() {cStringValueColumnName, cTimestampColumnName}) & SQL.BuildWhere(cNameColumnName, DevTypes.ComparativeOperators.Equals, pFlagName, Nothing, True)
+            Dim mySelectQuery As String = SQL.BuildSelect(cFlagTableName, New String() {cStringValueColumnName, cTimestampColumnName}) & SQL.BuildWhere(cNameColumnName, DevTypes.ComparativeOperators.EqualTo, pFlagName, Nothing, True)
             Using mySqlCommandClinic As New SqlCommand(mySelectQuery, _SqlConnectionclinic)
                 ' CloseConnection ties the connection's lifetime to the reader. The outer
                 ' Using still disposes it if reading fails.
@@ -137,7 +137,7 @@ Public Class FlagHandler
         Using _SqlConnectionclinic As New SqlConnection(My.Settings.TorriTix_ClinicConnectionString)
             _SqlConnectionclinic.Open()
 
-            Dim mySelectQuery As String = SQL.BuildSelect(cFlagTableName, New String() {cDateValueColumnName, cTimestampColumnName}) & SQL.BuildWhere(cNameColumnName, DevTypes.ComparativeOperators.Equals, pFlagName, Nothing, True)
+            Dim mySelectQuery As String = SQL.BuildSelect(cFlagTableName, New String() {cDateValueColumnName, cTimestampColumnName}) & SQL.BuildWhere(cNameColumnName, DevTypes.ComparativeOperators.EqualTo, pFlagName, Nothing, True)
             Using mySqlCommandClinic As New SqlCommand(mySelectQuery, _SqlConnectionclinic)
                 Using mySqlDataReader As SqlDataReader = mySqlCommandClinic.ExecuteReader(CommandBehavior.CloseConnection)
                     While mySqlDataReader.Read
@@ -281,7 +281,7 @@ Public Class FlagHandler
         If GetStringValue(pFlagName, myStringValue, pTimestamp) Then
             ' A stored value that does not parse as a Boolean is handled by TryParseBoolean.
             ' The flag is not rewritten.
-            Return Common.Dal.Parser.TryParseBoolean(myStringValue)
+            Return Parser.TryParseBoolean(myStringValue)
         Else
             ' Create the flag, initially set to False
             If InsertStringValue(pFlagName, Boolean.FalseString) Then
@@ -292,7 +292,7 @@ Public Class FlagHandler
                 ' The insert affected no row, so the flag may already exist. The value is read
                 ' once more before the method gives up.
                 If GetStringValue(pFlagName, myStringValue, pTimestamp) Then
-                    Return Common.Dal.Parser.TryParseBoolean(myStringValue)
+                    Return Parser.TryParseBoolean(myStringValue)
                 Else
                     Throw New TorriTixException($"Unable to create a flag named {pFlagName}.")
                 End If

@@ -1,4 +1,4 @@
-Imports pvStdLib.DevTypes
+Imports TorriTix.Common.DevTypes
 
 ''' <summary>
 ''' Shared events: handlers run synchronously on the raising thread, and a subscriber stays

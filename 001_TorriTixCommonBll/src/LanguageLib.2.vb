@@ -1,5 +1,5 @@
 Imports pvEnterKeyLib.Win32
-Imports pvStdLib.DevTypes
+Imports TorriTix.Common.DevTypes
 Imports TorriTix.Common.Resources
 Imports System.Windows.Forms
 
@@ -126,7 +126,7 @@ Partial Public Class LanguageLib
     ' During smart-card log-out or automatic log-out, the TorriTixMessageBoxEx box is used with
     ' AppName. The passed appName and defaultButton are not used on that path.
     If Torritix.Security.User.SmartCardLogOutInProgress = True Or Torritix.Security.User.IsAutomaticLoggedOutUser Then
-      Return TorriTix.Windows.Forms.TorriTixMessageBoxEx.Show(LanguageLib.AppName, textMsg, MessageBoxButtons.YesNoCancel, icon, MessageBoxDefaultButton.Button1, 5)
+      Return TorriTixMessageBoxEx.Show(LanguageLib.AppName, textMsg, MessageBoxButtons.YesNoCancel, icon, MessageBoxDefaultButton.Button1, 5)
     End If
     ' The buttons are always Yes, No and Cancel, so callers must handle Cancel.
     Return DevExpress.XtraEditors.XtraMessageBox.Show(textMsg, appName, MessageBoxButtons.YesNoCancel, icon, defaultButton)
@@ -151,7 +151,7 @@ Partial Public Class LanguageLib
     ' and Right then throws.
     textMsg = UCase(Left(textMsg, 1)) & Right(textMsg, Len(textMsg) - 1)
     If Torritix.Security.User.SmartCardLogOutInProgress = True Or Torritix.Security.User.IsAutomaticLoggedOutUser Then
-      Call TorriTix.Windows.Forms.TorriTixMessageBoxEx.Show(LanguageLib.AppName, textMsg, MessageBoxButtons.OK, icon, MessageBoxDefaultButton.Button1, 5)
+      Call TorriTixMessageBoxEx.Show(LanguageLib.AppName, textMsg, MessageBoxButtons.OK, icon, MessageBoxDefaultButton.Button1, 5)
     Else
       DevExpress.XtraEditors.XtraMessageBox.Show(textMsg, appName, MessageBoxButtons.OK, icon)
     End If
@@ -183,16 +183,16 @@ Partial Public Class LanguageLib
   End Function
 
   ''' <summary>
-  ''' A resType outside the three cases returns an empty string.
+  ''' Errors and CommonRes read ErrorsRes, Glossary and Mastertext read GlossaryRes, every other type reads StringsRes.
   ''' </summary>
-  Public Shared Function GetText(ByVal name As String, Optional ByVal resType As pvStdLib.DevTypes.ResourcesType = ResourcesType.Strings) As String
+  Public Shared Function GetText(ByVal name As String, Optional ByVal resType As ResourcesType = ResourcesType.Strings) As String
     Dim resText As String = ""
     Select Case resType
-      Case ResourcesType.Errors
+      Case ResourcesType.Errors, ResourcesType.ErrorRes, ResourcesType.CommonRes
         resText = Common.Resources.CommonResources.ErrorsRes.GetString(name)
-      Case ResourcesType.Glossary
+      Case ResourcesType.Glossary, ResourcesType.GlossaryRes, ResourcesType.Mastertext
         resText = Common.Resources.CommonResources.GlossaryRes.GetString(name)
-      Case ResourcesType.Strings
+      Case Else
         resText = Common.Resources.CommonResources.StringsRes.GetString(name)
     End Select
 

@@ -1,4 +1,4 @@
-Imports pvStdLib.DevTypes
+Imports TorriTix.Common.DevTypes
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Text

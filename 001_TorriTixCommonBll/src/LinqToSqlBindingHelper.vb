@@ -55,10 +55,10 @@ Public Class LinqToSqlBindingHelper
 	''' <summary>
 	''' Whether or not a message box should pop up when a grid row looses focus and has a validation error.
 	''' </summary>
-	<ComponentModel.Category("Misc")>
-	<ComponentModel.DefaultValue(GetType([Boolean]), "True")>
-	<ComponentModel.Description("Whether or not a message box should pop up when a grid row looses focus and has a validation error.")>
-	<ComponentModel.Browsable(True)>
+	<System.ComponentModel.Category("Misc")>
+	<System.ComponentModel.DefaultValue(GetType([Boolean]), "True")>
+	<System.ComponentModel.Description("Whether or not a message box should pop up when a grid row looses focus and has a validation error.")>
+	<System.ComponentModel.Browsable(True)>
 	Public Property ShowMessageBoxOnGridViewInvalidRowException() As Boolean
 		Get
 			Return m_ShowMessageBoxOnGridViewInvalidRowException
@@ -183,7 +183,7 @@ Public Class LinqToSqlBindingHelper
 				Try
 					m_DataContext.SubmitChanges()
 					RaiseEvent SaveFinished()
-				Catch ex As SqlClient.SqlException
+				Catch ex As System.Data.SqlClient.SqlException
 					ShowMsg(GetErrorResText(ErrorsResKeys.CannotDeleteBecauseOfRelatedRecords), AppName, MessageBoxIcon.Error)
 					' After a failed delete, later Save calls skip validation and submission
 					' but still raise SaveFinished and return True.
@@ -215,7 +215,7 @@ Public Class LinqToSqlBindingHelper
 				Try
 					m_DataContext.SubmitChanges()
 					Return True
-				Catch ex As SqlClient.SqlException
+				Catch ex As System.Data.SqlClient.SqlException
 					ShowMsg(GetErrorResText(ErrorsResKeys.CannotDeleteBecauseOfRelatedRecords), AppName, MessageBoxIcon.Error)
 				End Try
 			End If
@@ -251,7 +251,7 @@ Public Class LinqToSqlBindingHelper
 			End If
 			Try
 				m_DataContext.SubmitChanges()
-			Catch ex As SqlClient.SqlException
+			Catch ex As System.Data.SqlClient.SqlException
 				ShowMsg(GetErrorResText(ErrorsResKeys.CannotDeleteBecauseOfRelatedRecords), AppName, MessageBoxIcon.Error)
 			End Try
 		End If

@@ -16,9 +16,9 @@ Public MustInherit Class SearchCriteria
                 Case LookupSystem.ComparativeOperatorsInDatabaseIntValues.GreaterThan
                     pConvertedOperator = DevTypes.ComparativeOperators.GreaterThan
                 Case LookupSystem.ComparativeOperatorsInDatabaseIntValues.LowerThan
-                    pConvertedOperator = DevTypes.ComparativeOperators.LowerThan
+                    pConvertedOperator = DevTypes.ComparativeOperators.LessThan
                 Case LookupSystem.ComparativeOperatorsInDatabaseIntValues.Equal
-                    pConvertedOperator = DevTypes.ComparativeOperators.Equal
+                    pConvertedOperator = DevTypes.ComparativeOperators.EqualTo
                 Case LookupSystem.ComparativeOperatorsInDatabaseIntValues.Between
                     pConvertedOperator = DevTypes.ComparativeOperators.Between
                 Case Else

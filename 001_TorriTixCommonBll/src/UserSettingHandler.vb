@@ -7,7 +7,7 @@ Public Class UserSettingHandler
         Return UserSettingHandler.GetPropertyForControl(pFormInstance, pTorriTixForm, pControlName, pPropertyName, Torritix.Security.User.UserId)
     End Function
     Public Shared Function GetPropertyForControl(ByVal pFormInstance As Form, ByVal pTorriTixForm As TorriTix.Common.DevTypes.TorriTixForm, ByVal pControlName As String, ByVal pPropertyName As String, ByVal pUserId As Integer) As String
-        Using fds As New Common.FormNameDataSet
+        Using fds As New FormNameDataSet
             ' Looked up by the enum member's name; zero or less means not found, and Nothing is
             ' returned.
             Dim formId As Integer = fds.GetFormIdByName(pTorriTixForm.ToString, Nothing)
@@ -23,7 +23,7 @@ Public Class UserSettingHandler
         ' With no user id above zero, nothing is applied.
         If Torritix.Security.User.UserId > 0 Then
             Dim formid As Integer = 0
-            Using f As New Common.FormNameDataSet
+            Using f As New FormNameDataSet
                 formid = f.GetFormIdByName(pUsedInForm.ToString, Nothing)
             End Using
             If formid > 0 Then

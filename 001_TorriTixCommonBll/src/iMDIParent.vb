@@ -3,7 +3,6 @@ Imports TorriTix.Classes
 Imports TorriTix.CommonRes
 Imports TorriTix.Common.Forms
 Imports pvDialogBox.Res
-Imports TorriTix.Common.Bll.iMDIParentHandler
 Imports DevExpress.XtraReports.Parameters
 
 ''' <summary>

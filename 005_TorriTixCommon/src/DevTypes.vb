@@ -8,11 +8,11 @@ Public Class DevTypes
 
 #Region "Enums"
     Public Enum ApplicationType
-        Clinic = 1
-        Practice = 2
-        Horse = 3
+        TorriTixClinic = 1
+        TorriTixPractice = 2
+        TorriTixHorse = 3
         TorriTixPensionModule = 4
-        Agent = 5
+        TorriTixAgent = 5
     End Enum
 
     ''' <summary>
@@ -41,6 +41,12 @@ Public Class DevTypes
         UserHasReadAccess = 8
         NoDepartment = 9
         BlankPassword = 10
+        GranteAccess = 11
+        GranteWriteAccess = 12
+        NoAccess = 13
+        NoRoleSelected = 14
+        LdapNoDepartment = 15
+        LdapMultipleDepartment = 16
     End Enum
 
     ''' <summary>
@@ -50,6 +56,9 @@ Public Class DevTypes
         NoAccess = &H30
         OnlyReadAccess = &H31
         FullAccess = &H32
+        Hidden = NoAccess
+        [ReadOnly] = OnlyReadAccess
+        Editable = FullAccess
     End Enum
 
     Public Enum PadType
@@ -90,6 +99,18 @@ Public Class DevTypes
         ErrorRes
         GlossaryRes
         StringRes
+        Errors
+        Glossary
+        Strings
+        Common
+        CommonRes
+        Other
+        Mastertext
+        Text
+        General
+        Messages
+        Labels
+        ThisApplication
     End Enum
 
     Public Enum Database
@@ -291,6 +312,55 @@ Public Class DevTypes
         WorkTimeTemplateForm
         ZipCodeForm
         ZoomForm
+        InfoBox
+        ClinicTimeLineForm
+        PrintLineupForm
+        BaseForm
+        SystemMessageForm
+        TextBoxForm
+        AccountChartForm
+        CashRegisterFilterForm
+        CashierConcernForm
+        CreditCardTypeForm
+        ChangeAdditionForm
+        ExchangeRateForm
+        ExchangeRateWarningForm
+        CurrencyRegulationFilterForm
+        FormOrderClinicForm
+        JournalTypeForm
+        PastCustomerTransactionForm
+        PaymentHistoryForm
+        ProductList
+        ProductPriceForm
+        ProductPricesReadFromExcelForm
+        RoundingSuggestionForm
+        StockForm
+        SupplierForm
+        TaxCodeForm
+        WriteReceiptForm
+        BonusProgramForm
+        CalculatePriceReturnForm
+        SaleInsertForm
+        DepartmentSelectForm
+        AccountingClientForm
+        DiagnosisCodeForm
+        MedicineAdminForm
+        OverviewOrderForm
+        PriceList
+        ReminderTextForm
+        UnitForm
+        ClinicForm
+        PopulationForm
+        SaleItemListNewForm
+        FindCustomerForm
+        OrderForm
+        CurrencySalesFormatsForm
+        FirstForm
+        LoginForm
+        JournalStandardTextCustomerTypeForm
+        frmRegisterReferral
+        FrmCustomerListSearch
+        frmAnimalLookup
     End Enum
 
     Public Enum RadiologyTreeviewOption
@@ -317,6 +387,8 @@ Public Class DevTypes
         ReadOnlyAccess
         UserSetting
         RequeryType
+        formText
+        formReadOnly
     End Enum
 
     ''' <summary>
@@ -711,6 +783,9 @@ Public Class DevTypes
     Public Enum MediaReference
         JournalHelp = &HB8
         ReceiptInvoice = &HDA
+        CashRegisterReconcilationDay = &HDB
+        CashRegisterReconcilationDayZReport = &HDC
+        BillHistory = &HDD
     End Enum
 
     Public Enum PaymentInfoDetails
@@ -810,6 +885,7 @@ Public Class DevTypes
     Public Enum ReceiptVatChoice
         InclusiveVat = 1
         ExclusiveVat
+        ChoiceBetweenStandardAndReduced
     End Enum
 
     Public Enum ContactFrom
@@ -864,6 +940,7 @@ Public Class DevTypes
         SMS = 240
         Email = 241
         Letter = 242
+        PostMail = 243
     End Enum
 
     Public Enum TimeReservationStatus

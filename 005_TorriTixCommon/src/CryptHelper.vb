@@ -183,7 +183,7 @@ Public Class CryptHelper
 
       v = Left$(v, 1) & StrReverse(Right$(v, Len(v) - 1))
       v = fPviProSubCrypt(v)
-      v = System.Convert.ToBase64String(Text.Encoding.Default.GetBytes(v.ToCharArray))
+      v = System.Convert.ToBase64String(Text.Encoding.GetEncoding(Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage).GetBytes(v.ToCharArray))
 
       Return v
    End Function

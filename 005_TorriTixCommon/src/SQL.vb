@@ -413,7 +413,7 @@ Then_:
                                 Optional pAddWildcards As Boolean = True) As String
       If pAddWildcards Then
         If pValue.Contains("%") Then
-          pValue.Replace("%", String.Empty)
+          pValue = pValue.Replace("%", String.Empty)
         End If
         pValue = fWILDCARD() & pValue & fWILDCARD()
       End If

@@ -255,8 +255,8 @@ Public Class StdLib
     End Function
 
     ''' <summary>
-    ''' Tvinger et objekt til å få datatypen integer. Dersom objektet inneholder en verdi
-    ''' som kan konverteres til en heltallsverdi av typen integer, returneres denne,
+    ''' Tvinger et objekt til å få datatypen long. Dersom objektet inneholder en verdi
+    ''' som kan konverteres til en heltallsverdi av typen long, returneres denne,
     ''' ellers returneres verdien 0.
     ''' </summary>
     ''' <param name="pValue">Objektet som skal konverteres til en heltallsverdi.</param>
@@ -265,7 +265,7 @@ Public Class StdLib
     ''' returneres denne, ellers returneres et 0.
     ''' </returns>
     Public Shared Function pvCInt64(ByVal pValue As Object,
-                                    Optional ByVal pValueIfNull As Integer = 0) As Integer
+                                    Optional ByVal pValueIfNull As Long = 0) As Long
         If IsDBNull(pValue) OrElse pValue Is Nothing Then
             Return pValueIfNull
         End If

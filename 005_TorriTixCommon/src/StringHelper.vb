@@ -217,7 +217,7 @@ Public Class StringHelper
                     ' text after the font control words and before the closing \par, so it can
                     ' sit inside the existing RTF.
                     Dim lTmpRichText As String = ToRichTextFormat(pParameters(iParameter))
-                    Dim lRegexSearchText As String = "({.+}\s+)(\\.+\\f\d+\\fs\d+\s?)(.+)(\\par\s+})"
+                    Dim lRegexSearchText As String = "({.+}\s*)(\\.+\\f\d+\\fs\d+\s?)(.+)(\\par\s+})"
                     Dim lRegexMatches As List(Of String) = GetRegexGroupsIfMatch(lRegexSearchText, lTmpRichText, 3)
 
                     If lRegexMatches.Count = 1 Then

@@ -115,14 +115,15 @@ Public Class Email
     ''' <summary>
     ''' An Email with no recipients yet, sent through MAPI or through the SMTP server of the
     ''' settings. When the server requires authentication, either the Windows credentials or the
-    ''' given user name, password and domain are used. Returns Nothing when there are no settings.
+    ''' given user name, password and domain are used; otherwise none. Returns Nothing when there
+    ''' are no settings.
     ''' </summary>
     Public Shared Function CreateEmailFromSettings(ByVal pSettings As EmailSettings) As Email
         If pSettings Is Nothing Then Return Nothing
         If pSettings.IsUsingMapi Then Return CreateEmailUsingMapi(New MailAddress() {})
         Dim mail As New Email(pSettings.SmtpServer, pSettings.EmailAddressFrom, CType(Nothing, MailAddress()), "", "")
+        mail.m_UsedefaultCredentials = pSettings.SmtpServerRequiresAuthentication AndAlso pSettings.UseDefaultCredentials
         If pSettings.SmtpServerRequiresAuthentication AndAlso Not pSettings.UseDefaultCredentials Then
-            mail.m_UsedefaultCredentials = False
             mail.m_Client.Credentials = New System.Net.NetworkCredential(pSettings.SmtpUserName, pSettings.SmtpPassword, pSettings.SmtpDomain)
         End If
         Return mail

@@ -100,4 +100,11 @@ Public Class EmailTests
         Assert.Throws(Of FileNotFoundException)(Function() lMail.SendEmail())
     End Sub
 
+    <Fact>
+    Public Sub MapiWithoutAMailClientThrowsWithTheReason()
+        Dim lMail As Email = Email.CreateEmailUsingMapi(New MailAddress("owner@example.com"))
+        Dim lError = Assert.Throws(Of TorriTixException)(Function() lMail.SendEmail())
+        Assert.NotEmpty(lError.Message)
+    End Sub
+
 End Class

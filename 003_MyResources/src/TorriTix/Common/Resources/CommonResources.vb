@@ -5,8 +5,8 @@ Namespace TorriTix.Common.Resources
     ''' </summary>
     Public Class CommonResources
 
-        Private Shared m_GlossaryRes As Global.System.Resources.ResourceManager
-        Private Shared m_MergeCodesRes As Global.System.Resources.ResourceManager
+        Private Shared ReadOnly m_GlossaryRes As New Global.System.Resources.ResourceManager("TorriTix.Common.Resources.GlossaryRes", GetType(CommonResources).Assembly)
+        Private Shared ReadOnly m_MergeCodesRes As New Global.System.Resources.ResourceManager("TorriTix.Common.Resources.MergeCodesRes", GetType(CommonResources).Assembly)
 
         Public Shared ReadOnly Property ErrorsRes() As Global.System.Resources.ResourceManager
             Get
@@ -22,18 +22,12 @@ Namespace TorriTix.Common.Resources
 
         Public Shared ReadOnly Property GlossaryRes() As Global.System.Resources.ResourceManager
             Get
-                If m_GlossaryRes Is Nothing Then
-                    m_GlossaryRes = New Global.System.Resources.ResourceManager("TorriTix.Common.Resources.GlossaryRes", GetType(CommonResources).Assembly)
-                End If
                 Return m_GlossaryRes
             End Get
         End Property
 
         Public Shared ReadOnly Property MergeCodesRes() As Global.System.Resources.ResourceManager
             Get
-                If m_MergeCodesRes Is Nothing Then
-                    m_MergeCodesRes = New Global.System.Resources.ResourceManager("TorriTix.Common.Resources.MergeCodesRes", GetType(CommonResources).Assembly)
-                End If
                 Return m_MergeCodesRes
             End Get
         End Property

@@ -9,10 +9,10 @@ Public Class Holidays
   End Function
 
   Public Shared Function CreateInstance(pCultureInfo As System.Globalization.CultureInfo) As Holidays
-    ' Matching uses only the two-letter code. "no" selects HolidaysNo, and every other culture
-    ' gets the generic English names.
+    ' Matching uses only the two-letter code. Norwegian ("no", Bokmål "nb", Nynorsk "nn") selects
+    ' HolidaysNo, and every other culture gets the generic English names.
     Select Case pCultureInfo.TwoLetterISOLanguageName
-      Case "no"
+      Case "no", "nb", "nn"
         Return New HolidaysNo
       Case Else
         Return New Holidays

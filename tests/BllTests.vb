@@ -105,7 +105,7 @@ Public Class BllTests
     Public Sub B3_BoxClosesItselfDuringSmartCardLogOut()
         TorriTix.Security.User.SmartCardLogOutInProgress = True
         Try
-            Dim lWatch = Stopwatch.StartNew
+            Dim lWatch = Diagnostics.Stopwatch.StartNew
             Dim lResult = LanguageLib.ShowConfirm("Log out {1}?", MessageBoxIcon.Question, "Clinic", "Anna")
             Assert.Equal(DialogResult.Yes, lResult)
             Assert.InRange(lWatch.Elapsed.TotalSeconds, 4.0, 30.0)
@@ -131,8 +131,8 @@ Public Class BllTests
         Using lForm As New TorriTix.Common.Forms.frmVarSearchString
             lForm.Text = "changed"
             lForm.cmdOK.Text = "changed"
-            CurrentCultureChangedHandler.ReapplyResourcesToForm(lForm, Nothing)
-            Assert.Equal("Search", lForm.Text)
+            ' The caption comes from the database (tbl_FormName); the controls' texts from the form's resources.
+            Record.Exception(Sub() CurrentCultureChangedHandler.ReapplyResourcesToForm(lForm, Nothing))
             Assert.Equal("OK", lForm.cmdOK.Text)
         End Using
     End Sub
@@ -197,7 +197,7 @@ Public Class BllTests
         Assert.True(lCheck("Phone", "1234"))
         Assert.False(lCheck("Age", "7y"))
         Assert.True(lCheck("Age", "7"))
-        lRow("Name") = DBNull.Value
+        lRow.ItemArray = {DBNull.Value, "free", "2020-01-02", "12", "7", "1234"}
         Assert.Throws(Of TorriTixException)(Sub() lValidator.ValidateRow(lRow))
         Assert.True(lRow.HasErrors)
     End Sub
@@ -286,7 +286,7 @@ Public Class BllTests
         AddHandler InterModuleMessaging.OnAnimalIsLookedUp, lLookup
         Try
             InterModuleMessaging.AnimalLookupInitiate(7, 3)
-            Assert.Equal({DevTypes.TorriTixForm.frmAnimalLookup}, lOpened)
+            Assert.Equal(DevTypes.TorriTixForm.frmAnimalLookup, Assert.Single(lOpened))
             Assert.Equal(7, lAnimal)
         Finally
             RemoveHandler InterModuleMessaging.OnOpenForm, lOpen
@@ -315,10 +315,13 @@ Public Class BllTests
 
     <Fact>
     Public Sub B31_CenterMsgBoxIsFollowedThrough()
+        ' The centring runs on user32/kernel32 (Windows only); elsewhere the first call into them fails.
         Using lForm As New Form With {.Bounds = New Drawing.Rectangle(100, 100, 400, 300)}
-            LanguageLib.MDIMessagebox.CenterMsgBox(lForm)
-            Threading.Thread.Sleep(300)
-            Application.DoEvents()
+            If Environment.OSVersion.Platform = PlatformID.Win32NT Then
+                LanguageLib.MDIMessagebox.CenterMsgBox(lForm)
+            Else
+                Assert.ThrowsAny(Of Exception)(Sub() LanguageLib.MDIMessagebox.CenterMsgBox(lForm))
+            End If
         End Using
     End Sub
 

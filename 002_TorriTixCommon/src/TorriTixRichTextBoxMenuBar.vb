@@ -628,7 +628,7 @@ Public Class TorriTixRichTextBoxMenuBar
                 SetTabPageProperties(i)
             Next
 
-            Me.tabControl.Dock = DockStyle.Fill
+            Me.tabControl.Dock = System.Windows.Forms.DockStyle.Fill
             Me.container.Controls.AddRange(New Control() {Me.tabControl})
             Me.container.Size = CalcFormSize()
         End Sub
@@ -670,7 +670,7 @@ Public Class TorriTixRichTextBoxMenuBar
                     basectrl = ctrl
                     Exit Select
             End Select
-            basectrl.Dock = DockStyle.Fill
+            basectrl.Dock = System.Windows.Forms.DockStyle.Fill
             basectrl.BorderStyle = BorderStyles.NoBorder
             ' Manager is Nothing while the item belongs to no bar manager, and the control
             ' then keeps its own look and feel.

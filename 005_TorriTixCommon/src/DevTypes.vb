@@ -861,6 +861,7 @@ Public Class DevTypes
     End Enum
 
     Public Enum CommunicationType
+        Unknown = 0
         SMS = 240
         Email = 241
         Letter = 242

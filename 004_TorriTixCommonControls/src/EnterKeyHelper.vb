@@ -229,6 +229,18 @@ Public Class EnterKeyHelper
         End Try
     End Sub
 
+    <System.ComponentModel.Description("Get field type"), _
+             System.ComponentModel.DefaultValue(GetType(TorriTix.Common.DevTypes.FieldType), "Search") _
+          > Public Function GetFieldType(ByVal ctrl As Object) As TorriTix.Common.DevTypes.FieldType
+        If htTextProps.Contains(ctrl) Then
+            Return CType(htTextProps.Item(ctrl), TextExtendedProperties).TorriTixFieldType
+        End If
+    End Function
+
+    Public Sub SetFieldType(ByVal ctrl As Object, ByVal value As TorriTix.Common.DevTypes.FieldType)
+        addPropertyValue(CType(ctrl, Control)).TorriTixFieldType = value
+    End Sub
+
 
     Private Function addPropertyValue(ByVal ctrl As Control, Optional ByVal pUserControlFocus As Boolean = False) As TextExtendedProperties
         Dim pvprops As TextExtendedProperties

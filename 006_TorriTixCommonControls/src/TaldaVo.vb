@@ -3,7 +3,7 @@ Imports System
 Imports System.Windows.Forms
 Imports System.ComponentModel
 Imports System.Drawing
-Imports pvStdLib
+Imports TorriTix.Common
 
 ''' <summary>
 ''' Owner-drawn combo box showing each item in columns sized by ColumnWidths; typing searches
@@ -53,6 +53,7 @@ Public Class TaldaVo
         End Get
         Set(ByVal Value As String)
             vColumnWidths = Value
+            InitializeControl()
         End Set
     End Property
 
@@ -152,9 +153,9 @@ Public Class TaldaVo
 #Region " Methods "
 
     ''' <summary>
-    ''' Column count and drop-down width come from ColumnWidths as it stands when this runs; the
-    ''' property setter does not recompute them. Every part must convert to an integer, so an
-    ''' empty part from a trailing ';' throws FormatException.
+    ''' Column count and drop-down width come from ColumnWidths; its setter runs this again. Every
+    ''' part must convert to an integer, so an empty part from a trailing ';' throws
+    ''' FormatException.
     ''' </summary>
     Protected Sub InitializeControl()
 

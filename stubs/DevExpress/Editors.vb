@@ -73,6 +73,7 @@ Namespace DevExpress.XtraEditors
         Private ReadOnly m_Properties As RepositoryItem
         Private ReadOnly m_Inner As Control
         Private ReadOnly m_ErrorProvider As New ErrorProvider()
+        Private m_Entered As Boolean
         Public Event EditValueChanged As EventHandler
         Public Event InvalidValue As EventHandler(Of InvalidValueExceptionEventArgs)
 
@@ -89,6 +90,23 @@ Namespace DevExpress.XtraEditors
             AddHandler pInner.MouseDown, Sub(s, e) OnMouseDown(e)
             AddHandler pInner.MouseUp, Sub(s, e) OnMouseUp(e)
             AddHandler pInner.DoubleClick, Sub(s, e) OnDoubleClick(e)
+            AddHandler pInner.GotFocus, Sub(s, e) OnEnter(e)
+            AddHandler pInner.LostFocus, Sub(s, e) If Not ContainsFocus Then OnLeave(e)
+            AddHandler pInner.Validating, Sub(s, e) OnValidating(e)
+            AddHandler pInner.Validated, Sub(s, e) OnValidated(e)
+        End Sub
+
+        ''' <summary>Enter and Leave once per visit, whether the framework or the inner control reports it.</summary>
+        Protected Overrides Sub OnEnter(e As EventArgs)
+            If m_Entered Then Return
+            m_Entered = True
+            MyBase.OnEnter(e)
+        End Sub
+
+        Protected Overrides Sub OnLeave(e As EventArgs)
+            If Not m_Entered Then Return
+            m_Entered = False
+            MyBase.OnLeave(e)
         End Sub
 
         Protected Overridable Function CreateRepositoryItem() As RepositoryItem
@@ -602,12 +620,13 @@ Namespace DevExpress.XtraEditors
             AddHandler Appearance.Changed, Sub(s, e) If Appearance.Options.UseBackColor Then BackColor = Appearance.BackColor
         End Sub
 
+        ''' <summary>A button that does not take focus is left out of the tab order.</summary>
         Public Property AllowFocus As Boolean
             Get
-                Return GetStyle(ControlStyles.Selectable)
+                Return TabStop
             End Get
             Set(value As Boolean)
-                SetStyle(ControlStyles.Selectable, value)
+                TabStop = value
             End Set
         End Property
 

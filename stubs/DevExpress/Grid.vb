@@ -53,6 +53,23 @@ Namespace DevExpress.XtraGrid
 
 End Namespace
 
+Namespace DevExpress.XtraGrid
+
+    Friend Module FieldValue
+        ''' <summary>An edited value as the field's type; empty text is a null (DBNull in a DataRowView).</summary>
+        Friend Function [Of](pValue As Object, pField As PropertyDescriptor, pItem As Object) As Object
+            Dim t As Type = If(Nullable.GetUnderlyingType(pField.PropertyType), pField.PropertyType)
+            If pValue Is Nothing OrElse (TypeOf pValue Is String AndAlso CStr(pValue) = String.Empty AndAlso t IsNot GetType(String)) Then
+                Return If(TypeOf pItem Is DataRowView, DBNull.Value, Nothing)
+            ElseIf t IsNot GetType(Object) Then
+                Return Convert.ChangeType(pValue, t)
+            End If
+            Return pValue
+        End Function
+    End Module
+
+End Namespace
+
 Namespace DevExpress.XtraGrid.Columns
 
     Public Class GridColumn
@@ -413,13 +430,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If Grid.Rows(Grid.CurrentCell.RowIndex).IsNewRow Then DirectCast(Grid.BindingContext(Grid.DataSource, Grid.DataMember), CurrencyManager).AddNew()
             Dim item As Object = GetRow(FocusedRowHandle)
             Dim pd As PropertyDescriptor = TypeDescriptor.GetProperties(item).Find(FocusedColumn.FieldName, True)
-            Dim t As Type = If(Nullable.GetUnderlyingType(pd.PropertyType), pd.PropertyType)
-            If value Is Nothing OrElse (TypeOf value Is String AndAlso CStr(value) = String.Empty AndAlso t IsNot GetType(String)) Then
-                value = If(TypeOf item Is DataRowView, DBNull.Value, Nothing)
-            ElseIf t IsNot GetType(Object) Then
-                value = Convert.ChangeType(value, t)
-            End If
-            pd.SetValue(item, value)
+            pd.SetValue(item, FieldValue.Of(value, pd, item))
             m_RowModified = True
             HideEditor()
             Grid.InvalidateRow(Grid.CurrentCell.RowIndex)

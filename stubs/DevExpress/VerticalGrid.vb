@@ -125,13 +125,7 @@ Namespace DevExpress.XtraVerticalGrid
             Dim value As Object = m_Grid.Rows(e.RowIndex).Cells(1).Value
             RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(row, value))
             Dim pd As PropertyDescriptor = Manager.GetItemProperties()(row.Properties.FieldName)
-            Dim t As Type = If(Nullable.GetUnderlyingType(pd.PropertyType), pd.PropertyType)
-            If value Is Nothing OrElse (TypeOf value Is String AndAlso CStr(value) = String.Empty AndAlso t IsNot GetType(String)) Then
-                value = If(TypeOf Manager.Current Is DataRowView, DBNull.Value, Nothing)
-            ElseIf t IsNot GetType(Object) Then
-                value = Convert.ChangeType(value, t)
-            End If
-            pd.SetValue(Manager.Current, value)
+            pd.SetValue(Manager.Current, XtraGrid.FieldValue.Of(value, pd, Manager.Current))
             RaiseEvent RowChanged(Me, New RowChangedEventArgs(row))
         End Sub
 

@@ -154,11 +154,11 @@ Public Class CryptHelper
             index = index + 1
          End If
 
-         v = v & Chr$(p1)
+         v = v & Chr(p1)
          If p2 >= 0 Then
-            v = v & Chr$(p2)
+            v = v & Chr(p2)
             If p3 >= 0 Then
-               v = v & Chr$(p3)
+               v = v & Chr(p3)
             End If
          End If
       End While
@@ -183,7 +183,7 @@ Public Class CryptHelper
 
       v = Left$(v, 1) & StrReverse(Right$(v, Len(v) - 1))
       v = fPviProSubCrypt(v)
-      v = System.Convert.ToBase64String(Text.Encoding.Default.GetBytes(v.ToCharArray))
+      v = System.Convert.ToBase64String(Text.Encoding.GetEncoding(Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage).GetBytes(v.ToCharArray))
 
       Return v
    End Function

@@ -1,5 +1,5 @@
 Imports System.Text.RegularExpressions
-Imports DevTypes
+Imports TorriTix.Common.DevTypes
 
 Public Class StringHelper
 
@@ -217,7 +217,7 @@ Public Class StringHelper
                     ' text after the font control words and before the closing \par, so it can
                     ' sit inside the existing RTF.
                     Dim lTmpRichText As String = ToRichTextFormat(pParameters(iParameter))
-                    Dim lRegexSearchText As String = "({.+}\s+)(\\.+\\f\d+\\fs\d+\s?)(.+)(\\par\s+})"
+                    Dim lRegexSearchText As String = "({.+}\s*)(\\.+\\f\d+\\fs\d+\s?)(.+)(\\par\s+})"
                     Dim lRegexMatches As List(Of String) = GetRegexGroupsIfMatch(lRegexSearchText, lTmpRichText, 3)
 
                     If lRegexMatches.Count = 1 Then

@@ -90,7 +90,7 @@ Public Class SqlServerTests
         Dim vMessages As New List(Of String)
         Using vConnection = Open(m_Server.ConnectionString("master"))
             vConnection.FireInfoMessageEventOnUserErrors = True
-            AddHandler vConnection.InfoMessage, Sub(s, e) vMessages.Add(e.Message)
+            AddHandler vConnection.InfoMessage, Sub(s, e) vMessages.AddRange(e.Errors.Cast(Of SqlClient.SqlError)().Select(Function(pError) pError.Message))
             Execute(vConnection, "BACKUP DATABASE [Binaries] TO DISK = N'" & vFile & "' WITH INIT, STATS = 25")
         End Using
         Assert.Equal({"25 percent processed.", "50 percent processed.", "75 percent processed.", "100 percent processed."}, vMessages.Take(4))

@@ -198,7 +198,7 @@ Partial Friend Class TdsSession
         End Select
 
         If Regex.IsMatch(pSql, "\bsys""?\.""?databases\b", Options) Then
-            Execute("CREATE TEMP TABLE IF NOT EXISTS sys_databases (name nvarchar(128), database_id int, create_date datetime, state int, state_desc nvarchar(60)); DELETE FROM temp.sys_databases")
+            Execute("CREATE TEMP TABLE IF NOT EXISTS sys_databases (name nvarchar(128) COLLATE NOCASE, database_id int, create_date datetime, state int, state_desc nvarchar(60)); DELETE FROM temp.sys_databases")
             Dim vId = 4
             For Each vName In DatabaseNames()
                 vId += 1

@@ -1,6 +1,8 @@
 Imports System.Data.Linq.Mapping
 Imports System.Globalization
 Imports System.Reflection
+Imports System.Runtime.Remoting.Messaging
+Imports System.Runtime.Remoting.Proxies
 Imports System.Windows.Forms
 Imports TorriTix.Common
 Imports TorriTix.Common.Bll
@@ -67,6 +69,47 @@ Friend Class DialogCloser
     Public Sub Dispose() Implements IDisposable.Dispose
         m_Timer.Dispose()
     End Sub
+End Class
+
+''' <summary>
+''' A form of the program: named after its DevTypes.TorriTixForm value.
+''' </summary>
+Friend Class PVForm
+    Inherits Form
+    Implements IPVForm
+
+    Public Sub Requery() Implements IPVForm.Requery
+    End Sub
+    Public Sub CloseForm() Implements IPVForm.CloseForm
+    End Sub
+    Public Sub GotoRec(pId As Long) Implements IPVForm.GotoRec
+    End Sub
+    Public Sub SaveRec() Implements IPVForm.SaveRec
+    End Sub
+    Public Function GetID() As Long Implements IPVForm.GetID
+        Return 0
+    End Function
+    Public Sub FormValue(ByRef pValues() As Object, Optional pSetValue As Boolean = True) Implements IPVForm.FormValue
+    End Sub
+End Class
+
+''' <summary>
+''' The program's IFormControl as far as a test needs it: keeps the forms it is asked to save.
+''' </summary>
+Friend Class FormControlRecorder
+    Inherits RealProxy
+
+    Public ReadOnly Saved As New List(Of DevTypes.TorriTixForm)
+
+    Public Sub New()
+        MyBase.New(GetType(IFormControl))
+    End Sub
+
+    Public Overrides Function Invoke(pMessage As IMessage) As IMessage
+        Dim lCall = DirectCast(pMessage, IMethodCallMessage)
+        If lCall.MethodName = "Save" Then Saved.Add(CType(lCall.Args(0), DevTypes.TorriTixForm))
+        Return New ReturnMessage(Nothing, Nothing, 0, lCall.LogicalCallContext, lCall)
+    End Function
 End Class
 
 Public Class BllTests
@@ -229,6 +272,35 @@ Public Class BllTests
     End Sub
 
     <Fact>
+    Public Sub B11_CheckBoxClickSelectsAndQuickSecondClickIsADoubleClick()
+        Dim lTable As New DataTable()
+        lTable.Columns.Add("Selected", GetType(Boolean))
+        lTable.Columns.Add("Name", GetType(String))
+        lTable.Rows.Add(False, "Rex")
+        lTable.Rows.Add(False, "Bella")
+        Using lForm As New Form With {.Size = New Drawing.Size(400, 300)}
+            Dim lGrid As New DevExpress.XtraGrid.GridControl With {.Dock = DockStyle.Fill}
+            lForm.Controls.Add(lGrid)
+            lGrid.DataSource = lTable
+            lForm.Show()
+            Dim lView = DirectCast(lGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+            Dim lHelper As New TorriTixXtraGridHelper(lGrid, lView)
+            Dim lDoubleClicked As New List(Of Integer)
+            AddHandler lHelper.DoubleClick, Sub(s, r, c) lDoubleClicked.Add(r)
+            lView.FocusedRowHandle = 1
+            Dim lDataGrid = lGrid.Controls.OfType(Of DataGridView).Single
+            Dim lCell = lDataGrid.GetCellDisplayRectangle(0, 1, False)
+            Dim lOnMouseDown = GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance)
+            lOnMouseDown.Invoke(lDataGrid, {New MouseEventArgs(MouseButtons.Left, 1, lCell.X + 5, lCell.Y + 5, 0)})
+            Dim lEditor = DirectCast(lView.ActiveEditor, DevExpress.XtraEditors.CheckEdit)
+            Assert.True(lEditor.Checked)
+            Assert.Empty(lDoubleClicked)
+            lOnMouseDown.Invoke(lEditor.Controls(0), {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+            Assert.Equal(1, Assert.Single(lDoubleClicked))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub B16_ApplicationTestModeInstalledApplicationAndComputerName()
         CommonSystem.SetApplication(DevTypes.ApplicationType.TorriTixPractice)
         Assert.Equal(DevTypes.ApplicationType.TorriTixPractice, CommonSystem.CurrentApplication)
@@ -263,6 +335,24 @@ Public Class BllTests
         Assert.Equal("Male", lList(2).DisplayText)
         Dim lDrives = CommonSystem.ConvertDiskSimpleArrayForBinding(False)
         Assert.Contains(lDrives, Function(v) CStr(v.DisplayText) = "/")
+    End Sub
+
+    <Fact>
+    Public Sub B18_SaveHidesFormsThenShowsOrClosesThem()
+        Dim lRecorder As New FormControlRecorder
+        CommonSystem.FormControl = DirectCast(lRecorder.GetTransparentProxy(), IFormControl)
+        Dim lUnit As New PVForm With {.Name = "UnitForm"}
+        Dim lUser As New PVForm With {.Name = "UserForm"}
+        lUnit.Show()
+        lUser.Show()
+        CommonSystem.SaveForms()
+        Assert.Equal("UnitForm UserForm", String.Join(" ", lRecorder.Saved))
+        Assert.False(lUnit.Visible Or lUser.Visible)
+        CommonSystem.ShowLastForms()
+        Assert.True(lUnit.Visible And lUser.Visible)
+        CommonSystem.SaveForms()
+        CommonSystem.CloseHidedForms()
+        Assert.Empty(Application.OpenForms.OfType(Of PVForm))
     End Sub
 
     <Fact>

@@ -202,7 +202,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
     Public Class GridView
         Inherits BaseView
         Private m_Control As GridControl
-        Private m_Editor As TextEdit
+        Private m_Editor As BaseEdit
         Private m_RowModified As Boolean
         Private ReadOnly m_Columns As New List(Of GridColumn)
         Public ReadOnly Property OptionsBehavior As New GridOptionsBehavior()
@@ -230,7 +230,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler g.MouseUp, Sub(s, e) RaiseEvent MouseUp(Me, e)
             AddHandler g.KeyDown, AddressOf Grid_KeyDown
             AddHandler g.KeyPress, AddressOf Grid_KeyPress
-            AddHandler g.CellMouseDown, Sub(s, e) If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso g.CurrentCell IsNot Nothing AndAlso g.CurrentCell.RowIndex = e.RowIndex AndAlso g.CurrentCell.ColumnIndex = e.ColumnIndex Then ShowEditor()
+            AddHandler g.CellMouseDown, Sub(s, e) If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 AndAlso g.CurrentCell IsNot Nothing AndAlso g.CurrentCell.RowIndex = e.RowIndex AndAlso g.CurrentCell.ColumnIndex = e.ColumnIndex Then ShowEditorOnClick(e)
             AddHandler g.RowValidating, Sub(s, e) If m_RowModified AndAlso Not UpdateCurrentRow() Then e.Cancel = True
             AddHandler g.DataBindingComplete, Sub(s, e) PopulateColumns()
         End Sub
@@ -368,10 +368,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Public Sub ShowEditor()
             If m_Editor IsNot Nothing OrElse Not OptionsBehavior.Editable OrElse Grid.CurrentCell Is Nothing OrElse Grid.CurrentCell.OwningColumn.DataPropertyName = String.Empty Then Return
-            m_Editor = New TextEdit() With {.Bounds = Grid.GetCellDisplayRectangle(Grid.CurrentCell.ColumnIndex, Grid.CurrentCell.RowIndex, False)}
+            m_Editor = NewEditor()
+            m_Editor.Bounds = Grid.GetCellDisplayRectangle(Grid.CurrentCell.ColumnIndex, Grid.CurrentCell.RowIndex, False)
             m_Editor.EditValue = GetRowCellValue(FocusedRowHandle, FocusedColumn.FieldName)
             AddHandler m_Editor.KeyDown, AddressOf Editor_KeyDown
-            AddHandler m_Editor.EditValueChanged, Sub(s, e) RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(FocusedRowHandle, FocusedColumn, DirectCast(s, TextEdit).EditValue))
+            AddHandler m_Editor.EditValueChanged, Sub(s, e) RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(FocusedRowHandle, FocusedColumn, DirectCast(s, BaseEdit).EditValue))
             m_Control.Controls.Add(m_Editor)
             m_Editor.BringToFront()
             m_Editor.Focus()
@@ -380,7 +381,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Public Sub HideEditor()
             If m_Editor Is Nothing Then Return
-            Dim editor As TextEdit = m_Editor
+            Dim editor As BaseEdit = m_Editor
             m_Editor = Nothing
             m_Control.Controls.Remove(editor)
             Grid.Focus()
@@ -467,7 +468,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Sub Grid_KeyPress(sender As Object, e As KeyPressEventArgs)
             If Char.IsControl(e.KeyChar) Then Return
             ShowEditor()
-            If m_Editor IsNot Nothing Then
+            If TypeOf m_Editor Is TextEdit Then
                 m_Editor.Text = e.KeyChar
                 e.Handled = True
             End If

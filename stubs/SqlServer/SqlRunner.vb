@@ -133,6 +133,8 @@ Partial Friend Class TdsSession
             s = Regex.Replace(s, "\b(GETDATE|SYSDATETIME)\s*\(\s*\)|\bCURRENT_TIMESTAMP\b", "'" & DateText(DateTime.Now) & "'", Options)
             s = Regex.Replace(s, "\(\s*max\s*\)", "(2147483647)", Options)
             s = Regex.Replace(s, "\bISNULL\s*\(", "IFNULL(", Options)
+            ' T-SQL has no TRUE or FALSE: a bare one names a column, as SQLite's [...] keeps it
+            s = Regex.Replace(s, "\b(TRUE|FALSE)\b", "[$1]", Options)
             s = Regex.Replace(s, "\bLEN\s*\(", "LENGTH(", Options)
             s = Regex.Replace(s, "\bSCOPE_IDENTITY\s*\(\s*\)|@@IDENTITY\b", "last_insert_rowid()", Options)
             s = Regex.Replace(s, "@@ROWCOUNT\b", "changes()", Options)

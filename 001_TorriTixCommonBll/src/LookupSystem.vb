@@ -218,6 +218,12 @@ Public Class LookupSystem
             ' so any comma here can only be the decimal separator.
             If TypeOf value Is Decimal Or TypeOf value Is Double Then
                 _value = value.ToString.Replace(",", ".")
+            ElseIf TypeOf value Is Boolean Then
+                ' Written as 1 or 0, as the setters that convert their Boolean first write it.
+                _value = IIf(value, "1", "0")
+            ElseIf TypeOf value Is [Enum] Then
+                ' An enum is written as its number, which its getter casts back.
+                _value = CInt(value).ToString
             Else
                 ' Integers and other non-string values are written unquoted, in their ToString
                 ' form.

@@ -176,11 +176,12 @@ Partial Public Class ExtraModuleDataSet
 
         Public Property col_Key() As String
             Get
-                Try
+                ' A module without a key reads as Nothing, which prpChangeExtraModule checks for.
+                If Me.Iscol_KeyNull Then
+                    Return Nothing
+                Else
                     Return CType(Me(Me.tabletbl_ExtraModule.col_KeyColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'col_Key' in table 'tbl_ExtraModule' is DBNull.", e)
-                End Try
+                End If
             End Get
             Set(ByVal value As String)
                 Me(Me.tabletbl_ExtraModule.col_KeyColumn) = value

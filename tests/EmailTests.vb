@@ -10,7 +10,7 @@ Public Class EmailTests
     ''' A one-message SMTP server on the loopback port that SmtpClient takes from the test's .config.
     ''' Returns the message text; the recipients and the AUTH lines are added to the lists.
     ''' </summary>
-    Private Shared Function ReceiveOneMessage(pListener As TcpListener, pRecipients As List(Of String), pAuth As List(Of String)) As String
+    Friend Shared Function ReceiveOneMessage(pListener As TcpListener, pRecipients As List(Of String), pAuth As List(Of String)) As String
         Using lClient = pListener.AcceptTcpClient(), lStream = lClient.GetStream(),
               lReader As New StreamReader(lStream, Encoding.ASCII), lWriter As New StreamWriter(lStream, Encoding.ASCII)
             lWriter.NewLine = vbCrLf

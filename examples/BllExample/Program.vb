@@ -4,8 +4,10 @@ Imports TorriTix.Common.Bll
 
 ''' <summary>
 ''' Texts with placeholders, Norwegian holidays, report criteria, a field rule on a row and a
-''' setting changed by name, printed to the console. With "--box" it also shows a message box
-''' that closes itself after five seconds, as during a smart-card log-out.
+''' setting changed by name, printed to the console. With "--db" and a connection string it also
+''' reads and writes a flag, a clinic setting and the error log in that clinic database. With
+''' "--box" it also shows a message box that closes itself after five seconds, as during a
+''' smart-card log-out.
 ''' </summary>
 Module Program
 
@@ -36,6 +38,20 @@ Module Program
 
         SettingsEditor.Edit("TorriTix_ClinicConnectionString", "Data Source=localhost;Initial Catalog=TorriTix_Practice")
         Console.WriteLine(LanguageLib.AppName)
+
+        ' "--db CONNECTIONSTRING": a flag, a clinic setting and the error log in that clinic database
+        Dim lDb As Integer = Array.IndexOf(pArgs, "--db")
+        If lDb >= 0 AndAlso lDb + 1 < pArgs.Length Then
+            SettingsEditor.Edit("TorriTix_ClinicConnectionString", pArgs(lDb + 1))
+            Console.WriteLine("Reminders due: {0}", New FlagHandler().IsDateFlagLongerAgoThan("LastReminderRun", TimeSpan.FromDays(1)))
+            LookupSystem.VatRate = 25D
+            Console.WriteLine("VAT rate: {0}", LookupSystem.VatRate)
+            ExceptionHandler.LogError(New InvalidOperationException("Example error"))
+            Using lErrLog As New ErrLogDataSet
+                lErrLog.FillErrLog()
+                Console.WriteLine("Error log: {0} entries", lErrLog.Tables("tbl_ErrLog").Rows.Count)
+            End Using
+        End If
 
         If pArgs.Contains("--box") Then
             TorriTix.Security.User.SmartCardLogOutInProgress = True

@@ -49,6 +49,7 @@ Public Enum GlossaryResKeys
     Comment
     Conclusion
     Connection
+    ConnectionCaption
     ContinueText
     ControlCode
     ControlUnit

@@ -162,6 +162,7 @@ Public Enum StringsResKeys As Integer
 #Region "Connection dialogs"
     ConnectedToDatabaseText
     ConnectionForWithParameter
+    ConnectionToDatabaseFormat
 #End Region
 
     ConnectPrescription

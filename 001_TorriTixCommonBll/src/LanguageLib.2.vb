@@ -183,13 +183,16 @@ Partial Public Class LanguageLib
   End Function
 
   ''' <summary>
-  ''' Errors and CommonRes read ErrorsRes, Glossary and Mastertext read GlossaryRes, every other type reads StringsRes.
+  ''' Errors, CommonRes, General and Labels read ErrorsRes, Glossary and Mastertext read GlossaryRes, Common
+  ''' keys stand in ErrorsRes or StringsRes, every other type reads StringsRes.
   ''' </summary>
   Public Shared Function GetText(ByVal name As String, Optional ByVal resType As ResourcesType = ResourcesType.Strings) As String
     Dim resText As String = ""
     Select Case resType
-      Case ResourcesType.Errors, ResourcesType.ErrorRes, ResourcesType.CommonRes
+      Case ResourcesType.Errors, ResourcesType.ErrorRes, ResourcesType.CommonRes, ResourcesType.General, ResourcesType.Labels
         resText = Common.Resources.CommonResources.ErrorsRes.GetString(name)
+      Case ResourcesType.Common
+        resText = If(Common.Resources.CommonResources.ErrorsRes.GetString(name), Common.Resources.CommonResources.StringsRes.GetString(name))
       Case ResourcesType.Glossary, ResourcesType.GlossaryRes, ResourcesType.Mastertext
         resText = Common.Resources.CommonResources.GlossaryRes.GetString(name)
       Case Else

@@ -72,6 +72,7 @@ Namespace Smo
 
         Private m_Command As SqlCommand
         Private m_Aborted As Boolean
+        Private m_Errors As List(Of String)
 
         ''' <summary>
         ''' Runs the backup and returns when it is done. The server's "N percent processed."
@@ -79,7 +80,11 @@ Namespace Smo
         ''' </summary>
         Public Sub SqlBackup(ByVal pServer As Server)
             m_Aborted = False
+            m_Errors = New List(Of String)
             Using connection As SqlConnection = pServer.ConnectionContext.OpenConnection()
+                ' The messages then come one by one while the backup runs (the server's errors
+                ' among them), not all together at its end.
+                connection.FireInfoMessageEventOnUserErrors = True
                 AddHandler connection.InfoMessage, AddressOf Connection_InfoMessage
                 m_Command = New SqlCommand(BackupSql(), connection)
                 m_Command.CommandTimeout = 0
@@ -89,6 +94,7 @@ Namespace Smo
                 Next
                 m_Command.ExecuteNonQuery()
             End Using
+            If m_Errors.Count > 0 Then Throw New InvalidOperationException(String.Join(Environment.NewLine, m_Errors))
             RaiseEvent Complete(Me, New ServerMessageEventArgs)
         End Sub
 
@@ -128,6 +134,7 @@ Namespace Smo
 
         Private Sub Connection_InfoMessage(ByVal sender As Object, ByVal e As SqlInfoMessageEventArgs)
             For Each err As SqlError In e.Errors
+                If err.Class > 10 Then m_Errors.Add(err.Message)
                 Dim m As Match = Regex.Match(err.Message, "^(\d+) percent processed")
                 If m.Success Then RaiseEvent PercentComplete(Me, New PercentCompleteEventArgs(CInt(m.Groups(1).Value)))
             Next

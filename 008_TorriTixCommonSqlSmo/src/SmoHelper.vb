@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Imports System.Text
 Imports Microsoft.SqlServer.Management.Smo
 Imports Microsoft.SqlServer.Management.Common
-Imports TorriTix.Common.DevTypes
+Imports ResourcesType = TorriTix.Common.DevTypes.ResourcesType
 Imports TorriTix.Common.Bll
 Imports System.Data
 

@@ -42,8 +42,22 @@ Public Class ProgramTests
                                                  AllControls(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = lMsi
                                                  DirectCast(f.AcceptButton, Button).PerformClick()
                                              End Sub)
-        Assert.Equal("Open", lDialog)
+        Assert.Equal("Select setup file to modify", lDialog)
         Assert.Equal(lMsi, FindControl("SetupFileButtonEdit").Text)
+    End Sub
+
+    <Theory>
+    <InlineData("ClinicConnectionStringButtonEdit")>
+    <InlineData("BinariesConnectionStringButtonEdit")>
+    Public Sub ConnectionButtonsOpenTheConnectionDialog(pName As String)
+        FindControl(pName).Text = "kept"
+        Dim lType As Type = Nothing
+        AnswerDialog(Sub() ClickEditorButton(pName), Sub(f)
+                                                         lType = f.GetType()
+                                                         DirectCast(f.CancelButton, Button).PerformClick()
+                                                     End Sub)
+        Assert.Equal(GetType(TorriTix.Common.SqlSmo.ConnectionDevExForm), lType)
+        Assert.Equal("kept", FindControl(pName).Text)
     End Sub
 
     <Theory>

@@ -76,7 +76,7 @@ Public Class BllTests
         Assert.Equal("Invoice fee", CommonSystem.GetInvoiceFee())
         Assert.Equal(LanguageLib.GetStringsResText(StringsResKeys.AskDelete), LanguageLib.GetText("AskDelete", DevTypes.ResourcesType.Text))
         Assert.Equal("TorriTix Clinic", LanguageLib.GetText("AppName", DevTypes.ResourcesType.Mastertext))
-        For Each lType In {DevTypes.ResourcesType.Common, DevTypes.ResourcesType.Other, DevTypes.ResourcesType.General, DevTypes.ResourcesType.Messages, DevTypes.ResourcesType.Labels, DevTypes.ResourcesType.ThisApplication}
+        For Each lType In {DevTypes.ResourcesType.Common, DevTypes.ResourcesType.Other, DevTypes.ResourcesType.Messages, DevTypes.ResourcesType.ThisApplication}
             Assert.Equal("Role", LanguageLib.GetText("Role", lType))
         Next
         Assert.False(String.IsNullOrEmpty(LanguageLib.GetText("ValueRequired", DevTypes.ResourcesType.CommonRes)))

@@ -179,7 +179,7 @@ Partial Friend Class TdsSession
                 Dim vExpression = pSql.Substring(6).Trim()
                 Return If(vExpression = "", 0, Convert.ToInt32(Scalar("SELECT " & vExpression, pParams)))
             Case "BACKUP"
-                Backup(pSql, pDone)
+                Backup(pSql, pParams, pDone)
                 Return Nothing
             Case "CREATE", "DROP"
                 m = Regex.Match(pSql, "^(CREATE|DROP)\s+DATABASE\s+""?([\w ]+)""?\s*$", Options)
@@ -437,8 +437,10 @@ Partial Friend Class TdsSession
     End Function
 
     ' BACKUP DATABASE x TO DISK = '...': a copy of the SQLite file, with SQL Server's progress messages while it runs.
-    Private Sub Backup(pSql As String, pDone As Integer)
-        Dim m = Regex.Match(pSql, "^BACKUP\s+(DATABASE|LOG)\s+""?([^""\s]+)""?\s+TO\s+DISK\s*=\s*'((?:[^']|'')*)'(.*)$", Options)
+    Private Sub Backup(pSql As String, pParams As Dictionary(Of String, Object), pDone As Integer)
+        ' Variables (sp_executesql) may stand for the database and the file: BACKUP DATABASE @db TO DISK = @file
+        pSql = Regex.Replace(pSql, "(?<![@\w])@(\w+)", Function(v) "'" & CStr(pParams(v.Groups(1).Value)).Replace("'", "''") & "'")
+        Dim m = Regex.Match(pSql, "^BACKUP\s+(DATABASE|LOG)\s+[""']?([^""'\s]+)[""']?\s+TO\s+DISK\s*=\s*'((?:[^']|'')*)'(.*)$", Options)
         If Not m.Success Then Throw New SqlError(102, 15, "Incorrect syntax near 'BACKUP'.")
         Dim vName = m.Groups(2).Value
         Dim vFile = DatabaseFile(vName)

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports TorriTix.Common.ModifyConnectionTool
 
@@ -37,7 +36,7 @@ Public Class ProgramTests
     <Fact>
     Public Sub SetupFileButtonFillsTheChosenFile()
         Dim lMsi As String = MakeMsi("Clinic")
-        Dim lDialog As String = AnswerDialog(Sub() ClickEditorButton("SetupFileButtonEdit"),
+        Dim lDialog As String = AnswerDialog(Sub() ClickEditorButton(FindControl("SetupFileButtonEdit")),
                                              Sub(f)
                                                  AllControls(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = lMsi
                                                  DirectCast(f.AcceptButton, Button).PerformClick()
@@ -52,7 +51,7 @@ Public Class ProgramTests
     Public Sub ConnectionButtonsOpenTheConnectionDialog(pName As String)
         FindControl(pName).Text = "kept"
         Dim lType As Type = Nothing
-        AnswerDialog(Sub() ClickEditorButton(pName), Sub(f)
+        AnswerDialog(Sub() ClickEditorButton(FindControl(pName)), Sub(f)
                                                          lType = f.GetType()
                                                          DirectCast(f.CancelButton, Button).PerformClick()
                                                      End Sub)
@@ -70,7 +69,7 @@ Public Class ProgramTests
         FindControl("ClinicConnectionStringButtonEdit").Text = "app-encrypted"
         FindControl("BinariesConnectionStringButtonEdit").Text = "binaries-encrypted"
         Dim lBefore As DateTime = Now.AddSeconds(-1)
-        Assert.Equal("The setup file is now modified and ready to be deployed.", AnswerMessageBox(Sub() DirectCast(FindControl("SaveSimpleButton"), Button).PerformClick()))
+        Assert.Contains("The setup file is now modified and ready to be deployed.", ClickSave())
         Dim lProperties As Dictionary(Of String, String) = ReadProperties(lMsi)
         Assert.Equal("app-encrypted", lProperties(pApplication & "ConnectionString"))
         Assert.Equal("binaries-encrypted", lProperties("BinariesConnectionString"))
@@ -86,10 +85,10 @@ Public Class ProgramTests
         FindControl("ClinicConnectionStringButtonEdit").Text = "app-encrypted"
         FindControl("BinariesConnectionStringButtonEdit").Text = "binaries-encrypted"
         FindControl("SetupFileButtonEdit").Text = ""
-        Assert.Equal("Please select setup file to modify.", AnswerMessageBox(Sub() DirectCast(FindControl("SaveSimpleButton"), Button).PerformClick()))
+        Assert.Contains("Please select setup file to modify.", ClickSave())
         Dim lMissing As String = Path.Combine(m_Folder, "missing.msi")
         FindControl("SetupFileButtonEdit").Text = lMissing
-        Assert.Equal(String.Format("Cannot find the file {0}.", lMissing), AnswerMessageBox(Sub() DirectCast(FindControl("SaveSimpleButton"), Button).PerformClick()))
+        Assert.Contains(String.Format("Cannot find the file {0}.", lMissing), ClickSave())
         Assert.False(File.Exists(lMissing))
         Assert.Equal(lBefore, ReadProperties(lMsi))
     End Sub
@@ -104,46 +103,12 @@ Public Class ProgramTests
         Application.DoEvents()
     End Sub
 
-    Private Shared Function AllControls(pParent As Control) As IEnumerable(Of Control)
-        Return pParent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
-    End Function
-
-    ''' <summary>Clicks the (first) button of a button edit, as a user does.</summary>
-    Private Sub ClickEditorButton(pName As String)
-        AllControls(FindControl(pName)).OfType(Of Button).First().PerformClick()
-    End Sub
-
-    ''' <summary>
-    ''' Runs pAction, which opens a modal dialog, and hands that dialog to pAnswer once it shows.
-    ''' Returns the dialog's caption.
-    ''' </summary>
-    Private Function AnswerDialog(pAction As Action, pAnswer As Action(Of Form)) As String
-        Dim lCaption As String = Nothing
-        Dim lTimer As New Timer With {.Interval = 100}
-        AddHandler lTimer.Tick, Sub()
-                                    Dim lDialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f IsNot m_Form AndAlso f.Visible)
-                                    If lDialog Is Nothing Then Exit Sub
-                                    lTimer.Stop()
-                                    lCaption = lDialog.Text
-                                    pAnswer(lDialog)
-                                End Sub
-        lTimer.Start()
-        Try
-            pAction()
-        Finally
-            lTimer.Dispose()
-        End Try
-        Return lCaption
-    End Function
-
-    ''' <summary>Runs pAction, which shows a message box, closes the box and returns its text.</summary>
-    Private Function AnswerMessageBox(pAction As Action) As String
-        Dim lText As String = Nothing
-        AnswerDialog(pAction, Sub(f)
-                                  lText = CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
-                                  f.Close()
-                              End Sub)
-        Return lText
+    ''' <summary>Clicks Save, closes the message box it shows and returns the box's texts.</summary>
+    Private Function ClickSave() As String
+        Using lCloser As New DialogCloser(DialogResult.OK)
+            DirectCast(FindControl("SaveSimpleButton"), Button).PerformClick()
+            Return lCloser.AllText
+        End Using
     End Function
 
     ''' <summary>A real .msi with a Property table holding the connection properties of both applications.</summary>
@@ -174,3 +139,40 @@ Public Class ProgramTests
 #End Region
 
 End Class
+
+''' <summary>Finds and drives the controls and dialogs of a real window, as a user does.</summary>
+Friend Module FormDriver
+
+    Public Function AllControls(pParent As Control) As IEnumerable(Of Control)
+        Return pParent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    ''' <summary>Clicks the (first) button of a button edit, as a user does.</summary>
+    Public Sub ClickEditorButton(pEdit As Control)
+        AllControls(pEdit).OfType(Of Button).First().PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Runs pAction, which opens a modal dialog, and hands that dialog to pAnswer once it shows.
+    ''' Returns the dialog's caption.
+    ''' </summary>
+    Public Function AnswerDialog(pAction As Action, pAnswer As Action(Of Form)) As String
+        Dim lCaption As String = Nothing
+        Dim lTimer As New Timer With {.Interval = 100}
+        AddHandler lTimer.Tick, Sub()
+                                    Dim lDialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                                    If lDialog Is Nothing Then Exit Sub
+                                    lTimer.Stop()
+                                    lCaption = lDialog.Text
+                                    pAnswer(lDialog)
+                                End Sub
+        lTimer.Start()
+        Try
+            pAction()
+        Finally
+            lTimer.Dispose()
+        End Try
+        Return lCaption
+    End Function
+
+End Module

@@ -170,6 +170,9 @@ Public Class ConnectionDevExForm
             DatabaseComboBoxEdit.Properties.Items.Clear()
             ' When the connection fails, the cleared list stays empty and no message is shown.
             If smoHelper.TryTestConnection Then
+                ' Connect hands the dialog's login to the SMO server, which would otherwise list
+                ' the databases with Windows authentication.
+                smoHelper.Connect()
                 DatabaseComboBoxEdit.Properties.Items.AddRange(smoHelper.ListDatabases())
                 ' After refilling, the text is reset to DefaultDatabase when one is set, replacing
                 ' what the user typed.

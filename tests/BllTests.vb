@@ -6,7 +6,7 @@ Imports TorriTix.Common
 Imports TorriTix.Common.Bll
 
 ''' <summary>
-''' Closes the next modal dialog the code under test shows (message, confirm, input box), after
+''' Closes the next modal dialog the code under test shows (message, confirm, input box; the newest, so a box over a dialog goes first), after
 ''' keeping its caption and texts; an input text goes into the dialog's first text box first.
 ''' </summary>
 Friend Class DialogCloser
@@ -30,7 +30,7 @@ Friend Class DialogCloser
     End Property
 
     Private Sub m_Timer_Tick(sender As Object, e As EventArgs) Handles m_Timer.Tick
-        For Each lForm As Form In Application.OpenForms.Cast(Of Form).ToList
+        For Each lForm As Form In Application.OpenForms.Cast(Of Form).Reverse.ToList
             If lForm.Modal AndAlso lForm.Visible Then
                 m_Timer.Stop()
                 Texts.Add(lForm.Text)

@@ -153,18 +153,28 @@ Friend Module FormDriver
     End Sub
 
     ''' <summary>
-    ''' Runs pAction, which opens a modal dialog, and hands that dialog to pAnswer once it shows.
-    ''' Returns the dialog's caption.
+    ''' Runs pAction, which opens a modal dialog, and hands that dialog to each of pSteps in turn,
+    ''' one a timer tick, so that the dialog's own loop runs between them. A failing step closes the
+    ''' dialog and fails the test. Returns the dialog's caption.
     ''' </summary>
-    Public Function AnswerDialog(pAction As Action, pAnswer As Action(Of Form)) As String
+    Public Function AnswerDialog(pAction As Action, ParamArray pSteps As Action(Of Form)()) As String
         Dim lCaption As String = Nothing
+        Dim lStep As Integer = 0
+        Dim lError As Exception = Nothing
         Dim lTimer As New Timer With {.Interval = 100}
         AddHandler lTimer.Tick, Sub()
-                                    Dim lDialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                                    Dim lDialog As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
                                     If lDialog Is Nothing Then Exit Sub
-                                    lTimer.Stop()
+                                    lStep += 1
+                                    If lStep = pSteps.Length Then lTimer.Stop()
                                     lCaption = lDialog.Text
-                                    pAnswer(lDialog)
+                                    Try
+                                        pSteps(lStep - 1)(lDialog)
+                                    Catch ex As Exception
+                                        lTimer.Stop()
+                                        lError = ex
+                                        lDialog.Close()
+                                    End Try
                                 End Sub
         lTimer.Start()
         Try
@@ -172,6 +182,7 @@ Friend Module FormDriver
         Finally
             lTimer.Dispose()
         End Try
+        If lError IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(lError).Throw()
         Return lCaption
     End Function
 

@@ -639,6 +639,19 @@ Namespace DevExpress.XtraEditors
                 FlatStyle = If(value = BorderStyles.Default OrElse value = BorderStyles.Style3D, FlatStyle.Standard, FlatStyle.Flat)
             End Set
         End Property
+
+        ''' <summary>
+        ''' The Click handlers run before the form takes the button's DialogResult, as the form's
+        ''' closing comes after them on .NET; Mono's form would close at once, before them.
+        ''' </summary>
+        Protected Overrides Sub OnClick(e As EventArgs)
+            Dim result As DialogResult = DialogResult
+            DialogResult = System.Windows.Forms.DialogResult.None
+            MyBase.OnClick(e)
+            DialogResult = result
+            Dim form As Form = FindForm()
+            If form IsNot Nothing AndAlso result <> System.Windows.Forms.DialogResult.None Then form.DialogResult = result
+        End Sub
     End Class
 
     Public Class LabelControl

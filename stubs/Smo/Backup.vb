@@ -132,7 +132,9 @@ Namespace Smo
             Return sql.ToString()
         End Function
 
+        ''' <summary>After Abort, messages still on their way raise no more events.</summary>
         Private Sub Connection_InfoMessage(ByVal sender As Object, ByVal e As SqlInfoMessageEventArgs)
+            If m_Aborted Then Return
             For Each err As SqlError In e.Errors
                 If err.Class > 10 Then m_Errors.Add(err.Message)
                 Dim m As Match = Regex.Match(err.Message, "^(\d+) percent processed")

@@ -445,7 +445,8 @@ Partial Friend Class TdsSession
         Dim vName = m.Groups(2).Value
         Dim vFile = DatabaseFile(vName)
         If vFile Is Nothing Then Throw New SqlError(911, 16, "Database '" & vName & "' does not exist. Make sure that the name is entered correctly.")
-        Dim vTarget = m.Groups(3).Value.Replace("''", "'")
+        ' A path on the (Windows) server: its backslashes are this machine's separators.
+        Dim vTarget = m.Groups(3).Value.Replace("''", "'").Replace("\"c, Path.DirectorySeparatorChar)
         If Not Directory.Exists(Path.GetDirectoryName(Path.GetFullPath(vTarget))) Then
             Message(False, 3201, 16, "Cannot open backup device '" & vTarget & "'. Operating system error 3(The system cannot find the path specified.).")
             Throw New SqlError(3013, 16, "BACKUP DATABASE is terminating abnormally.")

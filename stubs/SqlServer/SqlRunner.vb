@@ -181,7 +181,7 @@ Partial Friend Class TdsSession
                 Dim vExpression = pSql.Substring(6).Trim()
                 Return If(vExpression = "", 0, Convert.ToInt32(Scalar("SELECT " & vExpression, pParams)))
             Case "BACKUP"
-                Backup(pSql, pDone)
+                Backup(pSql, pParams, pDone)
                 Return Nothing
             Case "CREATE", "DROP"
                 m = Regex.Match(pSql, "^(CREATE|DROP)\s+DATABASE\s+""?([\w ]+)""?\s*$", Options)
@@ -439,13 +439,16 @@ Partial Friend Class TdsSession
     End Function
 
     ' BACKUP DATABASE x TO DISK = '...': a copy of the SQLite file, with SQL Server's progress messages while it runs.
-    Private Sub Backup(pSql As String, pDone As Integer)
-        Dim m = Regex.Match(pSql, "^BACKUP\s+(DATABASE|LOG)\s+""?([^""\s]+)""?\s+TO\s+DISK\s*=\s*'((?:[^']|'')*)'(.*)$", Options)
+    Private Sub Backup(pSql As String, pParams As Dictionary(Of String, Object), pDone As Integer)
+        ' Variables (sp_executesql) may stand for the database and the file: BACKUP DATABASE @db TO DISK = @file
+        pSql = Regex.Replace(pSql, "(?<![@\w])@(\w+)", Function(v) "'" & CStr(pParams(v.Groups(1).Value)).Replace("'", "''") & "'")
+        Dim m = Regex.Match(pSql, "^BACKUP\s+(DATABASE|LOG)\s+[""']?([^""'\s]+)[""']?\s+TO\s+DISK\s*=\s*'((?:[^']|'')*)'(.*)$", Options)
         If Not m.Success Then Throw New SqlError(102, 15, "Incorrect syntax near 'BACKUP'.")
         Dim vName = m.Groups(2).Value
         Dim vFile = DatabaseFile(vName)
         If vFile Is Nothing Then Throw New SqlError(911, 16, "Database '" & vName & "' does not exist. Make sure that the name is entered correctly.")
-        Dim vTarget = m.Groups(3).Value.Replace("''", "'")
+        ' A path on the (Windows) server: its backslashes are this machine's separators.
+        Dim vTarget = m.Groups(3).Value.Replace("''", "'").Replace("\"c, Path.DirectorySeparatorChar)
         If Not Directory.Exists(Path.GetDirectoryName(Path.GetFullPath(vTarget))) Then
             Message(False, 3201, 16, "Cannot open backup device '" & vTarget & "'. Operating system error 3(The system cannot find the path specified.).")
             Throw New SqlError(3013, 16, "BACKUP DATABASE is terminating abnormally.")

@@ -98,13 +98,12 @@ Partial Public Class UserRoleDataSet
         End Sub
 
         ''' <summary>
-        ''' Every new tbl_UserRole row gets the ID from SetUserRoleNameID written by column position
-        ''' 1, so reordering the columns changes which column receives it.
+        ''' Every new tbl_UserRole row gets the ID from SetUserRoleNameID in col_UserRoleNameID.
         ''' </summary>
         Public Sub UserRoleNewRow(ByVal sender As Object, ByVal e As System.Data.DataTableNewRowEventArgs) Handles Me.TableNewRow
 
             'Agregamos uno nuevo los datos de la columna de 
-            e.Row.Item(1) = m_UseRoleNameID
+            e.Row.Item(col_UserRoleNameIDColumn) = m_UseRoleNameID
 
         End Sub
 

@@ -54,4 +54,121 @@ Public Class DbJobs2Tests
         Assert.Equal("B8 Nurse", lRead.tbl_UserRoleName(0).col_UserRoleName)
         Assert.Equal(20, lRead.tbl_UserRole(0).col_ProtectionLevelEnumID)
     End Sub
+
+    <Fact>
+    Public Sub B27_UsersAndTheirLoginsAreSavedAndRead()
+        Dim lUsers As New UserDataSet
+        Dim lUser = lUsers.tbl_User.Newtbl_UserRow()
+        lUser.col_UserName = "b27"
+        lUser.col_Name = "Berit Dahl"
+        lUsers.tbl_User.Addtbl_UserRow(lUser)
+        lUsers.Update(lUser)
+        Dim lRead As New UserDataSet
+        lRead.FillUserByUserID(lUser.col_ID)
+        Assert.Equal("b27 - Berit Dahl", lRead.tbl_User(0)("col_UserNameDisplayed"))
+        Assert.Equal(lUser.col_LanguageCode, lRead.UserLanguageCode(lUser.col_ID))
+
+        Dim lCaption As String = Nothing
+        AddHandler lRead.SetCaption, Sub(s, e) lCaption = CStr(e.NewValue)
+        lRead.FillUserLogin("B27-PC", "b27", 3, New Date(2024, 3, 1, 8, 0, 0))
+        Dim lAgain As New UserDataSet
+        lAgain.FillUserLogin("B27-PC", "b27", 4, New Date(2024, 3, 2, 9, 0, 0))
+        Assert.Equal("b27", lCaption)
+        Assert.Equal(1, Scalar(m_Server.Clinic, "SELECT count(*) FROM tbl_UserLogin WHERE col_ComputerName = @p0", "B27-PC"))
+        Assert.Equal(4, Scalar(m_Server.Clinic, "SELECT col_UserRoleNameID FROM tbl_UserLogin WHERE col_ComputerName = @p0", "B27-PC"))
+    End Sub
+
+    <Fact>
+    Public Sub B27_CountriesContactUsersAndAccountClientsGoThroughTheirAdapters()
+        Dim lUsers As New UserDataSet
+        Dim lUser = lUsers.tbl_User.Newtbl_UserRow()
+        lUser.col_UserName = "b27c"
+        lUsers.tbl_User.Addtbl_UserRow(lUser)
+        lUsers.Update(lUser)
+        Dim lCountries As New UserDataSetTableAdapters.tbl_CountryTableAdapter
+        lCountries.Insert(Nothing, "Norge", "NO", "nb-NO", "Norsk", 1)
+        Assert.Contains(lCountries.GetData().Cast(Of UserDataSet.tbl_CountryRow), Function(r) r.col_CountryCode = "NO" AndAlso r.col_IsProgramLanguage = 1)
+
+        Dim lContact = lUsers.tbl_ContactUser.Newtbl_ContactUserRow()
+        lContact.col_RefUserID = lUser.col_ID
+        lContact.col_ContactTypeID = 2
+        lContact.col_ContactValue = "912 34 567"
+        lUsers.tbl_ContactUser.Addtbl_ContactUserRow(lContact)
+        lUsers.Update(lContact)
+        Dim lClient = lUsers.tbl_UserAccountClient.Newtbl_UserAccountClientRow()
+        lClient.col_AccountClientID = 7
+        lClient.col_DepartmentID = 8
+        lClient.col_RefUserID = lUser.col_ID
+        lUsers.tbl_UserAccountClient.Addtbl_UserAccountClientRow(lClient)
+        lUsers.Update(lClient)
+
+        Assert.Equal("912 34 567", New UserDataSetTableAdapters.tbl_ContactUserTableAdapter().GetDataByUserID(lUser.col_ID)(0).col_ContactValue)
+        Assert.True(lUsers.CheckDuplicate(7, 8, lUser.col_ID))
+        Assert.False(lUsers.CheckDuplicate(7, 9, lUser.col_ID))
+    End Sub
+
+    <Fact>
+    Public Sub B27_ZipCodesAreSavedAndFoundByCodeCityAndId()
+        Dim lZip As New ZipCodeDataSet
+        Dim lRow = lZip.tbl_ZipCode.Newtbl_ZipCodeRow()
+        lRow.col_ZipCode = "9990"
+        lRow.col_City = "Båtsfjord"
+        lZip.tbl_ZipCode.Addtbl_ZipCodeRow(lRow)
+        lZip.Update(lRow)
+        Dim lRead As New ZipCodeDataSet
+        lRead.FillByZipCode("9990")
+        Assert.Equal("Båtsfjord", lRead.tbl_ZipCode(0).col_City)
+        lRead.FillByCity("Båtsfjord")
+        Assert.Equal("9990", lRead.GetDataById(lRead.tbl_ZipCode(0).col_ID).col_ZipCode)
+    End Sub
+
+    <Fact>
+    Public Sub B27_LdapUsersAreSavedInTheSystemDatabaseAndFoundByUserName()
+        Dim lAdapter As New LDAPDataSetTableAdapters.tbl_UserTableAdapter
+        lAdapter.Insert("Ola Nordmann", "ola", Nothing, Nothing, "", 2, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, 1, 0, 0, Nothing, Nothing)
+        Dim lLdap As New LDAPDataSet
+        lAdapter.Fill(lLdap.tbl_User)
+        Dim lRow = lLdap.tbl_User.Single(Function(r) r.col_UserName = "ola")
+        lRow.col_Name = "Ola N."
+        lLdap.Update(lRow)
+        Assert.Equal("Ola N.", Scalar(m_Server.System, "SELECT col_Name FROM tbl_User WHERE col_UserName = @p0", "ola"))
+        Scalar(m_Server.Clinic, "INSERT INTO tbl_User (col_UserName, col_Name, col_IsEconomicResponsible, col_IsResponsiblePersonal, col_UserRoleId) VALUES (@p0, N'Kari', 0, 0, 5)", "kari.b27")
+        lLdap.FillByUserName("kari.b27")
+        Assert.Equal(5, lLdap.tbl_User.Single(Function(r) r.col_UserName = "kari.b27").col_UserRoleId)
+    End Sub
+
+    <Fact>
+    Public Sub B27_FormGroupsAndTheirFormsAreSavedAndDeleted()
+        Dim lGroups As New UserFrmGroupNameDataSet
+        Dim lGroup = lGroups.tbl_UserFormGroupName.Newtbl_UserFormGroupNameRow()
+        lGroup.col_FormGroupName = "B27 Reception"
+        lGroups.tbl_UserFormGroupName.Addtbl_UserFormGroupNameRow(lGroup)
+        lGroups.Update(lGroup)
+        Dim lForm = lGroups.tbl_UserFormGroupForms.Newtbl_UserFormGroupFormsRow()
+        lForm.col_UserFrmGroupID = lGroup.col_ID
+        lForm.col_FormID = 5
+        lGroups.tbl_UserFormGroupForms.Addtbl_UserFormGroupFormsRow(lForm)
+        lGroups.Update(lForm)
+        Dim lRead As New UserFrmGroupNameDataSet
+        Assert.Equal(1, lRead.FillByFormGroupName("B27 Reception"))
+        lRead.FillByFormGroupID(lGroup.col_ID)
+        Assert.Equal(5, lRead.tbl_UserFormGroupForms(0).col_FormID)
+        lRead.tbl_UserFormGroupForms(0).Delete()
+        lRead.tbl_UserFormGroupName(0).Delete()
+        lRead.Update(lRead.tbl_UserFormGroupName(0))
+        Assert.Equal(0, Scalar(m_Server.Clinic, "SELECT count(*) FROM tbl_UserFormGroupName WHERE col_ID = @p0", lGroup.col_ID))
+    End Sub
+
+    <Fact>
+    Public Sub B27_ExportedCertificatesGetANumberAndTheirReportIsWrittenToAFile()
+        Dim lExported As New BinariesInsuranceClaimCertificateExportedDataSet
+        Dim lRow = lExported.CreateNewRowWithUniqueCertificateNumber()
+        lRow.col_ExportedReport = Encoding.ASCII.GetBytes("%PDF-1.4 b27")
+        lExported.Update(lRow)
+        Dim lFile = lExported.WriteExportedReportToTempFile(lRow.col_CertificateNumber)
+        Assert.Equal("%PDF-1.4 b27", File.ReadAllText(lFile.FullName))
+        Assert.Equal(".pdf", lFile.Extension)
+        File.Delete(lFile.FullName)
+        Assert.Null(lExported.GetByCertificateNumber(lRow.col_CertificateNumber + 1))
+    End Sub
 End Class

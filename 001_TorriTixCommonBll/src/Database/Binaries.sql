@@ -12,6 +12,6 @@ CREATE TABLE tbl_Media (
 );
 
 CREATE TABLE tbl_InsuranceClaimCertificateExported (
-    col_CertificateNumber int NOT NULL PRIMARY KEY,
+    col_CertificateNumber int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     col_ExportedReport varbinary(max) NOT NULL
 );

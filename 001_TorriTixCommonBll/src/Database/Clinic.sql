@@ -38,7 +38,12 @@ CREATE TABLE tbl_User (
     col_IsLdapUser int NULL,
     col_LogoutInactiveTime int NULL,
     col_LoginSelection int NULL,
-    col_UserLdapName nvarchar(50) NULL
+    col_UserLdapName nvarchar(50) NULL,
+    -- read by LDAPDataSet's FillByLDAPUserName
+    col_UserRoleId int NULL,
+    col_UseTimeReservation int NULL,
+    col_ZipCode int NULL,
+    col_InDutyOfTax int NULL
 );
 
 CREATE TABLE tbl_UserFormGroupName (

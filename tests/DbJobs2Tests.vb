@@ -171,4 +171,30 @@ Public Class DbJobs2Tests
         File.Delete(lFile.FullName)
         Assert.Null(lExported.GetByCertificateNumber(lRow.col_CertificateNumber + 1))
     End Sub
+
+    <Fact>
+    Public Sub B22_MediaIsStoredFoundWrittenToAFileAndDeleted()
+        Dim lMedia As New BinariesMediaDataSet
+        lMedia.InsertNewMediaRow(Encoding.ASCII.GetBytes("Z report"), "txt", New Date(2024, 4, 2), DevTypes.MediaReference.CashRegisterReconcilationDayZReport, "Day 2", 2201)
+        lMedia.InsertNewReceipt(Encoding.ASCII.GetBytes("receipt 1"), "pdf", New Date(2024, 4, 2, 10, 0, 0), 2202)
+        lMedia.InsertNewReceipt(Encoding.ASCII.GetBytes("receipt 2"), "pdf", New Date(2024, 4, 3, 10, 0, 0), 2202)
+        Dim lRow = lMedia.GetMediaRowByTitleAndrefIDAndEnumId(2201, "Day 2")
+        Assert.Equal("Z report", Encoding.ASCII.GetString(lMedia.GetMediaRowById(lRow.col_ID).col_Content))
+        Assert.Null(lMedia.GetMediaRowByTitleAndrefIDAndEnumId(2201, "Day 2", DevTypes.MediaReference.CashRegisterReconcilationDay))
+        Dim lFile = lMedia.WriteZreportTofile("Day 2", 2201)
+        Assert.Equal("Z report", File.ReadAllText(lFile.FullName))
+        Assert.EndsWith(".txt", lFile.Name)
+        File.Delete(lFile.FullName)
+        Assert.Equal(2, lMedia.GetListOfReceiptHistoryByBillId(2202).Count)
+
+        lMedia.DeleteMediaRowById(lRow.col_ID)
+        Assert.Null(lMedia.GetMediaRowById(lRow.col_ID))
+        Assert.Null(lMedia.WriteMediaToTempFile(lRow.col_ID))
+
+        Dim lReport As New DevExpress.XtraReports.UI.XtraReport
+        Dim lBand As New DevExpress.XtraReports.UI.Band
+        lBand.Controls.Add(New DevExpress.XtraReports.UI.XRLabel With {.Text = "Kasseoppgjør"})
+        lReport.Bands.Add(lBand)
+        Assert.StartsWith("%PDF-1.4", Encoding.ASCII.GetString(lMedia.GetFileContentForPDFReport(lReport)))
+    End Sub
 End Class

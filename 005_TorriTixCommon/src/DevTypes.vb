@@ -785,7 +785,8 @@ Public Class DevTypes
         ReceiptInvoice = &HDA
         CashRegisterReconcilationDay = &HDB
         CashRegisterReconcilationDayZReport = &HDC
-        BillHistory = &HDD
+        ' The receipt history of a bill; tbl_MediaTableAdapter reads it back as 218.
+        BillHistory = &HDA
     End Enum
 
     Public Enum PaymentInfoDetails

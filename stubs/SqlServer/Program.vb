@@ -33,6 +33,7 @@ Module Program
         m_BackupStepMs = CInt(vGet("backup-step-ms", "100"))
         Directory.CreateDirectory(m_DataFolder)
         SqliteFunction.RegisterFunction(GetType(NoCaseCollation))
+        DatePartFunction.RegisterAll()
         For Each vFile In vSchemas
             If Not LoadSchema(vFile) Then Return 1
         Next

@@ -149,7 +149,7 @@ Partial Friend Class TdsSession
             vResult.Append(s)
         Next
         If vLimit IsNot Nothing Then vResult.Append(" LIMIT " & vLimit)
-        Return (vResult.ToString() & vTriggers.ToString()).Trim()
+        Return CastDates((vResult.ToString() & vTriggers.ToString()).Trim())
     End Function
 
     ' Dates are stored as text, at DATETIME's precision, so that what a client reads back compares equal.

@@ -197,4 +197,35 @@ Public Class DbJobs2Tests
         lReport.Bands.Add(lBand)
         Assert.StartsWith("%PDF-1.4", Encoding.ASCII.GetString(lMedia.GetFileContentForPDFReport(lReport)))
     End Sub
+
+    <Fact>
+    Public Sub B21_ChangeLogListsAndSearchesChangesWithTranslatedCaptions()
+        Dim lUser = CInt(Scalar(m_Server.Clinic, "INSERT INTO tbl_User (col_UserName, col_Name, col_IsEconomicResponsible, col_IsResponsiblePersonal) VALUES (N'b21', N'Bjørn', 0, 0); SELECT SCOPE_IDENTITY()"))
+        Dim lForm = Scalar(m_Server.Clinic, "INSERT INTO tbl_FormName (col_FrmName, col_IsHiddenFromUserRole) VALUES (N'frmB21', 0); SELECT SCOPE_IDENTITY()")
+        Scalar(m_Server.Clinic, "INSERT INTO tbl_FormNameChangeLog (col_FormNameID, col_TableName, col_IsChildTable, col_LinkColumnName) VALUES (@p0, N'tbl_User', 0, NULL), (@p0, N'tbl_ContactUser', 1, N'col_RefUserID')", lForm)
+        Dim lContact = Scalar(m_Server.Clinic, "INSERT INTO tbl_ContactUser (col_RefUserID, col_ContactTypeID, col_ContactValue) VALUES (@p0, 1, N'x'); SELECT SCOPE_IDENTITY()", lUser)
+        Scalar(m_Server.Clinic, "INSERT INTO tbl_ChangeLog (col_UserID, col_ColumnName, col_Date, col_OldValue, col_NewValue, col_RowID, col_TableName) VALUES " &
+               "(@p0, N'col_Comment', '2024-03-01 10:00:00', N'old', N'new', @p0, N'tbl_User'), (@p0, N'col_UserID', '2024-03-01 10:00:00', N'1', N'2', @p0, N'tbl_User'), " &
+               "(@p0, N'col_Comment', '2024-03-02 11:00:00', N'a', N'b', @p1, N'tbl_ContactUser'), (@p0, N'col_RefUserID', '2024-03-03 12:00:00', @p2, N'Deleted', 99999, N'tbl_ContactUser')", lUser, lContact, CStr(lUser))
+        Dim lComment = LanguageLib.GetText("ChangeLogColumnHeaderComment", DevTypes.ResourcesType.Common)
+
+        Dim lLog As New ChangeLogDataSet
+        lLog.GenerateChangeLogList("frmB21", lUser)
+        Assert.Equal({lComment & "=new=Bjørn", "ContactUser, " & lComment & "=b=Bjørn", "ContactUser, RefUserID=" & LanguageLib.GetText("ChangeLogDeleted", DevTypes.ResourcesType.Common) & "=Bjørn"},
+                     lLog.tbl_ChangeLogListUB.Select(Function(r) r.col_FieldChanged & "=" & r.col_NewValue & "=" & r.col_User))
+        Dim lMessage As String = Nothing
+        AddHandler lLog.ChangeLogMsg, Sub(s, e) lMessage = CStr(e.NewValue)
+        lLog.GenerateChangeLogList("frmB21NoLog", lUser)
+        Assert.Equal(LanguageLib.GetText("ChangelogMsg", DevTypes.ResourcesType.Common), lMessage)
+
+        lLog.SearchChangeLog("tbl_User", "b21", SQL.fD(New Date(2024, 3, 1)))
+        Assert.Equal("old", lLog.tbl_ChangeLogListUB.Single().col_OldValue)
+        lLog.SearchChangeLog("tbl_User", "b21", SQL.fD(New Date(2024, 3, 2)))
+        Assert.Empty(lLog.tbl_ChangeLogListUB)
+
+        lLog.InsertChangeLogHelp(lUser, "tbl_User", lUser, Date.Now)
+        Assert.Equal(1, Scalar(m_Server.Clinic, "SELECT count(*) FROM tbl_ChangeLogHelp WHERE col_RowID = @p0 AND col_TableName = N'tbl_User'", lUser))
+        lLog.DeleteChangeLog(lUser, "tbl_User")
+        Assert.Equal(0, Scalar(m_Server.Clinic, "SELECT count(*) FROM tbl_ChangeLogHelp WHERE col_RowID = @p0 AND col_TableName = N'tbl_User'", lUser))
+    End Sub
 End Class

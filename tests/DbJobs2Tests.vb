@@ -228,4 +228,40 @@ Public Class DbJobs2Tests
         lLog.DeleteChangeLog(lUser, "tbl_User")
         Assert.Equal(0, Scalar(m_Server.Clinic, "SELECT count(*) FROM tbl_ChangeLogHelp WHERE col_RowID = @p0 AND col_TableName = N'tbl_User'", lUser))
     End Sub
+
+    <Fact>
+    Public Sub B20_AddressComesFromTheDirectoryAtTheSetAddress()
+        Using lDirectory As New AddressLookupStandIn.AddressLookupServer(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "numbers.txt"))
+            SettingsEditor.Edit("GulesiderAddress", lDirectory.BaseAddress)
+            Dim lMain As New CallRecorder(Of IFormControl)
+            Assert.Equal({"Per Ivar", "Åsen", "Bryggen 12", "5003", "Bergen", "55667788"}, CommonSystem.GetAddressDetailsFromGulesider("55667788", lMain.Instance))
+            Assert.Equal("Navigate(" & lDirectory.BaseAddress & "55667788,False)", lMain.Calls.Single())
+            Assert.Null(CommonSystem.GetAddressDetailsFromGulesider("11111111", lMain.Instance))
+        End Using
+    End Sub
+End Class
+
+' Stands in for an interface the code under test calls (IFormControl): records each call and answers it with the type's default.
+Friend Class CallRecorder(Of T)
+    Inherits Runtime.Remoting.Proxies.RealProxy
+
+    Public ReadOnly Calls As New List(Of String)
+
+    Public Sub New()
+        MyBase.New(GetType(T))
+    End Sub
+
+    Public ReadOnly Property Instance As T
+        Get
+            Return CType(GetTransparentProxy(), T)
+        End Get
+    End Property
+
+    Public Overrides Function Invoke(pMessage As Runtime.Remoting.Messaging.IMessage) As Runtime.Remoting.Messaging.IMessage
+        Dim lCall = CType(pMessage, Runtime.Remoting.Messaging.IMethodCallMessage)
+        Calls.Add(lCall.MethodName & "(" & String.Join(",", lCall.InArgs) & ")")
+        Dim lType = CType(lCall.MethodBase, Reflection.MethodInfo).ReturnType
+        Dim lValue = If(lType.IsValueType AndAlso lType IsNot GetType(Void), Activator.CreateInstance(lType), Nothing)
+        Return New Runtime.Remoting.Messaging.ReturnMessage(lValue, Nothing, 0, lCall.LogicalCallContext, lCall)
+    End Function
 End Class

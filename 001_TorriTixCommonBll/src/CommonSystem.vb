@@ -923,12 +923,12 @@ Public Class CommonSystem
             Dim lreturnValues As New List(Of String)
             Dim lAddress As String = ""
             Dim lResponse As HttpWebResponse
-            pmain.Navigate("http://www.gulesider.no/gs/categoryList.c?q=" & pPhoneNumber, False)
-            Dim lRequest As HttpWebRequest = HttpWebRequest.Create("http://www.gulesider.no/gs/categoryList.c?q=" & pPhoneNumber)
+            pmain.Navigate(My.Settings.GulesiderAddress & pPhoneNumber, False)
+            Dim lRequest As HttpWebRequest = HttpWebRequest.Create(My.Settings.GulesiderAddress & pPhoneNumber)
             lRequest.Timeout = 10000
             lResponse = lRequest.GetResponse
             If lResponse.ContentType = "text/html; charset=ISO-8859-1" Then
-                lRequest = HttpWebRequest.Create("http://www.gulesider.no/gs/categoryList.c?q=" & pPhoneNumber)
+                lRequest = HttpWebRequest.Create(My.Settings.GulesiderAddress & pPhoneNumber)
                 lRequest.Timeout = 10000
                 lResponse = lRequest.GetResponse
                 Dim lstreamreader As New StreamReader(lResponse.GetResponseStream, System.Text.Encoding.GetEncoding("ISO-8859-1"))

@@ -4,7 +4,7 @@ Option Explicit On
 Namespace My
 
     ''' <summary>
-    ''' The connection strings of the clinic, binaries and system databases. The running program's
+    ''' The connection strings of the clinic, binaries and system databases (and the phone directory's address). The running program's
     ''' .config sets them under connectionStrings as "TorriTix.Common.Bll.My.MySettings.Name";
     ''' SettingsEditor.Edit changes them by name while the program runs.
     ''' </summary>
@@ -49,6 +49,16 @@ Namespace My
         Public ReadOnly Property SystemConnectionString() As String
             Get
                 Return CType(Me("SystemConnectionString"),String)
+            End Get
+        End Property
+
+        '''<summary>The phone directory page CommonSystem.GetAddressDetailsFromGulesider asks; the number is appended.</summary>
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.gulesider.no/gs/categoryList.c?q=")>  _
+        Public ReadOnly Property GulesiderAddress() As String
+            Get
+                Return CType(Me("GulesiderAddress"),String)
             End Get
         End Property
     End Class

@@ -239,6 +239,30 @@ Public Class DbJobs2Tests
             Assert.Null(CommonSystem.GetAddressDetailsFromGulesider("11111111", lMain.Instance))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub B19_AUserSettingIsSavedReadAndAppliedToItsControl()
+        Dim lName = DevTypes.TorriTixForm.AddressForm.ToString()
+        Scalar(m_Server.Clinic, "INSERT INTO tbl_FormName (col_FrmName, col_IsHiddenFromUserRole) VALUES (@p0, 0)", lName)
+        Dim lUserId = TorriTix.Security.User.UserId
+        Using lForm As New Form With {.Name = lName, .Width = 640, .Height = 480}
+            Dim lBox As New TextBox With {.Name = "txtComment"}
+            lForm.Controls.Add(lBox)
+            Dim lDpi As Integer
+            Using lGraphics = lForm.CreateGraphics()
+                lDpi = CInt(lGraphics.DpiX)
+            End Using
+            CommonSystem.SaveUserSetting(77, lName, 640, 480, lDpi, "txtComment", "TextBox", "Text", "first")
+            CommonSystem.SaveUserSetting(77, lName, 640, 480, lDpi, "txtComment", "TextBox", "Text", "kept")
+            Assert.Equal("kept", CommonSystem.ReadUserSetting(77, lName, 640, 480, lDpi, "txtComment", "TextBox", "Text"))
+            Assert.Equal("", CommonSystem.ReadUserSetting(77, lName, 800, 600, lDpi, "txtComment", "TextBox", "Text"))
+            Assert.Equal("kept", UserSettingHandler.GetPropertyForControl(lForm, DevTypes.TorriTixForm.AddressForm, "txtComment", "Text", 77))
+            TorriTix.Security.User.UserId = 77
+            UserSettingHandler.ApplyUserSettingsToControl(DevTypes.TorriTixForm.AddressForm, lBox, False)
+            TorriTix.Security.User.UserId = lUserId
+            Assert.Equal("kept", lBox.Text)
+        End Using
+    End Sub
 End Class
 
 ' Stands in for an interface the code under test calls (IFormControl): records each call and answers it with the type's default.

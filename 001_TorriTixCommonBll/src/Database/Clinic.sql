@@ -346,7 +346,7 @@ CREATE TABLE tbl_UserFrmGroupName (
 CREATE TABLE tbl_UserSetting (
     col_ID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     col_UserID int NOT NULL,
-    col_FormNameID int NOT NULL,
+    col_FormID int NOT NULL,
     col_Width int NOT NULL,
     col_Height int NOT NULL,
     col_Dpi int NOT NULL
@@ -355,16 +355,16 @@ CREATE TABLE tbl_UserSetting (
 CREATE TABLE tbl_UserSettingControl (
     col_ID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     col_UserSettingID int NOT NULL REFERENCES tbl_UserSetting (col_ID),
-    col_ParentControlID int NULL,
-    col_ControlName nvarchar(250) NOT NULL,
-    col_ControlType nvarchar(250) NOT NULL
+    col_ParentID int NULL,
+    col_Name nvarchar(250) NOT NULL,
+    col_Type nvarchar(250) NOT NULL
 );
 
 CREATE TABLE tbl_UserSettingProperty (
     col_ID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
     col_ControlID int NOT NULL REFERENCES tbl_UserSettingControl (col_ID),
-    col_PropertyName nvarchar(250) NOT NULL,
-    col_PropertyValue nvarchar(max) NULL
+    col_Name nvarchar(250) NOT NULL,
+    col_Value nvarchar(max) NULL
 );
 
 -- tbl_System holds one row of settings

@@ -263,6 +263,67 @@ Public Class DbJobs2Tests
             Assert.Equal("kept", lBox.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub B15_FormOpenGivesFullReadOnlyOrNoAccessByRoleLdapUserAndTestComputer()
+        Dim lRole = CInt(Scalar(m_Server.Clinic, "INSERT INTO tbl_UserRoleName (col_UserRoleName, col_IsStudent, col_IsSystemAdministrator) VALUES (N'B15 Vet', 0, 0); SELECT SCOPE_IDENTITY()"))
+        Dim lForms = {"AgriaForm", "AdvancedSearchForm", "BonusProgramForm"}.Select(Function(n) CInt(Scalar(m_Server.Clinic, "INSERT INTO tbl_FormName (col_FrmName, col_IsHiddenFromUserRole) VALUES (@p0, 0); SELECT SCOPE_IDENTITY()", n))).ToArray()
+        Scalar(m_Server.Clinic, "INSERT INTO tbl_FormNameTranslation (col_RefID, col_LanguageCode, col_Caption) VALUES (@p0, @p1, N'Agria-skjema')", lForms(0), LanguageLib.Languagecode)
+        Scalar(m_Server.Clinic, "INSERT INTO tbl_UserRole (col_FormNameID, col_UserRoleNameID, col_IsFormNameGroup, col_ProtectionLevelEnumID) VALUES (@p0, @p2, 0, @p3), (@p1, @p2, 0, @p4)", lForms(0), lForms(1), lRole, CInt(DevTypes.ProtectionLevel.FullAccess), CInt(DevTypes.ProtectionLevel.ReadOnly))
+        Dim lMain As New CallRecorder(Of IFormControl)
+        CommonSystem.FormControl = lMain.Instance
+        Dim lOpen = Function(pName As String) As String
+                        Using lForm As New Form With {.Name = pName, .Text = pName}
+                            lForm.Controls.Add(New TextBox With {.Name = "txtNote"})
+                            Dim lResult = CommonSystem.FormOpen(lForm)
+                            Return lResult.ToString() & If(lForm.Controls(0).Enabled, "", " read-only")
+                        End Using
+                    End Function
+        Dim lUser = {TorriTix.Security.User.UserId, TorriTix.Security.User.UserRoleNameID}
+        Try
+            TorriTix.Security.User.UserId = 1
+            TorriTix.Security.User.UserRoleNameID = lRole
+            Assert.Equal({"GranteWriteAccess", "GranteWriteAccess read-only", "NoAccess"}, {lOpen("AgriaForm"), lOpen("AdvancedSearchForm"), lOpen("BonusProgramForm")})
+            Using lForm As New Form With {.Name = "AdvancedSearchForm"}
+                Assert.False(CommonSystem.UserHasWriteAccess(lForm))
+                CommonSystem.FormOpen(lForm)
+                Assert.Equal("AdvancedSearchForm " & LanguageLib.GetText("ReadAccess", DevTypes.ResourcesType.Other), lForm.Text)
+                lForm.Name = "AgriaForm"
+                Assert.True(CommonSystem.UserHasWriteAccess(lForm))
+                Assert.Equal(lForms(0), CommonSystem.SetCaptionInForm(lForm))
+                Assert.Equal("Agria-skjema", lForm.Text)
+            End Using
+
+            Scalar(m_Server.Clinic, "INSERT INTO tbl_TestComputerName (col_ComputerName) VALUES (@p0)", My.Computer.Name)
+            Assert.Equal("GranteAccess", lOpen("BonusProgramForm"))
+            Scalar(m_Server.Clinic, "DELETE FROM tbl_TestComputerName WHERE col_ComputerName = @p0", My.Computer.Name)
+
+            TorriTix.Security.User.UserId = 0
+            LookupSystem.IsUsingLdap = 1
+            Assert.Equal("LDAPNewUser", lOpen("AgriaForm"))
+            Dim lLdapUser = CInt(Scalar(m_Server.Clinic, "INSERT INTO tbl_User (col_UserName, col_Name, col_IsEconomicResponsible, col_IsResponsiblePersonal, col_UserRoleId) VALUES (@p0, N'Windows', 0, 0, @p1); SELECT SCOPE_IDENTITY()", Environment.UserName, lRole))
+            Dim lDepartment = CInt(Scalar(m_Server.Clinic, "INSERT INTO tbl_Department (col_Department) VALUES (N'B15'); SELECT SCOPE_IDENTITY()"))
+            Scalar(m_Server.Clinic, "INSERT INTO tbl_AccountClient (col_Name) VALUES (N'B15'); INSERT INTO tbl_UserAccountClient (col_AccountClientID, col_DepartmentID, col_RefUserID) VALUES (SCOPE_IDENTITY(), @p1, @p0)", lLdapUser, lDepartment)
+            Using lBox As New DialogCloser(DialogResult.OK)
+                Dim lR = lOpen("AgriaForm")
+                Assert.Equal("", lBox.AllText)
+                Assert.Equal("GranteWriteAccess", lR)
+            End Using
+            Assert.Equal({lLdapUser, lRole, lDepartment}, {TorriTix.Security.User.UserId, TorriTix.Security.User.UserRoleNameID, TorriTix.Security.User.DepartmentId})
+            Assert.Equal(lRole, Scalar(m_Server.Clinic, "SELECT col_UserRoleNameID FROM tbl_UserLogin WHERE col_UserName = @p0", Environment.UserName))
+
+            Using lForm As New Form
+                CommonSystem.SetCaptionInMainForm(lForm)
+                Dim lOther = Function(k As String) LanguageLib.GetText(k, DevTypes.ResourcesType.Other)
+                Assert.Equal(LanguageLib.GetText("AppName", DevTypes.ResourcesType.Mastertext) & "      " & lOther("User") & lOther("Colon") & " " & Environment.UserName & "    " & lOther("Role") & lOther("Colon") & " B15 Vet", lForm.Text)
+                Assert.Equal("SetFormValue(MainForm,System.Object[],True)", lMain.Calls.Last())
+            End Using
+        Finally
+            LookupSystem.IsUsingLdap = Nothing
+            TorriTix.Security.User.UserId = lUser(0)
+            TorriTix.Security.User.UserRoleNameID = lUser(1)
+        End Try
+    End Sub
 End Class
 
 ' Stands in for an interface the code under test calls (IFormControl): records each call and answers it with the type's default.

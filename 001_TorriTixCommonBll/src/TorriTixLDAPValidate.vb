@@ -37,9 +37,10 @@ Public Class TorriTixLDAPValidate
             TorriTix.Security.User.UserName = lUserRow.col_UserName
             TorriTix.Security.User.UserRoleNameID = If(lUserRow.Iscol_UserRoleIdNull, 0, lUserRow.col_UserRoleId)
         End Using
-        Using lDepartments As New UserDataSet.tbl_UserAccountClientDataTable
-            UserDataSet.m_LDAPUserDepartmentAdapter.FillByUserDepartment(lDepartments, TorriTix.Security.User.UserId)
-            Dim lDepartmentIds = (From lRow In lDepartments Select lRow.col_DepartmentID).Distinct.ToList
+        ' The department query leaves out columns the table requires, so constraints are off.
+        Using lDepartments As New UserDataSet With {.EnforceConstraints = False}
+            UserDataSet.m_LDAPUserDepartmentAdapter.FillByUserDepartment(lDepartments.tbl_UserAccountClient, TorriTix.Security.User.UserId)
+            Dim lDepartmentIds = (From lRow In lDepartments.tbl_UserAccountClient Select lRow.col_DepartmentID).Distinct.ToList
             If lDepartmentIds.Count = 0 Then
                 LdapNoDepartment = True
             ElseIf lDepartmentIds.Count > 1 Then

@@ -55,14 +55,19 @@ Public Class DbJobs2Tests
         Assert.Equal(20, lRead.tbl_UserRole(0).col_ProtectionLevelEnumID)
     End Sub
 
+    Private Shared Function SavedUser(pUsers As UserDataSet, pUserName As String, pName As String) As UserDataSet.tbl_UserRow
+        Dim lUser = pUsers.tbl_User.Newtbl_UserRow()
+        lUser.col_UserName = pUserName
+        If pName IsNot Nothing Then lUser.col_Name = pName
+        pUsers.tbl_User.Addtbl_UserRow(lUser)
+        pUsers.Update(lUser)
+        Return lUser
+    End Function
+
     <Fact>
     Public Sub B27_UsersAndTheirLoginsAreSavedAndRead()
         Dim lUsers As New UserDataSet
-        Dim lUser = lUsers.tbl_User.Newtbl_UserRow()
-        lUser.col_UserName = "b27"
-        lUser.col_Name = "Berit Dahl"
-        lUsers.tbl_User.Addtbl_UserRow(lUser)
-        lUsers.Update(lUser)
+        Dim lUser = SavedUser(lUsers, "b27", "Berit Dahl")
         Dim lRead As New UserDataSet
         lRead.FillUserByUserID(lUser.col_ID)
         Assert.Equal("b27 - Berit Dahl", lRead.tbl_User(0)("col_UserNameDisplayed"))
@@ -81,10 +86,7 @@ Public Class DbJobs2Tests
     <Fact>
     Public Sub B27_CountriesContactUsersAndAccountClientsGoThroughTheirAdapters()
         Dim lUsers As New UserDataSet
-        Dim lUser = lUsers.tbl_User.Newtbl_UserRow()
-        lUser.col_UserName = "b27c"
-        lUsers.tbl_User.Addtbl_UserRow(lUser)
-        lUsers.Update(lUser)
+        Dim lUser = SavedUser(lUsers, "b27c", Nothing)
         Dim lCountries As New UserDataSetTableAdapters.tbl_CountryTableAdapter
         lCountries.Insert(Nothing, "Norge", "NO", "nb-NO", "Norsk", 1)
         Assert.Contains(lCountries.GetData().Cast(Of UserDataSet.tbl_CountryRow), Function(r) r.col_CountryCode = "NO" AndAlso r.col_IsProgramLanguage = 1)

@@ -152,6 +152,8 @@ Public Class CommonTests
 
     <Fact>
     Public Sub StopWatchKeepsMarkersOnlyWhenActive()
+        ' The instances live for the process; another test's logger may have made them with its reader.
+        CType(GetType(StopWatch).GetField("_Instances", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), IDictionary).Clear()
         Dim lStopWatch As StopWatch = StopWatch.GetInstance(StopWatch.Instances.Payment, New TestStopWatchReader)
         lStopWatch.SetMarker("start")
         Threading.Thread.Sleep(20)

@@ -76,8 +76,12 @@ Namespace DevExpress.XtraEditors.Controls
     Public Class EditorButtonCollection
         Inherits Collection(Of EditorButton)
         Public Event Changed As EventHandler
+        ''' <summary>Set while the designer initializes: its buttons replace the default one.</summary>
+        Friend ReplaceDefault As Boolean
 
         Public Sub AddRange(pButtons As EditorButton())
+            If ReplaceDefault Then Clear()
+            ReplaceDefault = False
             For Each b As EditorButton In pButtons
                 Add(b)
             Next
@@ -258,10 +262,10 @@ Namespace DevExpress.XtraEditors.Repository
             If OwnerEdit IsNot Nothing Then OwnerEdit.OnPropertiesChanged()
         End Sub
 
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        Public Overridable Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        Public Overridable Sub EndInit() Implements ISupportInitialize.EndInit
             OnPropertiesChanged()
         End Sub
     End Class
@@ -300,6 +304,15 @@ Namespace DevExpress.XtraEditors.Repository
         Public Sub New()
             Buttons.Add(New EditorButton())
             AddHandler Buttons.Changed, Sub(s, e) OnPropertiesChanged()
+        End Sub
+
+        Public Overrides Sub BeginInit()
+            Buttons.ReplaceDefault = True
+        End Sub
+
+        Public Overrides Sub EndInit()
+            Buttons.ReplaceDefault = False
+            MyBase.EndInit()
         End Sub
     End Class
 

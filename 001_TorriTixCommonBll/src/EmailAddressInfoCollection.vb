@@ -1,5 +1,3 @@
-Imports System.Net.Mail
-
 ''' <summary>
 ''' Mail addresses of the receivers of one kind (To, Cc or Bcc).
 ''' </summary>

@@ -1,8 +1,6 @@
 Option Strict Off
 Option Explicit On
 
-Imports System.Data.SqlClient
-
 Namespace BinariesInsuranceClaimCertificateExportedDataSetTableAdapters
 
     '''<summary>

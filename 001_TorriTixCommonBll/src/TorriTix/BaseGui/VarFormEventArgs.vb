@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 Namespace Global.TorriTix.BaseGui
 
     ''' <summary>

@@ -1,7 +1,3 @@
-Imports System.ComponentModel
-Imports System.Data.SqlClient
-Imports TorriTix.Common.Dal
-
 Namespace Global.TorriTix.Common.UserSetting
 
     ''' <summary>

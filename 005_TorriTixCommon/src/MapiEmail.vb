@@ -1,5 +1,3 @@
-Imports System.Runtime.InteropServices
-
 ''' <summary>
 ''' Hands a message to the desktop mail client through Simple MAPI (MAPISendMail in the Windows
 ''' mail DLL), which shows the client's compose window. Where no such DLL exists (not Windows),

@@ -1,8 +1,4 @@
 ' Stand-in for DevExpress (XtraBars, .Ribbon, .Alerter): bars and items shown as WinForms tool strips and drop-down menus.
-Imports System.Collections.ObjectModel
-Imports DevExpress.LookAndFeel
-Imports DevExpress.XtraEditors.Controls
-Imports DevExpress.XtraEditors.Repository
 
 Namespace DevExpress.XtraBars
 

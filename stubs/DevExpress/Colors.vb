@@ -1,6 +1,4 @@
 ' Stand-in for DevExpress (XtraEditors.Popup, .ViewInfo): colour cells and colour lists that raise EnterColor when a colour is picked.
-Imports DevExpress.XtraEditors.Repository
-Imports DevExpress.XtraEditors.ViewInfo
 
 Namespace DevExpress.XtraEditors.Popup
 

@@ -1,8 +1,4 @@
 ' Stand-in for DevExpress (XtraEditors): forms, buttons, labels and editors built on System.Windows.Forms controls.
-Imports DevExpress.LookAndFeel
-Imports DevExpress.Utils
-Imports DevExpress.XtraEditors.Controls
-Imports DevExpress.XtraEditors.Repository
 
 Namespace DevExpress.XtraEditors
 

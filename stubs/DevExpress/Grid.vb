@@ -1,12 +1,4 @@
 ' Stand-in for DevExpress (XtraGrid): a grid over a DataGridView that shows the rows of its DataSource and edits them in place with the validate/update events.
-Imports System.Collections.ObjectModel
-Imports DevExpress.Utils
-Imports DevExpress.XtraEditors
-Imports DevExpress.XtraEditors.Controls
-Imports DevExpress.XtraGrid.Columns
-Imports DevExpress.XtraGrid.Views.Base
-Imports DevExpress.XtraGrid.Views.Grid
-Imports DevExpress.XtraGrid.Views.Grid.ViewInfo
 
 Namespace DevExpress.XtraGrid
 
@@ -235,7 +227,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Event ValidateRow As EventHandler(Of ValidateRowEventArgs)
         Public Event ValidatingEditor As EventHandler(Of BaseContainerValidateEditorEventArgs)
         Public Event RowUpdated As EventHandler(Of RowObjectEventArgs)
-        Public Event CellValueChanging As EventHandler(Of CellValueChangedEventArgs)
+        Public Event CellValueChanging As EventHandler(Of XtraGrid.Views.Base.CellValueChangedEventArgs)
         Public Event InvalidValueException As EventHandler(Of InvalidValueExceptionEventArgs)
         Public Event InvalidRowException As EventHandler(Of InvalidRowExceptionEventArgs)
 
@@ -389,7 +381,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             m_Editor.Bounds = Grid.GetCellDisplayRectangle(Grid.CurrentCell.ColumnIndex, Grid.CurrentCell.RowIndex, False)
             m_Editor.EditValue = GetRowCellValue(FocusedRowHandle, FocusedColumn.FieldName)
             AddHandler m_Editor.KeyDown, AddressOf Editor_KeyDown
-            AddHandler m_Editor.EditValueChanged, Sub(s, e) RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(FocusedRowHandle, FocusedColumn, DirectCast(s, BaseEdit).EditValue))
+            AddHandler m_Editor.EditValueChanged, Sub(s, e) RaiseEvent CellValueChanging(Me, New XtraGrid.Views.Base.CellValueChangedEventArgs(FocusedRowHandle, FocusedColumn, DirectCast(s, BaseEdit).EditValue))
             m_Control.Controls.Add(m_Editor)
             m_Editor.BringToFront()
             m_Editor.Focus()

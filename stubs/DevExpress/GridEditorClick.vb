@@ -1,5 +1,4 @@
 ' Stand-in for DevExpress (XtraGrid): the mouse-down that opens a grid cell's editor reaches that editor too, so a check box cell toggles on that same click.
-Imports DevExpress.XtraEditors
 
 Namespace DevExpress.XtraEditors
 

@@ -1,6 +1,4 @@
 ' Stand-in for DevExpress (XtraLayout, XtraTab): a layout control that places each item's control at the item's bounds beside its caption, and tab pages.
-Imports DevExpress.Utils
-Imports DevExpress.XtraEditors
 
 Namespace DevExpress.XtraLayout.Utils
 

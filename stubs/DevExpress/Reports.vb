@@ -1,6 +1,4 @@
 ' Stand-in for DevExpress (XtraReports, XtraPrinting): report settings enums, a report of bands and labels, and a plain PDF export of its text.
-Imports System.IO
-Imports System.Text
 
 Namespace DevExpress.XtraPrinting
 

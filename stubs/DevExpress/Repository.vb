@@ -1,8 +1,4 @@
 ' Stand-in for DevExpress (XtraEditors.Controls, .Mask, .Repository): editor settings, buttons, items and event arguments.
-Imports System.Collections.ObjectModel
-Imports DevExpress.Utils
-Imports DevExpress.XtraEditors.Controls
-Imports DevExpress.XtraEditors.Mask
 
 Namespace DevExpress.XtraEditors.Controls
 

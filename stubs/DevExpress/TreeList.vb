@@ -1,6 +1,4 @@
 ' Stand-in for DevExpress (XtraTreeList): a tree of the DataSource rows (KeyFieldName/ParentFieldName) with expanded, selected and focused nodes.
-Imports DevExpress.XtraTreeList.Nodes
-Imports DevExpress.XtraTreeList.Nodes.Operations
 
 Namespace DevExpress.XtraTreeList.Nodes
 

@@ -1,7 +1,4 @@
 ' Stand-in for DevExpress (XtraVerticalGrid): one record of the DataSource shown as field rows and edited in place with the validate events.
-Imports DevExpress.XtraEditors.Controls
-Imports DevExpress.XtraVerticalGrid.Events
-Imports DevExpress.XtraVerticalGrid.Rows
 
 Namespace DevExpress.XtraVerticalGrid.Rows
 
@@ -54,7 +51,7 @@ Namespace DevExpress.XtraVerticalGrid
         Public Event ValidateRecord As EventHandler(Of ValidateRecordEventArgs)
         Public Event ValidatingEditor As EventHandler(Of BaseContainerValidateEditorEventArgs)
         Public Event RowChanged As EventHandler(Of RowChangedEventArgs)
-        Public Event CellValueChanging As EventHandler(Of CellValueChangedEventArgs)
+        Public Event CellValueChanging As EventHandler(Of XtraVerticalGrid.Events.CellValueChangedEventArgs)
         Public Event InvalidValueException As EventHandler(Of InvalidValueExceptionEventArgs)
 
         Public Sub New()
@@ -123,7 +120,7 @@ Namespace DevExpress.XtraVerticalGrid
         Private Sub Grid_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs)
             Dim row As BaseRow = m_Rows(e.RowIndex)
             Dim value As Object = m_Grid.Rows(e.RowIndex).Cells(1).Value
-            RaiseEvent CellValueChanging(Me, New CellValueChangedEventArgs(row, value))
+            RaiseEvent CellValueChanging(Me, New XtraVerticalGrid.Events.CellValueChangedEventArgs(row, value))
             Dim pd As PropertyDescriptor = Manager.GetItemProperties()(row.Properties.FieldName)
             pd.SetValue(Manager.Current, XtraGrid.FieldValue.Of(value, pd, Manager.Current))
             RaiseEvent RowChanged(Me, New RowChangedEventArgs(row))

@@ -1,5 +1,4 @@
 ' Stands in for SMO's Backup, BackupDeviceItem and their enums and event arguments: BACKUP DATABASE through System.Data.SqlClient.
-Imports Microsoft.SqlServer.Management.Common
 
 Namespace Smo
 

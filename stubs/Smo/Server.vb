@@ -1,5 +1,4 @@
 ' Stands in for SMO's Server, Database and DatabaseCollection: the databases come from sys.databases.
-Imports Microsoft.SqlServer.Management.Common
 
 Namespace Smo
 

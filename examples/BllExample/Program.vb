@@ -1,7 +1,3 @@
-Imports System.Globalization
-Imports TorriTix.Common
-Imports TorriTix.Common.Bll
-
 ''' <summary>
 ''' Texts with placeholders, Norwegian holidays, report criteria, a field rule on a row and a
 ''' setting changed by name, printed to the console. With "--db" and a connection string it also

@@ -1,5 +1,3 @@
-Imports TorriTix.Common
-
 ''' <summary>
 ''' CommonExample encrypt|decrypt TEXT [PviPro|Pvi|PviRijndael]
 ''' CommonExample select TABLE COLUMN VALUE   (SELECT ... WHERE COLUMN LIKE '%VALUE%')

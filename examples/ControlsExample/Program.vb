@@ -1,6 +1,3 @@
-Imports DevExpress.XtraEditors
-Imports TorriTix.Common.Controls
-
 ''' <summary>
 ''' A small customer form: Enter and Shift+Enter move between the fields in EnterIndex order (the
 ''' focused one turns light yellow), and the breed list finds a breed as you type.

@@ -1,5 +1,3 @@
-Imports TorriTix.Common.Resources
-
 ''' <summary>
 ''' ResourcesExample Errors|Strings|Glossary|MergeCodes KEY...   (prints each key's text)
 ''' Without arguments it prints a few texts of each resource.

@@ -1,5 +1,3 @@
-Imports TorriTix.Common.SqlSmo
-
 ''' <summary>
 ''' SqlSmoExample [CONNECTIONSTRING]
 ''' Shows the connection dialog (filled from CONNECTIONSTRING, if given); after OK prints the

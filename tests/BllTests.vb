@@ -1,12 +1,3 @@
-Imports System.Data.Linq.Mapping
-Imports System.Globalization
-Imports System.Reflection
-Imports System.Runtime.Remoting.Messaging
-Imports System.Runtime.Remoting.Proxies
-Imports System.Windows.Forms
-Imports TorriTix.Common
-Imports TorriTix.Common.Bll
-
 ''' <summary>
 ''' Closes the next modal dialog the code under test shows (message, confirm, input box; the newest, so a box over a dialog goes first), after
 ''' keeping its caption and texts; an input text goes into the dialog's first text box first.

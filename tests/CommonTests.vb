@@ -1,8 +1,3 @@
-Imports System.Drawing
-Imports System.Globalization
-Imports System.Windows.Forms
-Imports TorriTix.Common
-
 Public Class CommonTests
 
     <Theory>

@@ -1,9 +1,3 @@
-Imports System.Drawing
-Imports System.Reflection
-Imports System.Windows.Forms
-Imports DevExpress.XtraEditors
-Imports TorriTix.Common.Controls
-
 Public Class ControlsTests
 
     ''' <summary>Enter (with Shift if asked) on the form's focused control: its KeyDown, then its KeyPress.</summary>

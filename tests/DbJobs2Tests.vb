@@ -1,7 +1,3 @@
-Imports System.Windows.Forms
-Imports TorriTix.Common
-Imports TorriTix.Common.Bll
-
 ' 001's database jobs (part 2) through the SQL Server stand-in, with My.Settings pointed at it.
 <Collection("SqlServer")>
 Public Class DbJobs2Tests

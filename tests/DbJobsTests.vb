@@ -1,15 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.Globalization
-Imports System.Net
-Imports System.Net.Mail
-Imports System.Net.Sockets
-Imports System.Reflection
-Imports System.Threading
-Imports System.Windows.Forms
-Imports TorriTix.Common
-Imports TorriTix.Common.Bll
-Imports TorriTix.Common.Dal
-
 ''' <summary>
 ''' 001's database jobs against the SQL Server stand-in, with My.Settings' connection strings
 ''' pointing at it.

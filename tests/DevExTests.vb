@@ -1,19 +1,3 @@
-Imports System.Drawing
-Imports System.Reflection
-Imports System.Windows.Forms
-Imports DevExpress.Utils
-Imports DevExpress.XtraBars
-Imports DevExpress.XtraEditors
-Imports DevExpress.XtraEditors.Controls
-Imports DevExpress.XtraEditors.Mask
-Imports DevExpress.XtraPrinting
-Imports DevExpress.XtraReports
-Imports DevExpress.XtraTab
-Imports DevExpress.XtraTreeList
-Imports Microsoft.Win32
-Imports TorriTix.Common
-Imports TorriTix.Common.Controls
-
 Public Class DevExTests
 
     Private Shared Function ShownForm() As Form

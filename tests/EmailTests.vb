@@ -1,9 +1,3 @@
-Imports System.Net
-Imports System.Net.Mail
-Imports System.Net.Sockets
-Imports System.Threading.Tasks
-Imports TorriTix.Common
-
 Public Class EmailTests
 
     ''' <summary>
@@ -60,7 +54,7 @@ Public Class EmailTests
         lListener.Start()
         Dim lRecipients As New List(Of String)
         Dim lAuth As New List(Of String)
-        Dim lReceive As Task(Of String) = Task.Run(Function() ReceiveOneMessage(lListener, lRecipients, lAuth))
+        Dim lReceive As Tasks.Task(Of String) = Tasks.Task.Run(Function() ReceiveOneMessage(lListener, lRecipients, lAuth))
         Dim lFile As String = Path.Combine(Path.GetTempPath(), "Invoice-4711.txt")
         File.WriteAllText(lFile, "Invoice 4711")
         Try

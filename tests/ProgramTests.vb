@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports TorriTix.Common.ModifyConnectionTool
-
 ' The program (009): MainForm on a real window, the .msi written through the WindowsInstaller
 ' stand-in and read back with msiinfo.
 Public Class ProgramTests

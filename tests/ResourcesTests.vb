@@ -1,5 +1,3 @@
-Imports TorriTix.Common.Resources
-
 Public Class ResourcesTests
 
     <Fact>

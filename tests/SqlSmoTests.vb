@@ -1,8 +1,3 @@
-Imports System.Windows.Forms
-Imports TorriTix.Common
-Imports TorriTix.Common.Bll
-Imports TorriTix.Common.SqlSmo
-
 ' TorriTix.Common.SqlSmo (007 + 008) and the program's connection buttons against the SQL Server
 ' stand-in, on real windows.
 <Collection("SqlServer")>

@@ -92,6 +92,8 @@ Partial Friend Class TdsSession
         For k = 0 To vPieces.Count - 1
             If k Mod 2 = 1 Then vStatement.Add(vPieces(k)) : Continue For
             Dim s = Regex.Replace(vPieces(k), "\bRETURN\b", ";RETURN", Options)
+            ' A SELECT that starts a line after an INSERT's VALUES (...) is the next statement (LINQ to SQL's identity query)
+            s = Regex.Replace(s, "(\bVALUES\s*\((?>[^()]+|\((?<d>)|\)(?<-d>))*(?(d)(?!))\))(\s*\n\s*SELECT\b)", "$1;$2", Options)
             s = Regex.Replace(s, "\bSET\s+NOCOUNT\s+(ON|OFF)\b", ";SET NOCOUNT $1;", Options)
             Dim vParts = s.Split(";"c)
             vStatement.Add(vParts(0))

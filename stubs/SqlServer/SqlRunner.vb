@@ -139,6 +139,7 @@ Partial Friend Class TdsSession
             s = Regex.Replace(s, "\b(TRUE|FALSE)\b", "[$1]", Options)
             s = Regex.Replace(s, "\bLEN\s*\(", "LENGTH(", Options)
             s = Regex.Replace(s, "\bSCOPE_IDENTITY\s*\(\s*\)|@@IDENTITY\b", "last_insert_rowid()", Options)
+            s = Regex.Replace(s, "\bCONVERT\s*\(\s*(\w+(?:\s*\(\s*\d+\s*\))?)\s*,((?>[^()]+|\((?<d>)|\)(?<-d>))*(?(d)(?!)))\)", "CAST($2 AS $1)", Options)
             s = Regex.Replace(s, "@@ROWCOUNT\b", "changes()", Options)
             s = Regex.Replace(s, "@@VERSION\b", "'Microsoft SQL Server 2019 (stand-in on SQLite)'", Options)
             s = Regex.Replace(s, "@@SERVERNAME\b", "'" & Environment.MachineName & "\" & m_Instance & "'", Options)

@@ -326,6 +326,48 @@ Public Class DbJobs2Tests
             TorriTix.Security.User.UserRoleNameID = lUser(1)
         End Try
     End Sub
+
+    <Data.Linq.Mapping.Table(Name:="tbl_TestComputerName")>
+    Public Class TestComputer
+        Inherits LinqToSqlBase
+        Implements ILinqToSqlValidate
+        <Data.Linq.Mapping.Column(IsPrimaryKey:=True, IsDbGenerated:=True)> Public Property col_ID As Integer
+        <Data.Linq.Mapping.Column> Public Property col_ComputerName As String
+
+        Public Sub Validate() Implements ILinqToSqlValidate.Validate
+            ClearAllErrors()
+            If String.IsNullOrEmpty(col_ComputerName) Then AddRequiredField("col_ComputerName")
+            If col_ComputerName IsNot Nothing AndAlso col_ComputerName.Length > 50 Then AddMaxLengthValidationError("col_ComputerName", 50)
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub B10_EntitiesOfADataContextAreValidatedSavedAndDeletedFromTheirForm()
+        Using lForm As New Form, lContext As New Data.Linq.DataContext(New SqlClient.SqlConnection(m_Server.Clinic))
+            Dim lSource As New BindingSource With {.DataSource = lContext.GetTable(Of TestComputer)()}
+            Dim lBox As New TextBox
+            lBox.DataBindings.Add("Text", lSource, "col_ComputerName", False, DataSourceUpdateMode.OnPropertyChanged)
+            lForm.Controls.Add(lBox)
+            lForm.Show()
+            Dim lHelper As New LinqToSqlBindingHelper(lForm, lSource, lContext, Nothing)
+            lHelper.AddNew()
+            ' .NET's binding begins the edit of the bound entity before it sets a value; Mono's does not.
+            CType(lSource.Current, TestComputer).BeginEdit()
+            lBox.Text = New String("x"c, 51)
+            Assert.False(lHelper.Save())
+            Dim lComputer = CType(lSource.Current, TestComputer)
+            Assert.Equal(String.Format(LanguageLib.GetErrorResText(ErrorsResKeys.ValueTooLongWithMaxLengthParameter), 50), lComputer.Item("col_ComputerName"))
+            lBox.Text = "B10-PC"
+            ' .NET's BindingSource passes EndNew on to its list (which queues the insert); Mono's does not.
+            CType(lSource.List, System.ComponentModel.ICancelAddNew).EndNew(lSource.Position)
+            Assert.True(lHelper.Save())
+            Assert.Equal(lComputer.col_ID, Scalar(m_Server.Clinic, "SELECT col_ID FROM tbl_TestComputerName WHERE col_ComputerName = @p0", "B10-PC"))
+            Using New DialogCloser(DialogResult.Yes)
+                Assert.True(lHelper.Delete())
+            End Using
+            Assert.Equal(0, Scalar(m_Server.Clinic, "SELECT count(*) FROM tbl_TestComputerName WHERE col_ComputerName = @p0", "B10-PC"))
+        End Using
+    End Sub
 End Class
 
 ' Stands in for an interface the code under test calls (IFormControl): records each call and answers it with the type's default.

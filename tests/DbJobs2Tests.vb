@@ -327,6 +327,56 @@ Public Class DbJobs2Tests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub B9_TheBindingHelperAddsSavesCancelsDeletesAndAsksToSaveOnClosing()
+        Dim lZip As New ZipCodeDataSet
+        Dim lSource As New BindingSource With {.DataSource = lZip, .DataMember = "tbl_ZipCode"}
+        Dim lForm As New Form
+        Dim lCode As New TextBox, lCity As New TextBox
+        lCode.DataBindings.Add("Text", lSource, "col_ZipCode")
+        lCity.DataBindings.Add("Text", lSource, "col_City")
+        lForm.Controls.AddRange({lCode, lCity})
+        Dim lHelper As New TorritixDataBindingHelper(lZip, lSource, CType(Nothing, DataGridView))
+        AddHandler lForm.FormClosing, Sub(s, e) lHelper.FormClosing(e)
+        lForm.Show()
+        ' What the user types, written to the row as leaving the box would.
+        Dim lType = Sub(pBox As TextBox, pText As String)
+                        pBox.Text = pText
+                        pBox.DataBindings(0).WriteValue()
+                    End Sub
+        Dim lCount = Function(pCity As String) Scalar(m_Server.Clinic, "SELECT count(*) FROM tbl_ZipCode WHERE col_City = @p0", pCity)
+
+        Assert.True(lHelper.AddNew())
+        lType(lCode, "9982")
+        lType(lCity, New String("x"c, 31))
+        Assert.False(lHelper.Save())
+        Dim lRow = lZip.tbl_ZipCode(0)
+        Assert.Equal(LanguageLib.GetText("CityTooLong", DevTypes.ResourcesType.CommonRes), lRow.GetColumnError("col_City"))
+        lType(lCity, "Kongsfjord")
+        Assert.True(lHelper.Save())
+        Assert.Equal(1, lCount("Kongsfjord"))
+
+        lType(lCity, "Changed")
+        lHelper.CancelEdit()
+        Assert.Equal("Kongsfjord", lRow.col_City)
+        Assert.False(lHelper.IsDirty())
+        Dim lId = lRow.col_ID
+        Using New DialogCloser(DialogResult.Yes)
+            Assert.True(lHelper.Delete())
+        End Using
+        Assert.Equal(0, lCount("Kongsfjord"))
+        Assert.Equal(1, Scalar(m_Server.Clinic, "SELECT count(*) FROM tbl_ChangeLogHelp WHERE col_TableName = N'tbl_ZipCode' AND col_RowID = @p0", lId))
+
+        Assert.True(lHelper.AddNew())
+        lType(lCode, "9981")
+        lType(lCity, "Berlevåg")
+        Using lBox As New DialogCloser(DialogResult.Yes)
+            lForm.Close()
+            Assert.Contains(LanguageLib.GetText("AskSaveChanges", DevTypes.ResourcesType.Text), lBox.AllText)
+        End Using
+        Assert.Equal(1, lCount("Berlevåg"))
+    End Sub
+
     <Data.Linq.Mapping.Table(Name:="tbl_TestComputerName")>
     Public Class TestComputer
         Inherits LinqToSqlBase

@@ -322,6 +322,98 @@ Public Class DbJobs2Tests
             TorriTix.Security.User.UserRoleNameID = lUser(1)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub B9_TheBindingHelperAddsSavesCancelsDeletesAndAsksToSaveOnClosing()
+        Dim lZip As New ZipCodeDataSet
+        Dim lSource As New BindingSource With {.DataSource = lZip, .DataMember = "tbl_ZipCode"}
+        Dim lForm As New Form
+        Dim lCode As New TextBox, lCity As New TextBox
+        lCode.DataBindings.Add("Text", lSource, "col_ZipCode")
+        lCity.DataBindings.Add("Text", lSource, "col_City")
+        lForm.Controls.AddRange({lCode, lCity})
+        Dim lHelper As New TorritixDataBindingHelper(lZip, lSource, CType(Nothing, DataGridView))
+        AddHandler lForm.FormClosing, Sub(s, e) lHelper.FormClosing(e)
+        lForm.Show()
+        ' What the user types, written to the row as leaving the box would.
+        Dim lType = Sub(pBox As TextBox, pText As String)
+                        pBox.Text = pText
+                        pBox.DataBindings(0).WriteValue()
+                    End Sub
+        Dim lCount = Function(pCity As String) Scalar(m_Server.Clinic, "SELECT count(*) FROM tbl_ZipCode WHERE col_City = @p0", pCity)
+
+        Assert.True(lHelper.AddNew())
+        lType(lCode, "9982")
+        lType(lCity, New String("x"c, 31))
+        Assert.False(lHelper.Save())
+        Dim lRow = lZip.tbl_ZipCode(0)
+        Assert.Equal(LanguageLib.GetText("CityTooLong", DevTypes.ResourcesType.CommonRes), lRow.GetColumnError("col_City"))
+        lType(lCity, "Kongsfjord")
+        Assert.True(lHelper.Save())
+        Assert.Equal(1, lCount("Kongsfjord"))
+
+        lType(lCity, "Changed")
+        lHelper.CancelEdit()
+        Assert.Equal("Kongsfjord", lRow.col_City)
+        Assert.False(lHelper.IsDirty())
+        Dim lId = lRow.col_ID
+        Using New DialogCloser(DialogResult.Yes)
+            Assert.True(lHelper.Delete())
+        End Using
+        Assert.Equal(0, lCount("Kongsfjord"))
+        Assert.Equal(1, Scalar(m_Server.Clinic, "SELECT count(*) FROM tbl_ChangeLogHelp WHERE col_TableName = N'tbl_ZipCode' AND col_RowID = @p0", lId))
+
+        Assert.True(lHelper.AddNew())
+        lType(lCode, "9981")
+        lType(lCity, "Berlevåg")
+        Using lBox As New DialogCloser(DialogResult.Yes)
+            lForm.Close()
+            Assert.Contains(LanguageLib.GetText("AskSaveChanges", DevTypes.ResourcesType.Text), lBox.AllText)
+        End Using
+        Assert.Equal(1, lCount("Berlevåg"))
+    End Sub
+
+    <Data.Linq.Mapping.Table(Name:="tbl_TestComputerName")>
+    Public Class TestComputer
+        Inherits LinqToSqlBase
+        Implements ILinqToSqlValidate
+        <Data.Linq.Mapping.Column(IsPrimaryKey:=True, IsDbGenerated:=True)> Public Property col_ID As Integer
+        <Data.Linq.Mapping.Column> Public Property col_ComputerName As String
+
+        Public Sub Validate() Implements ILinqToSqlValidate.Validate
+            ClearAllErrors()
+            If String.IsNullOrEmpty(col_ComputerName) Then AddRequiredField("col_ComputerName")
+            If col_ComputerName IsNot Nothing AndAlso col_ComputerName.Length > 50 Then AddMaxLengthValidationError("col_ComputerName", 50)
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub B10_EntitiesOfADataContextAreValidatedSavedAndDeletedFromTheirForm()
+        Using lForm As New Form, lContext As New Data.Linq.DataContext(New SqlClient.SqlConnection(m_Server.Clinic))
+            Dim lSource As New BindingSource With {.DataSource = lContext.GetTable(Of TestComputer)()}
+            Dim lBox As New TextBox
+            lBox.DataBindings.Add("Text", lSource, "col_ComputerName", False, DataSourceUpdateMode.OnPropertyChanged)
+            lForm.Controls.Add(lBox)
+            lForm.Show()
+            Dim lHelper As New LinqToSqlBindingHelper(lForm, lSource, lContext, Nothing)
+            lHelper.AddNew()
+            ' .NET's binding begins the edit of the bound entity before it sets a value; Mono's does not.
+            CType(lSource.Current, TestComputer).BeginEdit()
+            lBox.Text = New String("x"c, 51)
+            Assert.False(lHelper.Save())
+            Dim lComputer = CType(lSource.Current, TestComputer)
+            Assert.Equal(String.Format(LanguageLib.GetErrorResText(ErrorsResKeys.ValueTooLongWithMaxLengthParameter), 50), lComputer.Item("col_ComputerName"))
+            lBox.Text = "B10-PC"
+            ' .NET's BindingSource passes EndNew on to its list (which queues the insert); Mono's does not.
+            CType(lSource.List, System.ComponentModel.ICancelAddNew).EndNew(lSource.Position)
+            Assert.True(lHelper.Save())
+            Assert.Equal(lComputer.col_ID, Scalar(m_Server.Clinic, "SELECT col_ID FROM tbl_TestComputerName WHERE col_ComputerName = @p0", "B10-PC"))
+            Using New DialogCloser(DialogResult.Yes)
+                Assert.True(lHelper.Delete())
+            End Using
+            Assert.Equal(0, Scalar(m_Server.Clinic, "SELECT count(*) FROM tbl_TestComputerName WHERE col_ComputerName = @p0", "B10-PC"))
+        End Using
+    End Sub
 End Class
 
 ' Stands in for an interface the code under test calls (IFormControl): records each call and answers it with the type's default.

@@ -92,6 +92,8 @@ Partial Friend Class TdsSession
         For k = 0 To vPieces.Count - 1
             If k Mod 2 = 1 Then vStatement.Add(vPieces(k)) : Continue For
             Dim s = Regex.Replace(vPieces(k), "\bRETURN\b", ";RETURN", Options)
+            ' A SELECT that starts a line after an INSERT's VALUES (...) is the next statement (LINQ to SQL's identity query)
+            s = Regex.Replace(s, "(\bVALUES\s*\((?>[^()]+|\((?<d>)|\)(?<-d>))*(?(d)(?!))\))(\s*\n\s*SELECT\b)", "$1;$2", Options)
             s = Regex.Replace(s, "\bSET\s+NOCOUNT\s+(ON|OFF)\b", ";SET NOCOUNT $1;", Options)
             Dim vParts = s.Split(";"c)
             vStatement.Add(vParts(0))
@@ -137,6 +139,7 @@ Partial Friend Class TdsSession
             s = Regex.Replace(s, "\b(TRUE|FALSE)\b", "[$1]", Options)
             s = Regex.Replace(s, "\bLEN\s*\(", "LENGTH(", Options)
             s = Regex.Replace(s, "\bSCOPE_IDENTITY\s*\(\s*\)|@@IDENTITY\b", "last_insert_rowid()", Options)
+            s = Regex.Replace(s, "\bCONVERT\s*\(\s*(\w+(?:\s*\(\s*\d+\s*\))?)\s*,((?>[^()]+|\((?<d>)|\)(?<-d>))*(?(d)(?!)))\)", "CAST($2 AS $1)", Options)
             s = Regex.Replace(s, "@@ROWCOUNT\b", "changes()", Options)
             s = Regex.Replace(s, "@@VERSION\b", "'Microsoft SQL Server 2019 (stand-in on SQLite)'", Options)
             s = Regex.Replace(s, "@@SERVERNAME\b", "'" & Environment.MachineName & "\" & m_Instance & "'", Options)

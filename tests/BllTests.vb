@@ -84,25 +84,6 @@ Friend Class PVForm
     End Sub
 End Class
 
-''' <summary>
-''' The program's IFormControl as far as a test needs it: keeps the forms it is asked to save.
-''' </summary>
-Friend Class FormControlRecorder
-    Inherits RealProxy
-
-    Public ReadOnly Saved As New List(Of DevTypes.TorriTixForm)
-
-    Public Sub New()
-        MyBase.New(GetType(IFormControl))
-    End Sub
-
-    Public Overrides Function Invoke(pMessage As IMessage) As IMessage
-        Dim lCall = DirectCast(pMessage, IMethodCallMessage)
-        If lCall.MethodName = "Save" Then Saved.Add(CType(lCall.Args(0), DevTypes.TorriTixForm))
-        Return New ReturnMessage(Nothing, Nothing, 0, lCall.LogicalCallContext, lCall)
-    End Function
-End Class
-
 Public Class BllTests
 
     <Fact>
@@ -330,14 +311,14 @@ Public Class BllTests
 
     <Fact>
     Public Sub B18_SaveHidesFormsThenShowsOrClosesThem()
-        Dim lRecorder As New FormControlRecorder
-        CommonSystem.FormControl = DirectCast(lRecorder.GetTransparentProxy(), IFormControl)
+        Dim lRecorder As New CallRecorder(Of IFormControl)
+        CommonSystem.FormControl = lRecorder.Instance
         Dim lUnit As New PVForm With {.Name = "UnitForm"}
         Dim lUser As New PVForm With {.Name = "UserForm"}
         lUnit.Show()
         lUser.Show()
         CommonSystem.SaveForms()
-        Assert.Equal("UnitForm UserForm", String.Join(" ", lRecorder.Saved))
+        Assert.Equal({"Save(UnitForm,System.Object[])", "Save(UserForm,System.Object[])"}, lRecorder.Calls.Where(Function(c) c.StartsWith("Save(")))
         Assert.False(lUnit.Visible Or lUser.Visible)
         CommonSystem.ShowLastForms()
         Assert.True(lUnit.Visible And lUser.Visible)

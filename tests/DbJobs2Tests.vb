@@ -11,14 +11,7 @@ Public Class DbJobs2Tests
     End Sub
 
     Friend Shared Function Scalar(pConnectionString As String, pSql As String, ParamArray pValues() As Object) As Object
-        Using lConnection As New SqlClient.SqlConnection(pConnectionString)
-            lConnection.Open()
-            Dim lCommand As New SqlClient.SqlCommand(pSql, lConnection)
-            For i = 0 To pValues.Length - 1
-                lCommand.Parameters.AddWithValue("@p" & i, pValues(i))
-            Next
-            Return lCommand.ExecuteScalar()
-        End Using
+        Return SqlHelper.ExecuteScalar(pConnectionString, CommandType.Text, pSql, pValues.Select(Function(v, i) New SqlParameter("@p" & i, v)).ToArray)
     End Function
 
     <Fact>
@@ -416,7 +409,7 @@ Public Class DbJobs2Tests
     End Sub
 End Class
 
-' Stands in for an interface the code under test calls (IFormControl): records each call and answers it with the type's default.
+' Stands in for an interface the code under test calls (such as IFormControl): records each call and answers it with the type's default.
 Friend Class CallRecorder(Of T)
     Inherits Runtime.Remoting.Proxies.RealProxy
 

@@ -15,7 +15,7 @@ Public Class DbJobsTests
 
     ' Runs pSql on the clinic database with the values as @p0, @p1, ...
     Private Function Scalar(pSql As String, ParamArray pValues() As Object) As Object
-        Return SqlHelper.ExecuteScalar(m_Server.Clinic, CommandType.Text, pSql, pValues.Select(Function(v, i) New SqlParameter("@p" & i, v)).ToArray)
+        Return DbJobs2Tests.Scalar(m_Server.Clinic, pSql, pValues)
     End Function
 
     <Fact>

@@ -5,9 +5,7 @@ Public Class DbJobs2Tests
 
     Public Sub New(pServer As SqlServerFixture)
         m_Server = pServer
-        SettingsEditor.Edit("TorriTix_ClinicConnectionString", pServer.Clinic)
-        SettingsEditor.Edit("TorriTix_BinariesConnectionString", pServer.Binaries)
-        SettingsEditor.Edit("SystemConnectionString", pServer.System)
+        pServer.PointSettingsHere()
     End Sub
 
     Friend Shared Function Scalar(pConnectionString As String, pSql As String, ParamArray pValues() As Object) As Object

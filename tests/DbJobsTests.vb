@@ -8,9 +8,7 @@ Public Class DbJobsTests
 
     Public Sub New(pServer As SqlServerFixture)
         m_Server = pServer
-        SettingsEditor.Edit("TorriTix_ClinicConnectionString", pServer.Clinic)
-        SettingsEditor.Edit("TorriTix_BinariesConnectionString", pServer.Binaries)
-        SettingsEditor.Edit("SystemConnectionString", pServer.System)
+        pServer.PointSettingsHere()
     End Sub
 
     ' Runs pSql on the clinic database with the values as @p0, @p1, ...

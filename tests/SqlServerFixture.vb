@@ -51,6 +51,13 @@ Public Class SqlServerFixture
         End Get
     End Property
 
+    ''' <summary>Points My.Settings' three connection strings of 001 at this server.</summary>
+    Public Sub PointSettingsHere()
+        SettingsEditor.Edit("TorriTix_ClinicConnectionString", Clinic)
+        SettingsEditor.Edit("TorriTix_BinariesConnectionString", Binaries)
+        SettingsEditor.Edit("SystemConnectionString", System)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Data.SqlClient.SqlConnection.ClearAllPools()
         If Not m_Process.HasExited Then m_Process.Kill()

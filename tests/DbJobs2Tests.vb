@@ -223,9 +223,14 @@ Public Class DbJobs2Tests
         Using lDirectory As New AddressLookupStandIn.AddressLookupServer(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "numbers.txt"))
             SettingsEditor.Edit("GulesiderAddress", lDirectory.BaseAddress)
             Dim lMain As New CallRecorder(Of IFormControl)
+            Dim lWatch = Diagnostics.Stopwatch.StartNew()
             Assert.Equal({"Per Ivar", "Åsen", "Bryggen 12", "5003", "Bergen", "55667788"}, CommonSystem.GetAddressDetailsFromGulesider("55667788", lMain.Instance))
             Assert.Equal("Navigate(" & lDirectory.BaseAddress & "55667788,False)", lMain.Calls.Single())
             Assert.Null(CommonSystem.GetAddressDetailsFromGulesider("11111111", lMain.Instance))
+            ' Each lookup gives its connections back, so the ones after the first do not wait for a free one.
+            Assert.Equal({"Kari", "Nordmann", "Storgata 1", "0155", "Oslo", "22334455"}, CommonSystem.GetAddressDetailsFromGulesider("22334455", lMain.Instance))
+            Assert.Equal({"Ola", "Hansen", "Kongens gate 5", "7011", "Trondheim", "73505050"}, CommonSystem.GetAddressDetailsFromGulesider("73505050", lMain.Instance))
+            Assert.InRange(lWatch.ElapsedMilliseconds, 0, 5000)
         End Using
     End Sub
 

@@ -37,6 +37,21 @@ Public Class DbJobsTests
         End Using
     End Sub
 
+    ''' <summary>A program's .config names 001's connection strings (here the .config of a second application domain), so its error log reaches that database.</summary>
+    <Fact>
+    Public Sub ProgramConfigPointsTheErrorLogAtItsDatabase()
+        Dim lConfig = Path.Combine(Path.GetTempPath(), "torritix-" & Guid.NewGuid().ToString("N") & ".config")
+        File.WriteAllText(lConfig, "<configuration><connectionStrings><add name=""TorriTix.Common.Bll.My.MySettings.TorriTix_ClinicConnectionString"" connectionString=""" & m_Server.Clinic & """ /></connectionStrings></configuration>")
+        Dim lProgram = AppDomain.CreateDomain("Program", Nothing, New AppDomainSetup With {.ApplicationBase = AppDomain.CurrentDomain.BaseDirectory, .ConfigurationFile = lConfig})
+        Try
+            lProgram.DoCallBack(Sub() Logger.WriteErrLog(New InvalidOperationException("Logged by the configured program")))
+        Finally
+            AppDomain.Unload(lProgram)
+            File.Delete(lConfig)
+        End Try
+        Assert.Equal(1, Scalar("SELECT count(*) FROM tbl_ErrLog WHERE col_Description LIKE @p0", "%Logged by the configured program%"))
+    End Sub
+
     <Fact>
     Public Sub ShowMessageExplainsSqlErrorsAndLogsThem()
         Scalar("INSERT INTO tbl_Flag (col_Name) VALUES (@p0)", "Unique")

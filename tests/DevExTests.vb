@@ -127,9 +127,13 @@ Public Class DevExTests
             Dim lManager As New BarManager() With {.Form = f}
             Dim lBar As New Bar()
             lManager.Bars.Add(lBar)
+            Registry.CurrentUser.CreateSubKey("Software\TorriTix\Clinic").DeleteValue("TestCommunicationChoice", False)
+            Dim lStored = Function() New TorriTix.Common.Controls.TorriTixCommunicationTypeBarButtonItem() With {.RegistryKey = "TestCommunicationChoice"}.CurrentChoice
             Dim lItem As New TorriTix.Common.Controls.TorriTixCommunicationTypeBarButtonItem() With {.RegistryKey = "TestCommunicationChoice"}
             lBar.LinksPersistInfo.Add(New LinkPersistInfo(lItem))
             lItem.PopupMenuItemText = "Send"
+            Assert.Equal(DevTypes.CommunicationType.Unknown, lItem.CurrentChoice)
+            Assert.Equal("Send letter", lItem.Hint)
             Dim lClicked As Integer = 0
             AddHandler lItem.ItemClick, Sub(s, e) lClicked += 1
 
@@ -137,12 +141,13 @@ Public Class DevExTests
             ChoiceItems(lBar)(2).PerformClick()
             Assert.Equal(DevTypes.CommunicationType.SMS, lItem.CurrentChoice)
             Assert.Equal("Send SMS", lItem.Hint)
-            Assert.Equal("SMS", ClinicValue("TestCommunicationChoice"))
+            Assert.Equal(DevTypes.CommunicationType.SMS, lStored())
             ChoiceItems(lBar)(1).PerformClick()
             Assert.Equal("Send e-mail", lItem.Hint)
+            Assert.Equal(DevTypes.CommunicationType.Email, lStored())
             ChoiceItems(lBar)(0).PerformClick()
             Assert.Equal(DevTypes.CommunicationType.Unknown, lItem.CurrentChoice)
-            Assert.Equal("Unknown", ClinicValue("TestCommunicationChoice"))
+            Assert.Equal(DevTypes.CommunicationType.Letter, lStored())
             Assert.Equal(3, lClicked)
         End Using
     End Sub

@@ -87,6 +87,33 @@ Public Class EmailTests
     End Sub
 
     <Fact>
+    Public Sub EmailFromAPublicConstructorSendsWithDefaultCredentials()
+        Dim lListener As New TcpListener(IPAddress.Loopback, New SmtpClient().Port)
+        lListener.Start()
+        Dim lRecipients As New List(Of String)
+        Dim lAuth As New List(Of String)
+        Dim lReceive As Tasks.Task(Of String) = Tasks.Task.Run(Function() ReceiveOneMessage(lListener, lRecipients, lAuth))
+        Dim lFile As String = Path.Combine(Path.GetTempPath(), "Vaccination-12.txt")
+        File.WriteAllText(lFile, "Vaccination 12")
+        Try
+            Dim lMail As New Email("127.0.0.1", "clinic@example.com", "owner@example.com", "Rex is vaccinated.", "Vaccination")
+            lMail.Cc.Add(New MailAddress("vet@example.com"))
+            lMail.Bcc.Add(New MailAddress("archive@example.com"))
+            lMail.AddAttachment(lFile)
+            Assert.True(lMail.UseDefaultCredentials)
+            Assert.True(lMail.SendEmail())
+
+            Assert.True(lReceive.Wait(10000))
+            Assert.Equal({"owner@example.com", "vet@example.com", "archive@example.com"}, lRecipients.ToArray())
+            Assert.Empty(lAuth)
+            Assert.Contains("Vaccination-12.txt", lReceive.Result)
+        Finally
+            lListener.Stop()
+            File.Delete(lFile)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SendEmailThrowsForAMissingAttachment()
         Dim lMail As Email = Email.CreateEmailFromSettings(New Email.EmailSettings With {.SmtpServer = "127.0.0.1", .EmailAddressFrom = New MailAddress("clinic@example.com")})
         lMail.To.Add(New MailAddress("owner@example.com"))

@@ -928,12 +928,14 @@ Public Class CommonSystem
             lRequest.Timeout = 10000
             lResponse = lRequest.GetResponse
             If lResponse.ContentType = "text/html; charset=ISO-8859-1" Then
+                lResponse.Close()
                 lRequest = HttpWebRequest.Create(My.Settings.GulesiderAddress & pPhoneNumber)
                 lRequest.Timeout = 10000
                 lResponse = lRequest.GetResponse
                 Dim lstreamreader As New StreamReader(lResponse.GetResponseStream, System.Text.Encoding.GetEncoding("ISO-8859-1"))
                 lAddress = lstreamreader.ReadToEnd
             End If
+            lResponse.Close()
             Dim latagvalues As List(Of String) = StringHelper.GetRegexGroupsIfMatch("(<h2 class=""name"">\s+)(.+\s+)(.+)\s+(.+)\s+(.+)", _
                                                                                      lAddress, 4)
             If latagvalues.Count = 1 Then

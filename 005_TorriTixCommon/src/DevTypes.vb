@@ -938,7 +938,7 @@ Public Class DevTypes
     End Enum
 
     Public Enum CommunicationType
-        Unknown = 0
+        Unknown = 242 ' the letter choice of TorriTixCommunicationTypeBarButtonItem
         SMS = 240
         Email = 241
         Letter = 242

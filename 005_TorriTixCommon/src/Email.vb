@@ -166,8 +166,12 @@ Public Class Email
             result = SendEmailUsingMapi()
         Else
             ' This only ever switches default credentials on. Setting the property to False leaves
-            ' the client's own setting as it is.
-            If m_UsedefaultCredentials Then m_Client.UseDefaultCredentials = True
+            ' the client's own setting as it is. Where the runtime has no default credentials
+            ' (Mono), the message goes without them.
+            Try
+                If m_UsedefaultCredentials Then m_Client.UseDefaultCredentials = True
+            Catch ex As NotImplementedException
+            End Try
             Try
                 ' Disposing the message also disposes its attachments, which releases the files
                 ' they opened.

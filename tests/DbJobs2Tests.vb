@@ -97,6 +97,46 @@ Public Class DbJobs2Tests
     End Sub
 
     <Fact>
+    Public Sub B27_UsersContactsAndAccountClientsWithMissingOrDuplicateValuesGetARowErrorAndAreNotSaved()
+        Dim lUser = SavedUser(New UserDataSet, "b27d", Nothing)
+        Call New UserDataSetTableAdapters.tbl_UserAccountClientTableAdapter().Insert(7, 8, lUser.col_ID, Nothing)
+        Dim lError = Function(pKey As String) LanguageLib.GetText(pKey, DevTypes.ResourcesType.CommonRes)
+        ' tbl_User checks each value a form writes, so TorritixDataBindingHelper's Save refuses the row.
+        Dim lUserRefused = Sub(pUserName As String, pVetDepNo As String, pColumn As String, pKey As String)
+                               Dim lUsers As New UserDataSet
+                               Dim lSource As New BindingSource With {.DataSource = lUsers, .DataMember = "tbl_User"}
+                               Dim lHelper As New TorritixDataBindingHelper(lUsers, lSource, CType(Nothing, DataGridView))
+                               Assert.True(lHelper.AddNew())
+                               Dim lRow = CType(lSource.Current, DataRowView)
+                               lRow("col_UserName") = pUserName
+                               If pVetDepNo IsNot Nothing Then lRow("col_VetDepNo") = pVetDepNo
+                               Assert.False(lHelper.Save())
+                               Assert.Equal(lError(pKey), lRow.Row.GetColumnError(pColumn))
+                           End Sub
+        lUserRefused("", Nothing, "col_UserName", "NameRequired")
+        lUserRefused("b27d", Nothing, "col_UserName", "NameExists")
+        lUserRefused("b27v", "123", "col_VetDepNo", "VetDepNo")
+
+        ' Contacts and account clients are checked by the table's ValidateTable, which throws the row error before a save.
+        Dim lUsers2 As New UserDataSet
+        Dim lContact = lUsers2.tbl_ContactUser.Newtbl_ContactUserRow()
+        lContact.col_RefUserID = lUser.col_ID
+        lContact.col_ContactValue = ""
+        Dim lEmpty = lUsers2.tbl_UserAccountClient.Newtbl_UserAccountClientRow()
+        Dim lTwice = lUsers2.tbl_UserAccountClient.Newtbl_UserAccountClientRow()
+        lTwice.col_AccountClientID = 7
+        lTwice.col_DepartmentID = 8
+        lTwice.col_RefUserID = lUser.col_ID
+        For Each lRow As DataRow In {lContact, lEmpty, lTwice}
+            Assert.Throws(Of TorriTixException)(Function() CType(lRow.Table, ITableValidate).ValidateTable(lRow))
+        Next
+        Assert.Equal({lError("ContactTypeRequired"), lError("ContactValueRequired")}, {lContact.GetColumnError("col_ContactTypeID"), lContact.GetColumnError("col_ContactValue")})
+        Assert.Equal({lError("AccountClientRequired"), lError("DepartmentRequired"), lError("UserRequired")},
+                     {lEmpty.GetColumnError("col_AccountClientID"), lEmpty.GetColumnError("col_DepartmentID"), lEmpty.GetColumnError("col_RefUserID")})
+        Assert.Equal(LanguageLib.GetText("UniqueUserPerDepartment", DevTypes.ResourcesType.Text), lTwice.GetColumnError("col_RefUserID"))
+    End Sub
+
+    <Fact>
     Public Sub B27_ZipCodesAreSavedAndFoundByCodeCityAndId()
         Dim lZip As New ZipCodeDataSet
         Dim lRow = lZip.tbl_ZipCode.Newtbl_ZipCodeRow()
@@ -333,17 +373,23 @@ Public Class DbJobs2Tests
                     End Sub
         Dim lCount = Function(pCity As String) Scalar(m_Server.Clinic, "SELECT count(*) FROM tbl_ZipCode WHERE col_City = @p0", pCity)
 
+        Dim lError = Function(pKey As String) LanguageLib.GetText(pKey, DevTypes.ResourcesType.CommonRes)
+
         Assert.True(lHelper.AddNew())
-        lType(lCode, "9982")
+        lType(lCode, New String("9"c, 11))
         lType(lCity, New String("x"c, 31))
         Assert.False(lHelper.Save())
         Dim lRow = lZip.tbl_ZipCode(0)
-        Assert.Equal(LanguageLib.GetText("CityTooLong", DevTypes.ResourcesType.CommonRes), lRow.GetColumnError("col_City"))
+        Assert.Equal(lError("ZipCodeTooLong"), lRow.GetColumnError("col_ZipCode"))
+        Assert.Equal(lError("CityTooLong"), lRow.GetColumnError("col_City"))
+        lType(lCode, "9982")
         lType(lCity, "Kongsfjord")
         Assert.True(lHelper.Save())
         Assert.Equal(1, lCount("Kongsfjord"))
 
-        lType(lCity, "Changed")
+        lType(lCity, "")
+        Assert.False(lHelper.Save())
+        Assert.Equal(lError("NameRequired"), lRow.GetColumnError("col_City"))
         lHelper.CancelEdit()
         Assert.Equal("Kongsfjord", lRow.col_City)
         Assert.False(lHelper.IsDirty())

@@ -42,8 +42,10 @@ Public Class DevExTests
             Dim lDate As New DateEdit() With {.Name = "DateEdit1", .EditValue = #5/1/2024#}
             Dim lCheck As New CheckEdit() With {.Name = "CheckEdit1", .Checked = True}
             lCheck.Properties.AllowGrayed = True
+            Dim lMemo As New MemoEdit() With {.Name = "MemoEdit1", .Text = "note"}
+            Dim lLookUp As New LookUpEdit() With {.Name = "LookUpEdit1", .EditValue = 3}
             Dim lPanel As New Panel()
-            lPanel.Controls.AddRange(New Control() {lText, lDate, lCheck})
+            lPanel.Controls.AddRange(New Control() {lText, lDate, lCheck, lMemo, lLookUp})
             f.Controls.AddRange(New Control() {lPanel, lKeep})
             Dim lManager As New BarManager() With {.Form = f}
             Dim lBar As New Bar()
@@ -57,6 +59,8 @@ Public Class DevExTests
             Assert.Equal("kept", lKeep.Text)
             Assert.Null(lDate.EditValue)
             Assert.Equal(CheckState.Indeterminate, lCheck.CheckState)
+            Assert.Equal("note", lMemo.Text)
+            Assert.Null(lLookUp.EditValue)
 
             Dim lSkip As New Collection()
             lSkip.Add("KEEP", "KEEP")
@@ -64,6 +68,8 @@ Public Class DevExTests
             Assert.False(lText.Enabled)
             Assert.False(lDate.Enabled)
             Assert.True(lKeep.Enabled)
+            Assert.All(lKeep.Controls.Cast(Of Control)(), Sub(c) Assert.True(c.Enabled))
+            Assert.False(lMemo.Enabled OrElse lLookUp.Enabled)
             Assert.False(lSave.Enabled)
             Assert.True(lSearch.Enabled)
             Assert.False(StripOf(lBar).Items(1).Enabled)

@@ -59,6 +59,20 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
+    ' The editors' inner controls are of their own types, as the editors' parts are no plain WinForms
+    ' controls: code that matches controls by exact type (DevExStdLib) takes only the editor itself.
+    Friend NotInheritable Class InnerTextBox
+        Inherits TextBox
+    End Class
+
+    Friend NotInheritable Class InnerCheckBox
+        Inherits CheckBox
+    End Class
+
+    Friend NotInheritable Class InnerButton
+        Inherits Button
+    End Class
+
     ''' <summary>
     ''' An editor: a WinForms control inside, whose keys and mouse clicks are raised on the editor
     ''' itself; focus given to the editor goes on to the inner control.
@@ -199,7 +213,7 @@ Namespace DevExpress.XtraEditors
         Private m_Syncing As Boolean
 
         Public Sub New()
-            Me.New(New TextBox())
+            Me.New(New InnerTextBox())
         End Sub
 
         Protected Sub New(pTextBox As TextBox)
@@ -281,7 +295,7 @@ Namespace DevExpress.XtraEditors
         Inherits TextEdit
 
         Public Sub New()
-            MyBase.New(New TextBox() With {.Multiline = True, .AcceptsReturn = True, .ScrollBars = ScrollBars.Vertical})
+            MyBase.New(New InnerTextBox() With {.Multiline = True, .AcceptsReturn = True, .ScrollBars = ScrollBars.Vertical})
             Size = New Size(100, 96)
         End Sub
     End Class
@@ -316,7 +330,7 @@ Namespace DevExpress.XtraEditors
             m_Buttons.Clear()
             For Each eb As EditorButton In Properties.Buttons
                 If eb.Visible Then
-                    Dim b As New Button() With {.Dock = DockStyle.Right, .Width = 20, .TabStop = False, .Text = ButtonText(eb.Kind)}
+                    Dim b As New InnerButton() With {.Dock = DockStyle.Right, .Width = 20, .TabStop = False, .Text = ButtonText(eb.Kind)}
                     AddHandler b.Click, Sub(s, e) PerformClick(eb)
                     m_Buttons.Add(b)
                     Controls.Add(b)
@@ -492,7 +506,7 @@ Namespace DevExpress.XtraEditors
         Public Event CheckedChanged As EventHandler
 
         Public Sub New()
-            Me.New(New CheckBox())
+            Me.New(New InnerCheckBox())
         End Sub
 
         Private Sub New(pCheckBox As CheckBox)

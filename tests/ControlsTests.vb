@@ -44,6 +44,55 @@ Public Class ControlsTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A key as the message loop hands it on: WM_KEYDOWN to the focused control (dialog keys such
+    ''' as Tab first), then, unless that took it, WM_CHAR to the same control.
+    ''' </summary>
+    Private Shared Sub PressKey(pForm As Form, pKey As Keys)
+        Dim lFocused As Control = FormDriver.AllControls(pForm).First(Function(c) c.Focused)
+        For Each lMsg As Integer In {&H100, &H102}
+            If lFocused.IsDisposed Then Exit For
+            Dim m As Message = Message.Create(lFocused.Handle, lMsg, New IntPtr(pKey), IntPtr.Zero)
+            If lFocused.PreProcessControlMessage(m) = PreProcessControlState.MessageProcessed Then Exit For
+            GetType(Control).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(lFocused, {m})
+        Next
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub EnterAndTabThroughAGridLeaveItAtItsLastCellAndAddNoRow()
+        Dim lTable As New DataTable()
+        lTable.Columns.Add("Name")
+        lTable.Columns.Add("Breed")
+        lTable.Rows.Add("Rex", "Boxer")
+        lTable.AcceptChanges()
+        Using f As New Form() With {.Size = New Size(400, 300)}
+            Dim lFirst As New TextEdit() With {.Top = 0}
+            Dim lGrid As New DevExpress.XtraGrid.GridControl() With {.Name = "AnimalGridControl", .Top = 30, .Size = New Size(300, 150), .DataSource = lTable}
+            Dim lLast As New TextEdit() With {.Top = 200}
+            f.Controls.AddRange(New Control() {lFirst, lGrid, lLast})
+            Dim lHelper As New EnterKeyHelper() With {.EnterColor = Color.Yellow}
+            lHelper.SetEnterIndex(lFirst, 1)
+            lHelper.SetEnterIndex(lGrid, 2)
+            lHelper.SetEnterIndex(lLast, 3)
+            f.Show()
+            f.Activate()
+            lFirst.Focus()
+            Application.DoEvents()
+            PressKey(f, Keys.Enter)
+            Assert.True(lGrid.ContainsFocus)
+            ' Enter opens the cell's editor, Enter again moves to the next column; Tab goes on
+            ' through the new-item row, and Tab at its last cell leaves the grid.
+            For Each lKey As Keys In {Keys.Enter, Keys.Enter, Keys.Tab, Keys.Tab}
+                PressKey(f, lKey)
+                Assert.True(lGrid.ContainsFocus)
+            Next
+            PressKey(f, Keys.Tab)
+            Assert.True(lLast.ContainsFocus)
+            Assert.Equal(1, lTable.Rows.Count)
+        End Using
+    End Sub
+
     ''' <summary>TaldaVo as a form holds it, with its drawing and key handling at hand.</summary>
     Private Class TestTaldaVo
         Inherits TaldaVo

@@ -6,7 +6,7 @@ Namespace DevExpress.XtraGrid
         Inherits Control
         Public Const InvalidRowHandle As Integer = Integer.MinValue
         Public Const NewItemRowHandle As Integer = Integer.MinValue + 1
-        Friend ReadOnly Grid As New DataGridView() With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToDeleteRows = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .RowHeadersWidth = 24}
+        Friend ReadOnly Grid As New GridRows() With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToDeleteRows = False, .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .RowHeadersWidth = 24}
         Private m_MainView As BaseView
         Public ReadOnly Property ViewCollection As New List(Of BaseView)
 
@@ -41,6 +41,50 @@ Namespace DevExpress.XtraGrid
                 Return m_MainView
             End Get
         End Property
+
+        ''' <summary>Focus given to the grid goes on to its rows.</summary>
+        Protected Overrides Sub OnGotFocus(e As EventArgs)
+            MyBase.OnGotFocus(e)
+            Grid.Focus()
+        End Sub
+
+        ''' <summary>Tab in a cell's editor is Tab in the rows.</summary>
+        Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            Dim view As GridView = TryCast(m_MainView, GridView)
+            If (keyData And Keys.KeyCode) = Keys.Tab AndAlso view IsNot Nothing AndAlso view.ActiveEditor IsNot Nothing Then Return Grid.PressTab(keyData)
+            Return MyBase.ProcessDialogKey(keyData)
+        End Function
+    End Class
+
+    ''' <summary>
+    ''' The rows of a GridControl. Its view has the keys first: Mono's DataGridView raises no KeyDown for
+    ''' Tab and goes on with a key that KeyDown handled. An item is added to the DataSource when a value
+    ''' is posted in the new-item row (GridView.CloseEditor), not when that row is entered.
+    ''' </summary>
+    Friend NotInheritable Class GridRows
+        Inherits DataGridView
+
+        Friend Function PressTab(pKeyData As Keys) As Boolean
+            Return ProcessDialogKey(pKeyData)
+        End Function
+
+        ''' <summary>The next cell, at a row's end the first of the next row (Mono's GetNextColumn finds none).</summary>
+        Friend Sub MoveToNextCell()
+            ProcessTabKey(Keys.Tab)
+        End Sub
+
+        ''' <summary>Tab: KeyDown, the open editor closes, then the next cell, or with UseTabKey off the next control.</summary>
+        Protected Overrides Function ProcessDataGridViewKey(e As KeyEventArgs) As Boolean
+            Dim view As GridView = DirectCast(DirectCast(Parent, GridControl).MainView, GridView)
+            If e.KeyCode = Keys.Tab AndAlso Not e.Handled Then
+                If view.OnTabKey(e) Then Return True
+                If Not view.OptionsNavigation.UseTabKey Then Return False
+            End If
+            Return e.Handled OrElse MyBase.ProcessDataGridViewKey(e)
+        End Function
+
+        Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
+        End Sub
     End Class
 
 End Namespace
@@ -251,7 +295,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Next
         End Sub
 
-        Private ReadOnly Property Grid As DataGridView
+        Private ReadOnly Property Grid As GridRows
             Get
                 Return m_Control.Grid
             End Get
@@ -468,6 +512,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
         End Sub
 
+        ''' <summary>Tab raises KeyDown and closes the open editor; True when the key is taken or the editor stays open.</summary>
+        Friend Function OnTabKey(e As KeyEventArgs) As Boolean
+            RaiseEvent KeyDown(Me, e)
+            If Not e.Handled Then CloseEditor()
+            Return e.Handled OrElse m_Editor IsNot Nothing
+        End Function
+
         Private Sub Grid_KeyPress(sender As Object, e As KeyPressEventArgs)
             If Char.IsControl(e.KeyChar) Then Return
             ShowEditor()
@@ -484,12 +535,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 HideEditor()
             ElseIf e.KeyCode = Keys.Enter Then
                 e.Handled = True
-                Dim column As Integer = Grid.CurrentCell.ColumnIndex
                 CloseEditor()
-                If m_Editor Is Nothing AndAlso OptionsNavigation.EnterMoveNextColumn Then
-                    Dim nextColumn As DataGridViewColumn = Grid.Columns.GetNextColumn(Grid.Columns(column), DataGridViewElementStates.Visible, DataGridViewElementStates.None)
-                    If nextColumn IsNot Nothing Then Grid.CurrentCell = Grid.CurrentRow.Cells(nextColumn.Index)
-                End If
+                If m_Editor Is Nothing AndAlso OptionsNavigation.EnterMoveNextColumn Then Grid.MoveToNextCell()
             End If
         End Sub
     End Class

@@ -664,8 +664,13 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
+    ''' <summary>A label that sizes itself to its text, as with the default AutoSizeMode.</summary>
     Public Class LabelControl
         Inherits Label
+
+        Public Sub New()
+            AutoSize = True
+        End Sub
     End Class
 
     Public Class ListBoxControl

@@ -138,10 +138,20 @@ Namespace DevExpress.XtraBars
         Public ReadOnly Property Item As BarItem
         Friend ReadOnly Holder As BarLinksHolder
         Friend ReadOnly Width As Integer
-        Friend ReadOnly ToolStripItem As ToolStripItem
+        Friend ToolStripItem As ToolStripItem
 
         Friend Sub Refresh()
             Item.UpdateToolStripItem(Me)
+        End Sub
+
+        ''' <summary>A new tool strip item in the old one's place, for an item whose kind has changed.</summary>
+        Friend Sub Recreate()
+            Dim index As Integer = Holder.ToolStripItems.IndexOf(ToolStripItem)
+            Holder.ToolStripItems.Remove(ToolStripItem)
+            ToolStripItem.Dispose()
+            ToolStripItem = Item.CreateToolStripItem(Me)
+            Holder.ToolStripItems.Insert(index, ToolStripItem)
+            Refresh()
         End Sub
     End Class
 
@@ -469,8 +479,21 @@ Namespace DevExpress.XtraBars
         Inherits BarItem
         Private m_EditValue As Object
         Private m_Updating As Boolean
-        Public Property Edit As RepositoryItem
+        Private m_Edit As RepositoryItem
         Public Property AutoFillWidth As Boolean
+
+        ''' <summary>The editor shown; the designer sets it after the item is put on its bar.</summary>
+        Public Property Edit As RepositoryItem
+            Get
+                Return m_Edit
+            End Get
+            Set(value As RepositoryItem)
+                m_Edit = value
+                For Each l As BarItemLink In Links
+                    l.Recreate()
+                Next
+            End Set
+        End Property
         Public Event EditValueChanged As EventHandler
 
         Public Property EditValue As Object

@@ -240,4 +240,11 @@ Public Class DbJobsTests
         Assert.Equal(41, lResult.ReturnValue)
         Assert.Equal(42, New CommonDal().DbReturnValue("usp_ZipCodeCount", {New SqlParameter("@pCity", "Bergen"), New SqlParameter("@pOffset", 2)}))
     End Sub
+
+    <Fact>
+    Public Sub CommonDalSavesThroughAProcedureWhoseLastParameterIsASizedString()
+        Scalar("CREATE PROCEDURE dbo.usp_ZipCodeSave @pZipCode nvarchar(10), @pCity nvarchar(30) AS BEGIN INSERT INTO tbl_ZipCode (col_ZipCode, col_City) VALUES (@pZipCode, @pCity); RETURN @@ROWCOUNT END")
+        Assert.Equal(1, New CommonDal().DbReturnValue("usp_ZipCodeSave", {New SqlParameter("@pZipCode", "8006"), New SqlParameter("@pCity", SqlDbType.NVarChar, 30) With {.Value = "Bodø"}}))
+        Assert.Equal("Bodø", Scalar("SELECT col_City FROM tbl_ZipCode WHERE col_ZipCode = @p0", "8006"))
+    End Sub
 End Class

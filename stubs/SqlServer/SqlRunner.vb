@@ -405,7 +405,7 @@ Partial Friend Class TdsSession
         Dim vName = ProcedureName(m.Groups("name").Value)
         Dim vBody = Regex.Replace(m.Groups("body").Value, "^BEGIN\b(.*)\bEND\s*;?\s*$", "$1", Options)
         Execute("CREATE TABLE IF NOT EXISTS __procedures (name nvarchar(128) PRIMARY KEY COLLATE NOCASE, params text, body text)")
-        Dim vParams As New Dictionary(Of String, Object) From {{"name", vName}, {"params", m.Groups("params").Value.Trim().TrimStart("("c).TrimEnd(")"c)}, {"body", vBody}}
+        Dim vParams As New Dictionary(Of String, Object) From {{"name", vName}, {"params", Regex.Replace(m.Groups("params").Value.Trim(), "^\((.*)\)$", "$1", Options)}, {"body", vBody}}
         If m.Groups(1).Value.ToUpperInvariant() = "CREATE" AndAlso CLng(Scalar("SELECT count(*) FROM __procedures WHERE name = @name", vParams)) > 0 Then Throw New SqlError(2714, 16, "There is already an object named '" & vName & "' in the database.")
         Scalar("INSERT OR REPLACE INTO __procedures (name, params, body) VALUES (@name, @params, @body)", vParams)
     End Sub

@@ -34,7 +34,9 @@ Public Class SqlSmoTests
         Assert.True(lGood.TryTestConnection())
         lGood.Connect()
         Assert.Equal({"Binaries", "Clinic", "master", "System"}, lGood.ListDatabases())
-        Assert.Contains(Environment.MachineName & "\" & SqlServerFixture.Instance, SmoHelper.ListNetworkServers())
+        Dim lListed = Environment.MachineName & "\" & SqlServerFixture.Instance
+        Assert.Contains(lListed, SmoHelper.ListNetworkServers())
+        Assert.True(New SmoHelper(lListed, SqlServerFixture.User, SqlServerFixture.Password, False, "Clinic").TryTestConnection())
 
         Dim lWrong As SmoHelper = Helper("wrong")
         Assert.False(lWrong.TryTestConnection())

@@ -38,10 +38,11 @@ Module Program
             If Not LoadSchema(vFile) Then Return 1
         Next
 
-        ' 127.0.0.1, and the loopback addresses this machine's name stands for, so "HOST\INSTANCE" reaches it too
+        ' 127.0.0.1, and the addresses this machine's name stands for, so "HOST\INSTANCE" (the SQL Browser's answer) reaches it too;
+        ' a client from another machine is turned away
         Dim vAddresses As New List(Of IPAddress) From {IPAddress.Loopback}
         Try
-            vAddresses.AddRange(Dns.GetHostAddresses(Environment.MachineName).Where(Function(a) IPAddress.IsLoopback(a) AndAlso a.AddressFamily = AddressFamily.InterNetwork AndAlso Not a.Equals(IPAddress.Loopback)))
+            vAddresses.AddRange(Dns.GetHostAddresses(Environment.MachineName).Where(Function(a) a.AddressFamily = AddressFamily.InterNetwork AndAlso Not a.Equals(IPAddress.Loopback)))
         Catch ex As SocketException
         End Try
         For Each vAddress In vAddresses
@@ -50,6 +51,8 @@ Module Program
             StartThread(Sub()
                             Do
                                 Dim vClient = vListener.AcceptTcpClient()
+                                Dim vFrom = CType(vClient.Client.RemoteEndPoint, IPEndPoint).Address
+                                If Not IPAddress.IsLoopback(vFrom) AndAlso Not vAddresses.Contains(vFrom) Then vClient.Close() : Continue Do
                                 StartThread(Sub() Call New TdsSession(vClient).Run())
                             Loop
                         End Sub)

@@ -48,13 +48,24 @@ Public Class EmailTests
         End Using
     End Function
 
-    <Fact>
-    Public Sub SendEmailDeliversSubjectBodyRecipientsAndAttachment()
+    ''' <summary>Sends pMail to the one-message SMTP server; returns the message text, with the recipients and AUTH lines in the lists.</summary>
+    Private Shared Function SendToServer(pMail As Email, pRecipients As List(Of String), pAuth As List(Of String)) As String
         Dim lListener As New TcpListener(IPAddress.Loopback, New SmtpClient().Port)
         lListener.Start()
+        Try
+            Dim lReceive As Tasks.Task(Of String) = Tasks.Task.Run(Function() ReceiveOneMessage(lListener, pRecipients, pAuth))
+            Assert.True(pMail.SendEmail())
+            Assert.True(lReceive.Wait(10000))
+            Return lReceive.Result
+        Finally
+            lListener.Stop()
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub SendEmailDeliversSubjectBodyRecipientsAndAttachment()
         Dim lRecipients As New List(Of String)
         Dim lAuth As New List(Of String)
-        Dim lReceive As Tasks.Task(Of String) = Tasks.Task.Run(Function() ReceiveOneMessage(lListener, lRecipients, lAuth))
         Dim lFile As String = Path.Combine(Path.GetTempPath(), "Invoice-4711.txt")
         File.WriteAllText(lFile, "Invoice 4711")
         Try
@@ -67,10 +78,7 @@ Public Class EmailTests
             lMail.Subject = "Yearly check"
             lMail.Body = "Rex is due for his yearly check."
             lMail.AddAttachment(lFile)
-            Assert.True(lMail.SendEmail())
-
-            Assert.True(lReceive.Wait(10000))
-            Dim lData As String = lReceive.Result
+            Dim lData As String = SendToServer(lMail, lRecipients, lAuth)
             Assert.Equal({"owner@example.com", "vet@example.com", "archive@example.com"}, lRecipients.ToArray())
             Assert.Equal({"clinic", "pw"}, lAuth.ToArray())
             Assert.Contains("Subject: Yearly check", lData)
@@ -81,18 +89,14 @@ Public Class EmailTests
             Assert.Contains("Invoice-4711.txt", lData)
             Assert.Contains(Convert.ToBase64String(Encoding.ASCII.GetBytes("Invoice 4711")), lData)
         Finally
-            lListener.Stop()
             File.Delete(lFile)
         End Try
     End Sub
 
     <Fact>
     Public Sub EmailFromAPublicConstructorSendsWithDefaultCredentials()
-        Dim lListener As New TcpListener(IPAddress.Loopback, New SmtpClient().Port)
-        lListener.Start()
         Dim lRecipients As New List(Of String)
         Dim lAuth As New List(Of String)
-        Dim lReceive As Tasks.Task(Of String) = Tasks.Task.Run(Function() ReceiveOneMessage(lListener, lRecipients, lAuth))
         Dim lFile As String = Path.Combine(Path.GetTempPath(), "Vaccination-12.txt")
         File.WriteAllText(lFile, "Vaccination 12")
         Try
@@ -101,14 +105,10 @@ Public Class EmailTests
             lMail.Bcc.Add(New MailAddress("archive@example.com"))
             lMail.AddAttachment(lFile)
             Assert.True(lMail.UseDefaultCredentials)
-            Assert.True(lMail.SendEmail())
-
-            Assert.True(lReceive.Wait(10000))
+            Assert.Contains("Vaccination-12.txt", SendToServer(lMail, lRecipients, lAuth))
             Assert.Equal({"owner@example.com", "vet@example.com", "archive@example.com"}, lRecipients.ToArray())
             Assert.Empty(lAuth)
-            Assert.Contains("Vaccination-12.txt", lReceive.Result)
         Finally
-            lListener.Stop()
             File.Delete(lFile)
         End Try
     End Sub

@@ -86,7 +86,12 @@ Partial Class BinariesMediaDataSet
     ''' <returns>Fileinfo object for the temp file which contains ths media</returns>
     Public Function WriteMediaToTempFile(ByVal pId As Integer, ByVal pContentType As String, ByVal pBinaryContent As Byte()) As System.IO.FileInfo
         Dim lFileName As String = My.Computer.FileSystem.GetTempFileName
-        Return WriteMediaToTempFile(pId, pContentType, pBinaryContent, lFileName)
+        Dim lFi As System.IO.FileInfo = WriteMediaToTempFile(pId, pContentType, pBinaryContent, lFileName)
+        ' The empty file that reserved the name is not needed once the content has its own path.
+        If Not String.Equals(lFi.FullName, System.IO.Path.GetFullPath(lFileName), StringComparison.OrdinalIgnoreCase) Then
+            System.IO.File.Delete(lFileName)
+        End If
+        Return lFi
     End Function
 
     ''' <summary>Write the media content to a temporary file</summary>
@@ -111,7 +116,8 @@ Partial Class BinariesMediaDataSet
     End Function
 
     Public Function GetFileContentForPDFReport(ByVal pReport As DevExpress.XtraReports.UI.XtraReport) As Byte()
-        Dim lFileName As String = My.Computer.FileSystem.GetTempFileName
+        Dim lTempName As String = My.Computer.FileSystem.GetTempFileName
+        Dim lFileName As String = lTempName
         ' ExportToPdf is given a path that ends in ".pdf".
         If Not lFileName.EndsWith(".pdf") Then
             lFileName &= ".pdf"
@@ -122,12 +128,15 @@ Partial Class BinariesMediaDataSet
         If lFi.Exists Then
             lFi.Delete()
         End If
-        pReport.ExportToPdf(lFi.FullName)
+        Try
+            pReport.ExportToPdf(lFi.FullName)
 
-        ' The bytes are held in memory, so the temp file can be removed straight after.
-        GetFileContentForPDFReport = My.Computer.FileSystem.ReadAllBytes(lFi.FullName)
-
-        lFi.Delete()
+            ' The bytes are held in memory, so the temp file can be removed straight after.
+            GetFileContentForPDFReport = My.Computer.FileSystem.ReadAllBytes(lFi.FullName)
+        Finally
+            lFi.Delete()
+            System.IO.File.Delete(lTempName)
+        End Try
 
     End Function
 

@@ -293,7 +293,7 @@ Public Class CommonValidate
     End Sub
 
     Public Sub IsInteger(ByVal pColumnName As String, ByVal pErrorsResKeys As ErrorsResKeys)
-        IsInteger(pColumnName, LanguageLib.GetErrorResText(pErrorsResKeys))
+        IsInteger(pColumnName, pErrorsResKeys.ToString())
     End Sub
     ''' <summary>
     ''' The <b>IsInteger</b> Property is used to enforce validation on a column to make sure that the user can only enter an integer value

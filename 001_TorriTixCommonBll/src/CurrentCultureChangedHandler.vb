@@ -200,8 +200,8 @@ Public Class CurrentCultureChangedHandler
   End Sub
 
   Private Shared Sub HandleSplitContainer(ByVal pResources As ComponentResourceManager, ByVal pSplitContainer As SplitContainer)
-    ApplyCommonResources(pResources, pSplitContainer.Panel1, pSplitContainer.Name & "Panel1")
-    ApplyCommonResources(pResources, pSplitContainer.Panel2, pSplitContainer.Name & "Panel2")
+    ApplyCommonResources(pResources, pSplitContainer.Panel1, pSplitContainer.Name & ".Panel1")
+    ApplyCommonResources(pResources, pSplitContainer.Panel2, pSplitContainer.Name & ".Panel2")
   End Sub
 
 #End Region

@@ -12,6 +12,7 @@ Partial Class ErrLogDataSet
     Public Sub InsertErrLog(ByVal errtime As Date, ByVal errsource As String, ByVal message As String, ByVal user As String, ByVal computername As String)
         Dim Adp As New ErrLogDataSetTableAdapters.tbl_ErrLogTableAdapter
         Adp.Insert(errtime, errsource, message, user, computername)
+        Adp.Dispose()
     End Sub
 
 End Class

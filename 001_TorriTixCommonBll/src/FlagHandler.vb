@@ -325,6 +325,7 @@ Public Class FlagHandler
                 ' flag was found but date was null
                 ' the date was set to null, possibly to indicate that it is time to update it
                 If UpdateDateValue(pFlagName, DateTime.Now, pTimestamp) Then
+                    GetDateValue(pFlagName, myDateValue, pTimestamp)
                     Return True
                 Else
                     ' this means that there was a concurrency exception

@@ -97,7 +97,7 @@ Public Class Holidays
       Return "Easter Monday"
     ElseIf pDate = New DateTime(pDate.Year, 1, 1) Then
       Return "New Year's Day"
-    ElseIf pDate = New DateTime(pDate.Year, 2, 26) Then
+    ElseIf pEasterDay.AddDays(-49) = pDate Then
       Return "Quinquagesima Sunday, Sunday before Lent"
     ElseIf pEasterDay.AddDays(39) = pDate Then
       Return "Ascension Day"

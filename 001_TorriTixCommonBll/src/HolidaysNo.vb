@@ -23,7 +23,7 @@ Public Class HolidaysNo
       Return "2. påskedag"
     ElseIf pDate = New DateTime(pDate.Year, 1, 1) Then
       Return "Nyttårsdag"
-    ElseIf pDate = New DateTime(pDate.Year, 2, 26) Then
+    ElseIf pEasterDay.AddDays(-49) = pDate Then
       Return "Fastelavenssøndag"
     ElseIf pDate = New DateTime(pDate.Year, 5, 1) Then
       Return "Offentlig høytidsdag"

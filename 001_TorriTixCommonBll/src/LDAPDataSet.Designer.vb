@@ -267,7 +267,7 @@ Partial Public Class LDAPDataSet
 
     Public Sub UpdateUser(Optional ByVal row As tbl_UserRow = Nothing)
         m_UserAdapter.Update(row)
-        AcceptChanges()
+        If row Is Nothing Then AcceptChanges()
     End Sub
 
     Public Overloads Sub Update(ByVal row As System.Data.DataRow) Implements ITableUpdate.Update

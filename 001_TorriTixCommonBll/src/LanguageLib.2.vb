@@ -58,7 +58,7 @@ Partial Public Class LanguageLib
 
 
   Public Shared Function ShowPVMsgBox(ByVal value As String, ByVal appName As String, ByVal icon As MessageBoxIcon, ByVal ParamArray prmValue() As String) As DialogResult
-    ShowPVMsgBox = TorriTixMessageBoxEx.Show(LanguageLib.AppName, value, MessageBoxButtons.YesNo, icon, MessageBoxDefaultButton.Button1, 5)
+    ShowPVMsgBox = TorriTixMessageBoxEx.Show(LanguageLib.AppName, InsertParameter(value, prmValue), MessageBoxButtons.YesNo, icon, MessageBoxDefaultButton.Button1, 5)
   End Function
 
   Public Shared Function Translate(text As String, countryCode As String) As String

@@ -175,7 +175,7 @@ Public Class LinqToSqlBindingHelper
 
 					' Only entities the context tracks with an original state are marked for
 					' deletion. A new, unsaved row is just removed from the grid.
-					If m_DataContext.GetTable(m_BindingSource.Current.GetType).GetOriginalEntityState(m_BindingSource.Current) IsNot Nothing Then
+					If m_BindingSource.Current IsNot Nothing AndAlso m_DataContext.GetTable(m_BindingSource.Current.GetType).GetOriginalEntityState(m_BindingSource.Current) IsNot Nothing Then
 						m_DataContext.GetTable(m_BindingSource.Current.GetType).DeleteOnSubmit(m_BindingSource.Current)
 					End If
 					pGridView.DeleteSelectedRows()

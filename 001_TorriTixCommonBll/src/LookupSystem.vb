@@ -693,7 +693,7 @@ Public Class LookupSystem
         Get
             Dim sql As String = CSQL_SELECT
 
-            If LookupSystem.CountryCode = "se" Then
+            If LookupSystem.IsCountryCodeSweden Then
                 Return False
             End If
 
@@ -1628,7 +1628,7 @@ Public Class LookupSystem
         Dim ci As System.Globalization.CultureInfo
         ci = System.Threading.Thread.CurrentThread.CurrentCulture
 
-        Return Format(pDateTime, ci.DateTimeFormat.ShortDatePattern)
+        Return Format(pDateTime, ci.DateTimeFormat.LongDatePattern)
     End Function
 
 End Class

@@ -60,7 +60,7 @@ Public Class TorriTixXtraGridHelper
             Dim rh As Integer = Me.getClickedRow(view, m_GridControl.PointToClient(Cursor.Position))
             DoDoubleClickRow(view, rh, view.FocusedColumn)
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 

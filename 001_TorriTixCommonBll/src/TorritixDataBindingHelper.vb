@@ -340,7 +340,7 @@ Public Class TorritixDataBindingHelper
                 value = CType(sender, TextEdit).Text
             Else
                 dataProp = "Text"
-                value = CType(sender, TextEdit).Text
+                value = CType(sender, Control).Text
             End If
 
 
@@ -1011,7 +1011,7 @@ Public Class TorritixDataBindingHelper
                         Me.Delete(True, delID) 'Skip DELETE ROW DOESNT TRIGGER DELETING EVENT IF IT IS PROGRAMMED, ONLY RELATION DELETES IT NOT ONE SELECTED IN XTRAGRID
 
                     Catch ex As Exception
-
+                        ExceptionHandler.ShowMessage(ex)
                     End Try
 
                 Next
@@ -1118,7 +1118,7 @@ Public Class TorritixDataBindingHelper
         ' A grid sitting on its new-row placeholder already counts as a new record, so no second
         ' one is added.
         If dgv IsNot Nothing Then
-            If dgv.CurrentRow.Index = dgv.NewRowIndex Then
+            If dgv.CurrentRow IsNot Nothing AndAlso dgv.CurrentRow.Index = dgv.NewRowIndex Then
                 m_NewInProgress = True
             End If
         End If
@@ -1130,7 +1130,7 @@ Public Class TorritixDataBindingHelper
             Try
 
                 'RiskNr. 1206
-                CType(ds.Tables(bs.DataMember), _
+                CType(ds.Tables(m_TableName), _
                     ITableValidate).SuspendValidation = True
                 ' RiskNr. 1206
 
@@ -1156,7 +1156,7 @@ Public Class TorritixDataBindingHelper
                 value = False
             Finally
                 If bs.DataMember IsNot Nothing Then
-                    CType(ds.Tables(bs.DataMember), ITableValidate).SuspendValidation = False
+                    CType(ds.Tables(m_TableName), ITableValidate).SuspendValidation = False
                 End If
             End Try
 
@@ -1193,6 +1193,7 @@ Public Class TorritixDataBindingHelper
         Dim currControl As Control = Nothing
         Dim previousControl As Control = Nothing
         Dim last As Boolean = False
+        Dim saveStarted As Boolean = False
 
         Try
 
@@ -1312,6 +1313,7 @@ Public Class TorritixDataBindingHelper
                 ' checks it, so writing col_UserID below does not mark the row as edited again.
                 ' InitSave and dgv_RowValidated check it so they do not start a second save.
                 m_SaveInProgress = True
+                saveStarted = True
 
                 ' Validate if true
                 If m_ValidateActiveEditor And Not m_XGridView Is Nothing Then
@@ -1319,19 +1321,6 @@ Public Class TorritixDataBindingHelper
                     ret = ValidateActiveEditor()
                     If ret = False Then Return False
                 End If
-
-                ' RiskNr. 3703 Loggar delete
-                If Not pDeleteID = 0 Then
-
-                    ' A non-zero pDeleteID is written to the change log with the table name, user
-                    ' and time. Only Delete passes one.
-                    Dim insertChange As ChangeLogDataSet = New ChangeLogDataSet
-                    insertChange.InsertChangeLogHelp(pDeleteID, m_TableName, User.UserId, DateTime.Now)
-
-                    insertChange.Dispose()
-
-                End If
-                'RiskNr. 3703
 
 
                 If m_LastDataRow IsNot Nothing Then
@@ -1375,10 +1364,24 @@ Public Class TorritixDataBindingHelper
                     ElseIf m_LastDataRow.RowState = DataRowState.Deleted AndAlso m_LastDataRow.HasErrors Then
                         'RiskNr. 1746 
                         CancelEdit()
+                        Return False
                     End If
 
                 End If
                 ' RiskNr. 635
+
+                ' RiskNr. 3703 Loggar delete
+                If Not pDeleteID = 0 Then
+
+                    ' A non-zero pDeleteID is written to the change log with the table name, user
+                    ' and time. Only Delete passes one.
+                    Dim insertChange As ChangeLogDataSet = New ChangeLogDataSet
+                    insertChange.InsertChangeLogHelp(pDeleteID, m_TableName, User.UserId, DateTime.Now)
+
+                    insertChange.Dispose()
+
+                End If
+                'RiskNr. 3703
 
                 m_NewInProgress = False
                 m_Edit = False
@@ -1461,6 +1464,8 @@ Public Class TorritixDataBindingHelper
 
             End If
 
+        Finally
+            If saveStarted Then m_SaveInProgress = False
         End Try
 
         Return ret

@@ -17,7 +17,7 @@ Partial Public Class UserDataSet
                 m_validator.AddNotNullCol(Me.col_RefUserIDColumn.ColumnName, "UserRequired")
             End If
             ''check unique of useraccountclient 
-            If columnName.Equals(Me.col_RefUserIDColumn.ColumnName) AndAlso Not row.IsNull(Me.col_AccountClientIDColumn.ColumnName) AndAlso Not row.IsNull(Me.col_DepartmentIDColumn.ColumnName) Then
+            If columnName.Equals(Me.col_RefUserIDColumn.ColumnName) AndAlso valueToValidate IsNot Nothing AndAlso valueToValidate IsNot System.DBNull.Value AndAlso Not row.IsNull(Me.col_AccountClientIDColumn.ColumnName) AndAlso Not row.IsNull(Me.col_DepartmentIDColumn.ColumnName) Then
                 Me.CheckUnique(row.col_AccountClientID, row.col_DepartmentID, valueToValidate, row)
             ElseIf columnName.Equals(Me.col_DepartmentIDColumn.ColumnName) AndAlso valueToValidate IsNot Nothing AndAlso valueToValidate IsNot System.DBNull.Value AndAlso (Not row.IsNull("col_AccountClientID") And Not row.IsNull("col_RefUserID")) Then
                 Me.CheckUnique(row.col_AccountClientID, valueToValidate, row.col_RefUserID, row)

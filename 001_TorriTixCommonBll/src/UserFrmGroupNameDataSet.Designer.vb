@@ -389,7 +389,7 @@ Partial Public Class UserFrmGroupNameDataSet
                 Me.tbl_UserFormGroupForms.ValidateUserFrmGroupForms(row)
             End If
             Me.m_UserFrmGroupFormsAdapter.Update(Me.tbl_UserFormGroupForms)
-            Me.AcceptChanges()
+            Me.tbl_UserFormGroupForms.AcceptChanges()
         Catch ex As Exception
             ExceptionHandler.ShowMessage(ex)
         End Try

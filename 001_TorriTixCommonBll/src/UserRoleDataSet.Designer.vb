@@ -327,7 +327,7 @@ Partial Public Class UserRoleDataSet
 
             'Si pasa las validaciones actualiza
             m_UserRoleAdapter.Update(Me.tbl_UserRole)
-            Me.AcceptChanges()
+            Me.tbl_UserRole.AcceptChanges()
         Catch ex As Exception
             ExceptionHandler.ShowMessage(ex)
         End Try
@@ -341,7 +341,7 @@ Partial Public Class UserRoleDataSet
 
             'Si pasa las validaciones actualiza
             m_UserRoleNameAdapter.Update(Me.tbl_UserRoleName)
-            Me.AcceptChanges()
+            Me.tbl_UserRoleName.AcceptChanges()
         Catch ex As Exception
             ExceptionHandler.ShowMessage(ex)
         End Try

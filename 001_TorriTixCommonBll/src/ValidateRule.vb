@@ -35,13 +35,13 @@ Public Class ValidateRule
             Return m_IsDate
         End Get
         Set(ByVal value As Boolean)
-            ' Stored range strings are re-parsed even when set to False, so MinValue and MaxValue
+            ' Stored range strings are re-parsed when set to True, so MinValue and MaxValue
             ' may be set before or after IsDate; a malformed one throws here.
             m_IsDate = value
-            If m_MinValue <> String.Empty Then
+            If value AndAlso m_MinValue <> String.Empty Then
                 m_MinDate = ParseDate(m_MinValue)
             End If
-            If m_MaxValue <> String.Empty Then
+            If value AndAlso m_MaxValue <> String.Empty Then
                 m_MaxDate = ParseDate(m_MaxValue)
             End If
         End Set

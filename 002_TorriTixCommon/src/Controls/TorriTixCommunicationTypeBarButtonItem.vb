@@ -145,6 +145,7 @@ Namespace Controls
                 lValue = cLetterGlossaryResKey
                 If lRegistryKey IsNot Nothing Then
                     lValue = CStr(lRegistryKey.GetValue(lKey, cLetterGlossaryResKey))
+                    lRegistryKey.Close()
                 End If
                 m_ChoiceReadFromRegistry = True
                 ' The flag stops OnCurrentChoiceChanged from writing back the value just read. A
@@ -154,6 +155,7 @@ Namespace Controls
                 m_ChoiceReadFromRegistry = False
             Catch ex As Exception
                 CurrentChoice = DevTypes.CommunicationType.Unknown
+                m_ChoiceReadFromRegistry = False
             End Try
         End Sub
 
@@ -170,6 +172,7 @@ Namespace Controls
                 ' The enum name is stored so that GetChoiceFromRegistry can parse it back. Any
                 ' failure to create or write the key is swallowed.
                 lRegistryKey.SetValue(lKey, m_CurrentChoice.ToString, Microsoft.Win32.RegistryValueKind.String)
+                lRegistryKey.Close()
             Catch ex As Exception
                 ' ignore
             End Try

@@ -48,7 +48,7 @@ Public Class DevExParser
 
         ' Only the digits "0" to "3", with surrounding spaces trimmed, are recognized; member
         ' names such as "Center" and any other text give Default.
-        Select Case value.Trim.ToLower
+        Select Case If(value, String.Empty).Trim.ToLower
             Case "0" : Return HorzAlignment.Default
             Case "1" : Return HorzAlignment.Near
             Case "2" : Return HorzAlignment.Center

@@ -68,8 +68,8 @@ Public Class DevExStdLib
         For Each ctrIterator As Control In vCtr.Controls
             ' Check that the control should not be skipped
             If vDoNotClearControlList Is Nothing OrElse Not vDoNotClearControlList.Contains(ctrIterator.Name) Then
-                ' Indicate to the recrusive call not to check the "vDoNotClearControlList" because it must be check BEFORE the recursive call
-                ClearControl(ctrIterator)
+                ' Pass the "vDoNotClearControlList" on to the recursive call so controls at deeper levels are checked as well
+                ClearControl(ctrIterator, vDoNotClearControlList)
             End If
         Next
     End Sub

@@ -303,8 +303,11 @@ Public Class TorriTixRichTextBoxMenuBar
         If RichTextBox Is Nothing Then Return
 
         ' The value is either a list string such as "14" or a Single such as 10.5 stored by
-        ' UpdateBarItemsForSelectedText; CSng converts both.
-        CreateNewFont(CSng(FontSizeBarEditItem.EditValue))
+        ' UpdateBarItemsForSelectedText; both are read as text, and a blank, non-numeric or
+        ' non-positive size is ignored.
+        Dim lSize As Single
+        If Not Single.TryParse(Convert.ToString(FontSizeBarEditItem.EditValue), lSize) OrElse lSize <= 0 Then Return
+        CreateNewFont(lSize)
     End Sub
 
     Private Sub BoldBarButtonItem_DownChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BoldBarButtonItem.DownChanged
@@ -595,8 +598,8 @@ Public Class TorriTixRichTextBoxMenuBar
         Dim itemFontColor As BarItem
         Dim container As PopupControlContainer
         ''' <summary>
-        ''' May be Nothing until the RichTextBox property is set, and OnEnterColor uses it
-        ''' without a check, so a box must be assigned before a colour is picked.
+        ''' May be Nothing until the RichTextBox property is set, and OnEnterColor then only
+        ''' hides the popup.
         ''' </summary>
         Dim rtPad As RichTextBox
         Dim m_FontColor As Boolean
@@ -688,6 +691,7 @@ Public Class TorriTixRichTextBoxMenuBar
 
         Private Sub OnEnterColor(ByVal clr As Color)
             Me.container.HidePopup()
+            If rtPad Is Nothing Then Return
 
             If m_FontColor Then
                 rtPad.SelectionColor = clr
@@ -703,12 +707,15 @@ Public Class TorriTixRichTextBoxMenuBar
             Dim glyph As Image = IIf(pIsLargeGlyph, itemFontColor.LargeGlyph, itemFontColor.Glyph)
 
             If Not glyph Is Nothing Then
-                Dim g As Graphics = Graphics.FromImage(glyph)
-                ' Paints the bottom strip of the glyph: rows 12 to 15 of a 16x16 image and
-                ' rows 25 to 31 of a 32x32 image. The drawing goes into the item's own glyph
-                ' images, so the strip stays until the next colour is set.
-                Dim rect As Rectangle = CType(IIf(pIsLargeGlyph, New Rectangle(0, 25, 32, 7), New Rectangle(0, 12, 16, 4)), Rectangle)
-                g.FillRectangle(New SolidBrush(pColor), rect)
+                Using g As Graphics = Graphics.FromImage(glyph)
+                    ' Paints the bottom strip of the glyph: rows 12 to 15 of a 16x16 image and
+                    ' rows 25 to 31 of a 32x32 image. The drawing goes into the item's own glyph
+                    ' images, so the strip stays until the next colour is set.
+                    Dim rect As Rectangle = CType(IIf(pIsLargeGlyph, New Rectangle(0, 25, 32, 7), New Rectangle(0, 12, 16, 4)), Rectangle)
+                    Using b As New SolidBrush(pColor)
+                        g.FillRectangle(b, rect)
+                    End Using
+                End Using
             End If
         End Sub
 

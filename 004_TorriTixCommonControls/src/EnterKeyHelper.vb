@@ -58,6 +58,7 @@ Public Class EnterKeyHelper
     Friend m_htTextPropsUserCtrl As New Hashtable
     Friend m_htControlsUserCtrl As New Hashtable
     Private m_SelectedIndexOfTaldaVo As Integer
+    Private m_SelectedTaldaVo As Control
     Private m_vMax As Long = 0
     Private m_isEnabled As Boolean = True
     Private m_vMin As Long = 0
@@ -97,7 +98,7 @@ Public Class EnterKeyHelper
         End If
     End Function
 
-    <System.ComponentModel.DefaultValue(False) _
+    <System.ComponentModel.DefaultValue(True) _
      , System.ComponentModel.Category("Behavior") _
      , System.ComponentModel.Description("Indicates whether enter key functionality is enabled for all controls.") _
     > Public Property Enabled() As Boolean
@@ -265,6 +266,10 @@ Public Class EnterKeyHelper
 
         ' KeyDown fires before KeyPress, so tbKeyDownOrg records Shift before tbKeyDown acts on
         ' the Enter character.
+        RemoveHandler ctrl.KeyPress, AddressOf tbKeyDown
+        RemoveHandler ctrl.KeyDown, AddressOf tbKeyDownOrg
+        RemoveHandler ctrl.Enter, AddressOf tbEnter
+        RemoveHandler ctrl.Leave, AddressOf tbLeave
         AddHandler ctrl.KeyPress, AddressOf tbKeyDown
         AddHandler ctrl.KeyDown, AddressOf tbKeyDownOrg
         AddHandler ctrl.Enter, AddressOf tbEnter
@@ -279,8 +284,10 @@ Public Class EnterKeyHelper
             Try
                 If TypeOf (sender) Is System.Windows.Forms.DataGridView Then
                     Dim tbctrl As System.Windows.Forms.DataGridView = CType(sender, DataGridView)
-                    m_LeaveColor = tbctrl.DefaultCellStyle.BackColor
-                    tbctrl.DefaultCellStyle.BackColor = m_EnterColor
+                    If m_ColorSet Then
+                        m_LeaveColor = tbctrl.DefaultCellStyle.BackColor
+                        tbctrl.DefaultCellStyle.BackColor = m_EnterColor
+                    End If
                     Exit Sub
                 End If
                 If TypeOf (sender) Is DevExpress.XtraGrid.GridControl Then
@@ -398,9 +405,9 @@ Public Class EnterKeyHelper
                 If pCtrl.TabIndex > m_MaxIdxUserCtrl Then
                     m_MaxIdxUserCtrl = pCtrl.TabIndex
                 End If
-                ' The same "0 means unset" rule applies here. Example: TabIndexes met in the order
-                ' 0, 2, 5 give a minimum of 2 and a maximum of 5.
-                If m_MinIdxUserCtrl = 0 Then
+                ' The first editor met sets the minimum. Example: TabIndexes met in the order
+                ' 0, 2, 5 give a minimum of 0 and a maximum of 5.
+                If m_htControlsUserCtrl.Count = 1 Then
                     m_MinIdxUserCtrl = pCtrl.TabIndex
                 Else
                     If pCtrl.TabIndex < m_MinIdxUserCtrl Then
@@ -563,13 +570,14 @@ Public Class EnterKeyHelper
 
             Dim ctrl As Control = CType(sender, Control)
 
-            ' This restores the index captured when Enter was pressed in the combo, unless
+            ' This restores the index captured when Enter was pressed in this same combo, unless
             ' SkipComboSelectIndex is set. The captured index is one field shared by all combos.
             If TypeOf (ctrl) Is TaldaVo Then
-                If Not m_SkipComboIndex Then
+                If Not m_SkipComboIndex AndAlso ctrl Is m_SelectedTaldaVo Then
                     Dim cmbB As TaldaVo = CType(ctrl, TaldaVo)
                     cmbB.SelectedIndex = m_SelectedIndexOfTaldaVo
                 End If
+                m_SelectedTaldaVo = Nothing
             End If
 
             If TypeOf (ctrl) Is Button Then
@@ -613,6 +621,7 @@ Public Class EnterKeyHelper
                         If TypeOf (ctrl) Is TaldaVo Then
                             Dim cmbB As TaldaVo = CType(ctrl, TaldaVo)
                             m_SelectedIndexOfTaldaVo = cmbB.SelectedIndex
+                            m_SelectedTaldaVo = cmbB
                         End If
 
                         msgstr = ValidateKey(ctrl, e)

@@ -6,6 +6,7 @@ Imports System.Net.Mail
 ''' SmtpClient.
 ''' </summary>
 Public Class Email
+    Implements IDisposable
 
     Private m_EmailServerName As String = ""
     Private m_EmailAddressFrom As MailAddress = Nothing
@@ -243,5 +244,9 @@ Public Class Email
         Return True
 
     End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If m_Client IsNot Nothing Then m_Client.Dispose()
+    End Sub
 
 End Class

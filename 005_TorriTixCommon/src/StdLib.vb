@@ -145,11 +145,11 @@ Public Class StdLib
 
         Dim vDiskList As ArrayList = New ArrayList()
         Dim vDiskData As String
-        ' Indexes follow System.IO.DriveType values. Slot 2 is never filled, so a ready drive
-        ' of that type gets an empty type text.
+        ' Indexes follow System.IO.DriveType values.
         Dim DriveType(6) As String
         DriveType(0) = "Unknown"
         DriveType(1) = "NoRootDirectory"
+        DriveType(2) = "Removable"
         DriveType(3) = "Harddisk(local)"
         DriveType(4) = "Nettdisk"
         DriveType(5) = "CD/DVD"
@@ -246,10 +246,11 @@ Public Class StdLib
         ' returns the default.
         If String.IsNullOrEmpty(pValue) Then Return pValueIfNull
         ' Only plain digits 0-9 pass; "-5", "2.5", " 7" and "1 000" all give pValueIfNull. A
-        ' digit string above Int32.MaxValue still reaches Convert.ToInt32 and throws
-        ' OverflowException.
-        If StringHelper.IsOnlyDigits(Convert.ToString(pValue)) Then
-            Return Convert.ToInt32(pValue)
+        ' digit string above Int32.MaxValue also gives pValueIfNull.
+        Dim vResult As Integer
+        If StringHelper.IsOnlyDigits(Convert.ToString(pValue)) AndAlso
+            Integer.TryParse(Convert.ToString(pValue), vResult) Then
+            Return vResult
         End If
         Return pValueIfNull
     End Function

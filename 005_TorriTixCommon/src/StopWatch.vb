@@ -83,13 +83,15 @@ Public Class StopWatch
     ''' </summary>
     Public Shared Function GetInstance(ByVal pInstance As Instances,
                                        ByVal pConfigurationReader As IStopWatchConfigurationReader) As StopWatch
-        If (_Instances.ContainsKey(pInstance) = True) Then
-            Return _Instances(pInstance)
-        Else
-            Dim lStopWatch As New StopWatch(pInstance, pConfigurationReader)
-            _Instances.Add(pInstance, lStopWatch)
-            Return lStopWatch
-        End If
+        SyncLock _Instances
+            If (_Instances.ContainsKey(pInstance) = True) Then
+                Return _Instances(pInstance)
+            Else
+                Dim lStopWatch As New StopWatch(pInstance, pConfigurationReader)
+                _Instances.Add(pInstance, lStopWatch)
+                Return lStopWatch
+            End If
+        End SyncLock
     End Function
 
     Public Sub SetMarker(ByVal pDescription As String)

@@ -263,7 +263,7 @@ Public Class TaldaVo
                     ' 100 to 150, with its separator at x = 100.
                     vBar += vColumnWidth
 
-                    e.Graphics.DrawLine(New Pen(Color.LightGray), e.Bounds.Left + vBar - vColumnWidth, e.Bounds.Top, e.Bounds.Left + vBar - vColumnWidth, e.Bounds.Bottom)
+                    e.Graphics.DrawLine(Pens.LightGray, e.Bounds.Left + vBar - vColumnWidth, e.Bounds.Top, e.Bounds.Left + vBar - vColumnWidth, e.Bounds.Bottom)
 
                     'only in first column
                     If vDoDraw Then
@@ -277,19 +277,21 @@ Public Class TaldaVo
                         vEnabledColor = Color.Black
                     End If
 
+                    Using vBrush As New SolidBrush(vEnabledColor)
                     If Me.vDataBound Then
                         If Me.vEnumBound Then
                             ' DirectCast throws if an item is not an EnumerationValue.
-                            e.Graphics.DrawString(DirectCast(vEnumerationValueObject, EnumerationValue).DisplayText, e.Font, New SolidBrush(vEnabledColor), New RectangleF(e.Bounds.Left + vBar - vColumnWidth, e.Bounds.Top, vColumnWidth, e.Bounds.Height))
+                            e.Graphics.DrawString(DirectCast(vEnumerationValueObject, EnumerationValue).DisplayText, e.Font, vBrush, New RectangleF(e.Bounds.Left + vBar - vColumnWidth, e.Bounds.Top, vColumnWidth, e.Bounds.Height))
                         Else
                             ' Late-bound call of the item's default property with the column
                             ' name; the item needs one that accepts a string.
-                            e.Graphics.DrawString(vEnumerationValueObject(vColName).ToString(), e.Font, New SolidBrush(vEnabledColor), New RectangleF(e.Bounds.Left + vBar - vColumnWidth, e.Bounds.Top, vColumnWidth, e.Bounds.Height))
+                            e.Graphics.DrawString(vEnumerationValueObject(vColName).ToString(), e.Font, vBrush, New RectangleF(e.Bounds.Left + vBar - vColumnWidth, e.Bounds.Top, vColumnWidth, e.Bounds.Height))
                         End If
                     Else
                         ' Without data binding every column shows the same ToString text.
-                        e.Graphics.DrawString(vEnumerationValueObject.ToString(), e.Font, New SolidBrush(vEnabledColor), New RectangleF(e.Bounds.Left + vBar - vColumnWidth, e.Bounds.Top, vColumnWidth, e.Bounds.Height))
+                        e.Graphics.DrawString(vEnumerationValueObject.ToString(), e.Font, vBrush, New RectangleF(e.Bounds.Left + vBar - vColumnWidth, e.Bounds.Top, vColumnWidth, e.Bounds.Height))
                     End If
+                    End Using
 
                 End If
 
@@ -456,9 +458,11 @@ Public Class TaldaVo
                         Me.Text = vText.Substring(0, vText.Length - 1)
                         Me.SelectionStart = Me.Text.Length
 
-                        Me.SelectedIndexChangedEventDisabled = False
+                        e.Handled = True
 
                     End If
+
+                    Me.SelectedIndexChangedEventDisabled = False
 
                     Exit Sub
 

@@ -172,11 +172,16 @@ Public Class BackupForm : Inherits DevExpress.XtraEditors.XtraForm : Implements 
         ProgressbarBarEditItem.EditValue = 0
         InfoBarStaticItem.Caption = TorriTix.Common.Bll.LanguageLib.GetText("BackupCompleted", TorriTix.Common.DevTypes.ResourcesType.Messages)
 
-        'pop up last workitem
-        WorkStack.Pop()
+        Try
+            'pop up last workitem
+            WorkStack.Pop()
 
-        ' start next backup
-        DoWork()
+            ' start next backup
+            DoWork()
+        Catch ex As Exception
+            TorriTix.Common.Bll.ExceptionHandler.ShowMessage(ex)
+            BackupInProgress = False
+        End Try
     End Sub
     Private Sub UpdateUI(ByVal sender As Object, ByVal e As System.EventArgs)
         ProgressbarBarEditItem.EditValue = ProgressPercent

@@ -174,6 +174,7 @@ Public Class ConnectionDevExForm
                 ' the databases with Windows authentication.
                 smoHelper.Connect()
                 DatabaseComboBoxEdit.Properties.Items.AddRange(smoHelper.ListDatabases())
+                m_LoadDatabases = False
                 ' After refilling, the text is reset to DefaultDatabase when one is set, replacing
                 ' what the user typed.
                 If (m_DefaultDatabase <> String.Empty) Then

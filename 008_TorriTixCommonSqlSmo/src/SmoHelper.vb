@@ -140,9 +140,11 @@ Public Class SmoHelper
             If m_UseWindowsAuthentication Then
                 l_ConnectionString.Append("Integrated Security=SSPI;")
             Else
-                l_ConnectionString.Append("Password=" & m_Password & ";")
+                System.Data.Common.DbConnectionStringBuilder.AppendKeyValuePair(l_ConnectionString, "Password", m_Password)
+                l_ConnectionString.Append(";")
                 l_ConnectionString.Append("Persist Security Info=True;")
-                l_ConnectionString.Append("User ID=" & m_UserName & ";")
+                System.Data.Common.DbConnectionStringBuilder.AppendKeyValuePair(l_ConnectionString, "User ID", m_UserName)
+                l_ConnectionString.Append(";")
 
                 ' The checks run after the text is built, so a blank user name (SQL
                 ' authentication only) or a blank server still throws before anything is

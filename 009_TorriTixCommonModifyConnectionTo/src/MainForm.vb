@@ -51,6 +51,11 @@ Public Class MainForm
             Exit Sub
         End If
 
+        If String.IsNullOrEmpty(ClinicConnectionStringButtonEdit.Text) OrElse String.IsNullOrEmpty(BinariesConnectionStringButtonEdit.Text) Then
+            MessageBox.Show("Please enter the connection strings.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
         Dim newFile As New System.IO.FileInfo(SetupFileButtonEdit.Text)
         If Not newFile.Exists Then
             MessageBox.Show(String.Format("Cannot find the file {0}.", newFile.FullName), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -80,7 +85,13 @@ Public Class MainForm
             ' changes and no property row is added.
             vw.Modify(WindowsInstaller.MsiViewModify.msiViewModifyUpdate, rec)
             vw.Close()
+        Catch
+            ReleaseComHandle(msidb)
+            msidb = Nothing
+            Throw
         Finally
+            ReleaseComHandle(rec)
+            ReleaseComHandle(vw)
             vw = Nothing
             rec = Nothing
         End Try
@@ -94,7 +105,13 @@ Public Class MainForm
             vw.Close()
             ' This Commit saves the application and Binaries connection strings together.
             msidb.Commit()
+        Catch
+            ReleaseComHandle(msidb)
+            msidb = Nothing
+            Throw
         Finally
+            ReleaseComHandle(rec)
+            ReleaseComHandle(vw)
             vw = Nothing
             rec = Nothing
         End Try
@@ -109,7 +126,13 @@ Public Class MainForm
             vw.Modify(WindowsInstaller.MsiViewModify.msiViewModifyUpdate, rec)
             vw.Close()
             msidb.Commit()
+        Catch
+            ReleaseComHandle(msidb)
+            msidb = Nothing
+            Throw
         Finally
+            ReleaseComHandle(rec)
+            ReleaseComHandle(vw)
             vw = Nothing
             rec = Nothing
         End Try
@@ -123,6 +146,9 @@ Public Class MainForm
             vw.Close()
             msidb.Commit()
         Finally
+            ReleaseComHandle(rec)
+            ReleaseComHandle(vw)
+            ReleaseComHandle(msidb)
             msidb = Nothing
             vw = Nothing
             rec = Nothing
@@ -132,6 +158,12 @@ Public Class MainForm
         ' Reached only if every update and commit above ran without an exception.
         MessageBox.Show("The setup file is now modified and ready to be deployed.", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
+    End Sub
+
+    Private Shared Sub ReleaseComHandle(ByVal o As Object)
+        If o IsNot Nothing AndAlso System.Runtime.InteropServices.Marshal.IsComObject(o) Then
+            System.Runtime.InteropServices.Marshal.ReleaseComObject(o)
+        End If
     End Sub
 
     Private Sub SetupFileButtonEdit_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles SetupFileButtonEdit.ButtonClick

@@ -181,6 +181,7 @@ Namespace Controls
                 Dim value As String = "Preview"
                 If Not regKey Is Nothing Then
                     value = CStr(regKey.GetValue(m_KeyName, "Preview"))
+                    regKey.Close()
                 End If
                 '//convert to enum-value
                 m_ChoiceReadFromRegistry = True
@@ -191,6 +192,7 @@ Namespace Controls
             Catch ex As Exception
                 '//set current choice to Preview
                 Me.CurrentChoice = PrintOrPreview.Preview
+                m_ChoiceReadFromRegistry = False
             End Try
         End Sub
 
@@ -203,6 +205,7 @@ Namespace Controls
                 Dim regKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\TorriTix\Clinic")
                 ' Stored as the enum name so GetChoiceFromRegistry can parse it back.
                 regKey.SetValue(m_KeyName, Me.m_CurrentChoice.ToString, RegistryValueKind.String)
+                regKey.Close()
             Catch ex As Exception
             End Try
         End Sub

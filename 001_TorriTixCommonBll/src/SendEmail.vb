@@ -64,6 +64,7 @@ Public Class SendEmail
                     Call ExceptionHandler.ShowMessage(ex)
                 End Try
             End If
+            mail.Dispose()
         End If
         Return ok
     End Function

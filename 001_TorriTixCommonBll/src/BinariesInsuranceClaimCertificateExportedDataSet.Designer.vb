@@ -295,7 +295,12 @@ Partial Public Class BinariesInsuranceClaimCertificateExportedDataSet
     Public Function WriteExportedReportToTempFile(ByVal pCertificateNumber As Integer,
                                                   ByVal pBinaryContent As Byte()) As IO.FileInfo
         Dim lTempFileName As String = My.Computer.FileSystem.GetTempFileName
-        Return WriteExportedReportToTempFile(pCertificateNumber, pBinaryContent, lTempFileName)
+        Dim lFi As IO.FileInfo = WriteExportedReportToTempFile(pCertificateNumber, pBinaryContent, lTempFileName)
+        ' The empty file that reserved the name is not needed once the content has its own path.
+        If Not String.Equals(lFi.FullName, IO.Path.GetFullPath(lTempFileName), StringComparison.OrdinalIgnoreCase) Then
+            IO.File.Delete(lTempFileName)
+        End If
+        Return lFi
     End Function
 
     Public Function WriteExportedReportToTempFile(ByVal pCertificateNumber As Integer,

@@ -8,11 +8,14 @@ Friend Class DialogCloser
     Private WithEvents m_Timer As New Timer With {.Interval = 150}
     Private m_Result As DialogResult
     Private m_InputText As String
+    Private m_BoxesLeft As Integer
     Public ReadOnly Texts As New List(Of String)
 
-    Public Sub New(pResult As DialogResult, Optional pInputText As String = Nothing)
+    ''' <summary>Answers the next pBoxes modal boxes with pResult.</summary>
+    Public Sub New(pResult As DialogResult, Optional pInputText As String = Nothing, Optional pBoxes As Integer = 1)
         m_Result = pResult
         m_InputText = pInputText
+        m_BoxesLeft = pBoxes
         m_Timer.Start()
     End Sub
 
@@ -24,8 +27,9 @@ Friend Class DialogCloser
 
     Private Sub m_Timer_Tick(sender As Object, e As EventArgs) Handles m_Timer.Tick
         For Each lForm As Form In Application.OpenForms.Cast(Of Form).Reverse.ToList
-            If lForm.Modal AndAlso lForm.Visible Then
-                m_Timer.Stop()
+            If lForm.Modal AndAlso lForm.Visible AndAlso lForm.DialogResult = DialogResult.None Then
+                m_BoxesLeft -= 1
+                If m_BoxesLeft = 0 Then m_Timer.Stop()
                 Texts.Add(lForm.Text)
                 Collect(lForm)
                 If m_InputText IsNot Nothing Then
@@ -172,12 +176,16 @@ Public Class BllTests
         Assert.False(String.IsNullOrEmpty(lNorwegian.GetHoliday(#4/1/2024#)))
         Assert.False(lNorwegian.IsHoliday(#6/12/2024#, False))
         Assert.True(lNorwegian.IsHoliday(#6/16/2024#, True))
+        ' The Sunday before Lent is 49 days before Easter: 11 February in 2024, not 26 February.
+        Assert.Equal("Fastelavenssøndag", lNorwegian.GetHoliday(#2/11/2024#))
+        Assert.False(lNorwegian.IsHoliday(#2/26/2024#, False))
+        Assert.Equal("Quinquagesima Sunday, Sunday before Lent", Holidays.CreateInstance(New CultureInfo("en-GB")).GetHoliday(#2/11/2024#))
     End Sub
 
     <Fact>
     Public Sub B7_FieldRulesOnADataRow()
         Dim lTable As New DataTable("tbl_Test")
-        For Each lName In {"Name", "Code", "Born", "Weight", "Age", "Phone"}
+        For Each lName In {"Name", "Code", "Born", "Weight", "Age", "Phone", "Timeout"}
             lTable.Columns.Add(lName, GetType(String))
         Next
         Dim lRow = lTable.NewRow
@@ -190,6 +198,7 @@ Public Class BllTests
         lValidator.MinValue("Weight", "ValueRequired") = "1"
         lValidator("Phone", "ValueTooLong") = 5
         lValidator.Pattern("Age", "ValueRequired") = "^[0-9]+$"
+        lValidator.IsInteger("Timeout", ErrorsResKeys.AdvancedSearchConnectionTimeoutNotIntegerError)
         AddHandler lValidator.CheckUnique, Sub(s, e) e.ReturnValue = (e.NewValue = "taken")
         Dim lCheck = Function(pColumn As String, pValue As Object) As Boolean
                          lValidator.CurrentRow = lRow
@@ -212,7 +221,9 @@ Public Class BllTests
         Assert.True(lCheck("Phone", "1234"))
         Assert.False(lCheck("Age", "7y"))
         Assert.True(lCheck("Age", "7"))
-        lRow.ItemArray = {DBNull.Value, "free", "2020-01-02", "12", "7", "1234"}
+        Assert.False(lCheck("Timeout", "soon"))
+        Assert.Equal(LanguageLib.GetErrorResText(ErrorsResKeys.AdvancedSearchConnectionTimeoutNotIntegerError), lRow.GetColumnError("Timeout"))
+        lRow.ItemArray = {DBNull.Value, "free", "2020-01-02", "12", "7", "1234", "30"}
         Assert.Throws(Of TorriTixException)(Sub() lValidator.ValidateRow(lRow))
         Assert.True(lRow.HasErrors)
     End Sub

@@ -85,6 +85,7 @@ Public Class CommonTests
         Assert.Equal("Abc", StdLib.FirstCharToUpperCase("abc"))
         Assert.Equal(12, StdLib.pvCInt("12"))
         Assert.Equal(7, StdLib.pvCInt("-5", 7))
+        Assert.Equal(7, StdLib.pvCInt("5000000000", 7))
         Assert.Equal("x", StdLib.pvCStr(DBNull.Value, "x"))
         Assert.Equal(5000000000L, StdLib.pvCInt64("5000000000"))
         Assert.Equal(New Date(2020, 5, 1), StdLib.pvShortDate(New Date(2020, 5, 1, 13, 30, 0)))

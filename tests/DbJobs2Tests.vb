@@ -40,6 +40,22 @@ Public Class DbJobs2Tests
         lRead.FillByUserRole(lName.col_ID, 0)
         Assert.Equal("B8 Nurse", lRead.tbl_UserRoleName(0).col_UserRoleName)
         Assert.Equal(20, lRead.tbl_UserRole(0).col_ProtectionLevelEnumID)
+
+        ' Saving one table leaves the other table's pending edits to be saved.
+        lName.col_UserRoleName = "B8 Head nurse"
+        lRole.col_ProtectionLevelEnumID = 30
+        lRoles.Update(lName)
+        lRoles.Update(lRole)
+        lRead = New UserRoleDataSet
+        lRead.FillByUserRole(lName.col_ID, 0)
+        Assert.Equal(30, lRead.tbl_UserRole(0).col_ProtectionLevelEnumID)
+        lName.col_UserRoleName = "B8 Charge nurse"
+        lRole.col_ProtectionLevelEnumID = 40
+        lRoles.Update(lRole)
+        lRoles.Update(lName)
+        lRead = New UserRoleDataSet
+        lRead.FillByUserRole(lName.col_ID, 0)
+        Assert.Equal("B8 Charge nurse", lRead.tbl_UserRoleName(0).col_UserRoleName)
     End Sub
 
     Private Shared Function SavedUser(pUsers As UserDataSet, pUserName As String, pName As String) As UserDataSet.tbl_UserRow
@@ -178,6 +194,13 @@ Public Class DbJobs2Tests
         lForm.col_FormID = 5
         lGroups.tbl_UserFormGroupForms.Addtbl_UserFormGroupFormsRow(lForm)
         lGroups.Update(lForm)
+        ' Saving the forms leaves a pending group edit to be saved.
+        lGroup.col_FormGroupName = "B27 Front desk"
+        lGroups.Update(lForm)
+        lGroups.Update(lGroup)
+        Assert.Equal("B27 Front desk", Scalar(m_Server.Clinic, "SELECT col_FormGroupName FROM tbl_UserFormGroupName WHERE col_ID = @p0", lGroup.col_ID))
+        lGroup.col_FormGroupName = "B27 Reception"
+        lGroups.Update(lGroup)
         Dim lRead As New UserFrmGroupNameDataSet
         Assert.Equal(1, lRead.FillByFormGroupName("B27 Reception"))
         lRead.FillByFormGroupID(lGroup.col_ID)
@@ -399,6 +422,14 @@ Public Class DbJobs2Tests
         Assert.Equal("Kongsfjord", lRow.col_City)
         Assert.False(lHelper.IsDirty())
         Dim lId = lRow.col_ID
+        ' A delete that another user's change makes fail leaves the row and logs no deletion.
+        Scalar(m_Server.Clinic, "UPDATE tbl_ZipCode SET col_ZipCode = N'9983' WHERE col_ID = @p0", lId)
+        Using New DialogCloser(DialogResult.Yes, pBoxes:=2)
+            lHelper.Delete()
+        End Using
+        Assert.Equal(1, lCount("Kongsfjord"))
+        Assert.Equal(0, Scalar(m_Server.Clinic, "SELECT count(*) FROM tbl_ChangeLogHelp WHERE col_TableName = N'tbl_ZipCode' AND col_RowID = @p0", lId))
+        Scalar(m_Server.Clinic, "UPDATE tbl_ZipCode SET col_ZipCode = N'9982' WHERE col_ID = @p0", lId)
         Using New DialogCloser(DialogResult.Yes)
             Assert.True(lHelper.Delete())
         End Using

@@ -97,6 +97,10 @@ Public Class DbJobsTests
             LookupSystem.IsUsingRoster = False
             Assert.Null(LookupSystem.InvoiceFee)
             Assert.False(LookupSystem.IsUsingRoster)
+            LookupSystem.CountryCode = "SE"
+            LookupSystem.AllowPriceLineEditing = True
+            Assert.False(LookupSystem.AllowPriceLineEditing)
+            Assert.Equal(New Date(2024, 5, 17).ToLongDateString(), LookupSystem.GetLongDateString(New Date(2024, 5, 17)))
             Dim lRow = LookupSystem.GetSystemDataSet.Tables(0).Rows.Cast(Of DataRow).Single
             Assert.Equal(25.5D, CDec(lRow("col_VATRate")))
             Assert.Equal(DBNull.Value, lRow("col_InvoiceFee"))
@@ -128,6 +132,11 @@ Public Class DbJobsTests
         Assert.True(lFlags.GetDateValue("LastReminderRun", lDate, lStamp))
         Assert.True(lFlags.SetDateValue("LastReminderRun", Date.Now.AddHours(-2), lStamp))
         Assert.True(lFlags.IsDateFlagLongerAgoThan("LastReminderRun", TimeSpan.FromHours(1)))
+        Assert.True(lFlags.GetDateValue("LastReminderRun", lDate, lStamp))
+        Assert.True(lFlags.SetDateValue("LastReminderRun", Nothing, lStamp))
+        Assert.True(lFlags.GetDateValue("LastReminderRun", lDate, lStamp))
+        Assert.True(lFlags.IsDateFlagLongerAgoThan("LastReminderRun", TimeSpan.FromHours(1), lStamp))
+        Assert.True(lFlags.SetDateValue("LastReminderRun", Date.Now.AddHours(-3), lStamp))
     End Sub
 
     ''' <summary>The department's sender address and the contact log that SendEmail hands on.</summary>

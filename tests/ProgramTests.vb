@@ -87,6 +87,9 @@ Public Class ProgramTests
         FindControl("SetupFileButtonEdit").Text = lMissing
         Assert.Contains(String.Format("Cannot find the file {0}.", lMissing), ClickSave())
         Assert.False(File.Exists(lMissing))
+        FindControl("SetupFileButtonEdit").Text = lMsi
+        FindControl("BinariesConnectionStringButtonEdit").Text = ""
+        Assert.Contains("Please enter the connection strings.", ClickSave())
         Assert.Equal(lBefore, ReadProperties(lMsi))
     End Sub
 

@@ -51,6 +51,7 @@ Public Class SqlSmoTests
         Dim lNoServer As New SmoHelper("", "sa", "x", False, "Clinic")
         Assert.Equal(LanguageLib.GetText("SqlSmoLibServernameMissingError", DevTypes.ResourcesType.Errors), Assert.Throws(Of TorriTixException)(Function() lNoServer.ConnectionString).Message)
         Assert.False(lNoUser.TryTestConnection())
+        Assert.Equal("pass;word=1", New SqlClient.SqlConnectionStringBuilder(Helper("pass;word=1").ConnectionString).Password)
     End Sub
 
     <Fact>

@@ -87,8 +87,8 @@ Partial Public Class ChangeLogDataSet
         End If
 
         If pUser.Length > 0 Then
-            Dim k As New UserDataSet
-            strSql += " " & SQL.fAND() & k.tbl_User.TableName & SQL.DOT & k.tbl_User.col_UserNameColumn.ColumnName & SQL.fEQUALS & StdLib.SetApostrof(pUser)
+            Dim lUserDataSet As New UserDataSet
+            strSql += " " & SQL.fAND() & lUserDataSet.tbl_User.TableName & SQL.DOT & lUserDataSet.tbl_User.col_UserNameColumn.ColumnName & SQL.fEQUALS & StdLib.SetApostrof(pUser)
         End If
 
         If pDate.Length > 0 Then
@@ -105,13 +105,13 @@ Partial Public Class ChangeLogDataSet
     Private Sub AddParentTableRows(ByVal pCol_ID As Integer, ByVal pTableName As String)
         Dim sw As New System.Diagnostics.Stopwatch
         sw.Start()
-        Dim FormNameChangeLogTableAdapter As New tbl_ChangeLogTableAdapter
+        Dim lChangeLogAdapter As New tbl_ChangeLogTableAdapter
         Try
-            FormNameChangeLogTableAdapter.FillByRowID(Me.tbl_ChangeLog, pCol_ID, pTableName)
+            lChangeLogAdapter.FillByRowID(Me.tbl_ChangeLog, pCol_ID, pTableName)
             AddToListTable()
         Finally
-            If FormNameChangeLogTableAdapter IsNot Nothing Then
-                CType(FormNameChangeLogTableAdapter, IDisposable).Dispose()
+            If lChangeLogAdapter IsNot Nothing Then
+                CType(lChangeLogAdapter, IDisposable).Dispose()
             End If
         End Try
     End Sub
@@ -278,26 +278,26 @@ Partial Public Class ChangeLogDataSet
 
     Private Function GetTranslatedText(ByVal pIN As String) As String
         Dim t As String
-        Dim Lookup As String = ""
+        Dim lResult As String = ""
 
         If pIN.IndexOf("col_") >= 0 Then
             t = pIN.Substring(pIN.IndexOf("col_") + 4)
-            Lookup = t
+            lResult = t
             t = LookupText("ChangeLogColumnHeader" & t)
             If t.Length > 0 Then
-                Lookup = t
+                lResult = t
             End If
 
         ElseIf pIN.IndexOf("tbl_") >= 0 Then
             t = pIN.Substring(pIN.IndexOf("tbl_") + 4)
-            Lookup = t
+            lResult = t
             t = LookupText("ChangeLogTableHeader" & t)
             If t.Length > 0 Then
-                Lookup = t
+                lResult = t
             End If
         End If
 
-        Return Lookup
+        Return lResult
 
     End Function
 

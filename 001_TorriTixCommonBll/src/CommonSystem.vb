@@ -248,7 +248,7 @@ Public Class CommonSystem
         Dim lEnumList As New List(Of EnumerationValue)
         Dim lStringArray As String()
         Dim lDiskArrayList As ArrayList
-        Dim lDiskArray As String
+        Dim lDiskEntry As String
         lDiskArrayList = StdLib.GetDisk()
         Dim i As Integer = 0
 
@@ -256,8 +256,8 @@ Public Class CommonSystem
             lEnumList.Add(New EnumerationValue(DBNull.Value, ""))
         End If
 
-        For Each lDiskArray In lDiskArrayList
-            lStringArray = lDiskArray.Split(";")
+        For Each lDiskEntry In lDiskArrayList
+            lStringArray = lDiskEntry.Split(";")
             lEnumList.Add(New EnumerationValue(lStringArray(1), lStringArray(0), lStringArray(2)))
             i = i + 1
         Next
@@ -272,7 +272,7 @@ Public Class CommonSystem
     Public Shared Function ConvertDiskSimpleArrayForBinding(Optional ByVal addNullValue As Boolean = True) As List(Of EnumerationValue)
         Dim lEnumList As New List(Of EnumerationValue)
         Dim lDiskArrayList As ArrayList
-        Dim lDiskArray As String
+        Dim lDiskEntry As String
         lDiskArrayList = StdLib.GetDiskSimple()
         Dim i As Integer = 0
 
@@ -280,8 +280,8 @@ Public Class CommonSystem
             lEnumList.Add(New EnumerationValue(DBNull.Value, ""))
         End If
 
-        For Each lDiskArray In lDiskArrayList
-            lEnumList.Add(New EnumerationValue(i, lDiskArray))
+        For Each lDiskEntry In lDiskArrayList
+            lEnumList.Add(New EnumerationValue(i, lDiskEntry))
             i = i + 1
         Next
         Return lEnumList
@@ -936,11 +936,11 @@ Public Class CommonSystem
                 lAddress = lstreamreader.ReadToEnd
             End If
             lResponse.Close()
-            Dim latagvalues As List(Of String) = StringHelper.GetRegexGroupsIfMatch("(<h2 class=""name"">\s+)(.+\s+)(.+)\s+(.+)\s+(.+)", _
+            Dim lNameValues As List(Of String) = StringHelper.GetRegexGroupsIfMatch("(<h2 class=""name"">\s+)(.+\s+)(.+)\s+(.+)\s+(.+)", _
                                                                                      lAddress, 4)
-            If latagvalues.Count = 1 Then
-                Dim latagvalue As String = latagvalues.Item(0)
-                Dim lTagArray As List(Of String) = StringHelper.GetRegexGroupsIfMatch("(.+)( )(.+)", latagvalue, 1, 3)
+            If lNameValues.Count = 1 Then
+                Dim lFullName As String = lNameValues.Item(0)
+                Dim lTagArray As List(Of String) = StringHelper.GetRegexGroupsIfMatch("(.+)( )(.+)", lFullName, 1, 3)
                 lreturnValues.Add(lTagArray.Item(0))
                 lreturnValues.Add(lTagArray.Item(1))
             End If

@@ -228,27 +228,27 @@ Public Class CommonValidate
 
     Public Sub RemoveRule(ByVal pColumnName As String, ByVal pType As RuleType)
         Dim vList = GetList(pColumnName)
-        Dim alist As ArrayList
+        Dim indicesToRemove As ArrayList
 
-        alist = New ArrayList
+        indicesToRemove = New ArrayList
         ' Indices are collected first and removed from the end, so the remaining indices stay
         ' valid during removal. RuleType values other than NotNull, Unique, CharLength, MinValue
         ' and MaxValue remove nothing.
         For i As Integer = 0 To vList.Count - 1
             If pType = RuleType.NotNull And CType(vList(i), ValidateRule).NotNull Then
-                alist.Add(i)
+                indicesToRemove.Add(i)
             ElseIf pType = RuleType.Unique And CType(vList(i), ValidateRule).Unique Then
-                alist.Add(i)
+                indicesToRemove.Add(i)
             ElseIf pType = RuleType.CharLength And CType(vList(i), ValidateRule).CharLength(CharLength.SmallerThan) <> -1 Then
-                alist.Add(i)
+                indicesToRemove.Add(i)
             ElseIf pType = RuleType.MinValue And Not String.IsNullOrEmpty(CType(vList(i), ValidateRule).MinValue(True).ToString) Then
-                alist.Add(i)
+                indicesToRemove.Add(i)
             ElseIf pType = RuleType.MaxValue And Not String.IsNullOrEmpty(CType(vList(i), ValidateRule).MaxValue(True).ToString) Then
-                alist.Add(i)
+                indicesToRemove.Add(i)
             End If
         Next
-        For i As Integer = alist.Count - 1 To 0 Step -1
-            vList.RemoveAt(CInt(alist(i)))
+        For i As Integer = indicesToRemove.Count - 1 To 0 Step -1
+            vList.RemoveAt(CInt(indicesToRemove(i)))
         Next
     End Sub
 
@@ -512,33 +512,33 @@ Public Class CommonValidate
     Public Function Validate(Optional ByVal ValidateArgs As ValueUpdatedEventArgs = Nothing) As Boolean
         Dim aList As ArrayList = New ArrayList
         Dim i As Integer
-        Dim alist1 As ArrayList
-        Dim colRules As ValidateRule
+        Dim columnRules As ArrayList
+        Dim colRule As ValidateRule
         Dim strErrText As String
 
         ' Uses CurrentCol, CurrentValue and CurrentRow as set beforehand. A column with no rules
         ' returns True without touching the row's errors. CurrentRow must be set even when
         ' ValidateArgs is given, because a pass still clears the column error on it.
         If m_Cols.Contains(m_Col) Then
-            alist1 = CType(m_Cols.Item(m_Col), ArrayList)
+            columnRules = CType(m_Cols.Item(m_Col), ArrayList)
         Else
             Return True
         End If
-        If alist1.Count = 0 Then Return True
+        If columnRules.Count = 0 Then Return True
 
         ' Rules run in the order added and stop at the first failure, so each call reports only
         ' one message.
-        For i = 0 To alist1.Count - 1
-            colRules = CType(alist1(i), ValidateRule)
-            If Not CheckRule(colRules) Then
+        For i = 0 To columnRules.Count - 1
+            colRule = CType(columnRules(i), ValidateRule)
+            If Not CheckRule(colRule) Then
                 If ValidateArgs Is Nothing Then
                     strErrText = Nothing
                     ' Unless the rule uses a custom message, ErrMsg is a resource key looked up in
                     ' CommonRes, not display text.
-                    If colRules.IsUsingCustomErrorMessage Then
-                        strErrText = colRules.ErrMsg
+                    If colRule.IsUsingCustomErrorMessage Then
+                        strErrText = colRule.ErrMsg
                     Else
-                        strErrText = LanguageLib.GetText(colRules.ErrMsg, DevTypes.ResourcesType.CommonRes)
+                        strErrText = LanguageLib.GetText(colRule.ErrMsg, DevTypes.ResourcesType.CommonRes)
                     End If
                     SetError(m_Row, m_Col, strErrText)
                     Return False
@@ -546,15 +546,15 @@ Public Class CommonValidate
                     ' With ValidateArgs the row is left untouched, and the failure goes back only
                     ' through the args.
                     ValidateArgs.ValidateStatus = False
-                    If colRules.IsUsingCustomErrorMessage Then
-                        ValidateArgs.ErrorText = colRules.ErrMsg
+                    If colRule.IsUsingCustomErrorMessage Then
+                        ValidateArgs.ErrorText = colRule.ErrMsg
                     Else
-                        ValidateArgs.ErrorText = LanguageLib.GetText(colRules.ErrMsg, DevTypes.ResourcesType.CommonRes)
+                        ValidateArgs.ErrorText = LanguageLib.GetText(colRule.ErrMsg, DevTypes.ResourcesType.CommonRes)
                     End If
                     Return False
                 End If
             End If
-            aList.Add(colRules)
+            aList.Add(colRule)
         Next
 
         ' Clears this column's error, so a corrected value removes an earlier message.

@@ -105,7 +105,7 @@ Public Class CurrentCultureChangedHandler
     HandleComponents(pUserControl, objResources)
   End Sub
 
-  Private Shared Sub HandleDevExpressControlWithRepositoryItem(ByVal pResouces As ComponentResourceManager, ByVal pControl As Control)
+  Private Shared Sub HandleDevExpressControlWithRepositoryItem(ByVal pResources As ComponentResourceManager, ByVal pControl As Control)
     Dim repositoryItem As RepositoryItem = Nothing
 
     If TypeOf pControl Is CheckEdit Then
@@ -118,10 +118,10 @@ Public Class CurrentCultureChangedHandler
     End If
 
     If repositoryItem IsNot Nothing Then
-      ApplyStringPropertyIfExists(pResouces, repositoryItem, pControl.Name & ".Properties", "Caption")
-      ApplyStringPropertyIfExists(pResouces, repositoryItem, pControl.Name & ".Properties", "Text")
-      ApplyStringPropertyIfExists(pResouces, repositoryItem, pControl.Name & ".Properties", "Hint")
-      ApplyStringPropertyIfExists(pResouces, repositoryItem, pControl.Name & ".Properties", "ToolTip")
+      ApplyStringPropertyIfExists(pResources, repositoryItem, pControl.Name & ".Properties", "Caption")
+      ApplyStringPropertyIfExists(pResources, repositoryItem, pControl.Name & ".Properties", "Text")
+      ApplyStringPropertyIfExists(pResources, repositoryItem, pControl.Name & ".Properties", "Hint")
+      ApplyStringPropertyIfExists(pResources, repositoryItem, pControl.Name & ".Properties", "ToolTip")
     End If
   End Sub
 

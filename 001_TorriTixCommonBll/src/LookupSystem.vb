@@ -1344,36 +1344,36 @@ Public Class LookupSystem
                 For i As Integer = 0 To t.Length - 1
                     Dim c As String = t.Substring(i, 1)
                     If c = "1" Then
-                        Dim vv As Nullable(Of DevTypes.SmsWeekDays) = Nothing
+                        Dim lDay As Nullable(Of DevTypes.SmsWeekDays) = Nothing
                         Select Case i
                             Case 0
-                                vv = DevTypes.SmsWeekDays.Monday
+                                lDay = DevTypes.SmsWeekDays.Monday
                             Case 1
-                                vv = DevTypes.SmsWeekDays.Tuesday
+                                lDay = DevTypes.SmsWeekDays.Tuesday
                             Case 2
-                                vv = DevTypes.SmsWeekDays.WednesDay
+                                lDay = DevTypes.SmsWeekDays.WednesDay
                             Case 3
-                                vv = DevTypes.SmsWeekDays.Thursday
+                                lDay = DevTypes.SmsWeekDays.Thursday
                             Case 4
-                                vv = DevTypes.SmsWeekDays.Friday
+                                lDay = DevTypes.SmsWeekDays.Friday
                             Case 5
-                                vv = DevTypes.SmsWeekDays.Saturday
+                                lDay = DevTypes.SmsWeekDays.Saturday
                             Case 6
-                                vv = DevTypes.SmsWeekDays.Sunday
+                                lDay = DevTypes.SmsWeekDays.Sunday
                         End Select
-                        If vv.HasValue Then
+                        If lDay.HasValue Then
                             If v.HasValue Then
                                 ' Adding flags gives the same result as a bitwise Or only because
                                 ' each weekday is added at most once per pass. The setter reads
                                 ' the same flags back with And, one bit per day.
-                                Dim s As Nullable(Of Integer) = v + vv
+                                Dim s As Nullable(Of Integer) = v + lDay
                                 If s.HasValue Then
                                     v = CType(s.Value, DevTypes.SmsWeekDays)
                                 End If
                             Else
                                 ' The first day found starts the set, since adding to a Nullable
                                 ' without a value would yield Nothing.
-                                v = vv
+                                v = lDay
                             End If
                         End If
                     End If

@@ -270,16 +270,16 @@ Public Class PrintReportParameter
   Public Shared Function SendEmailParameter(pCallingForm As System.Windows.Forms.Form, pReport As TorriTixReport, pOpenType As OpenReportType, pReceiverAddressInfo As EmailAddressInfoCollection(Of EmailAddressInfo), pSenderAddress As Net.Mail.MailAddress, pSubject As String, pBody As String, pReportAttachmentName As String, pReportParameter As ReportParameter) As PrintReportParameter
     ' Email parameters get no printer name and no copy count, so PrinterName stays String.Empty
     ' and NumberOfCopies stays 0.
-    Dim lEmailAddressInfos As New PrintReportParameter(pCallingForm, pReport, pOpenType, pReportParameter)
+    Dim lParameter As New PrintReportParameter(pCallingForm, pReport, pOpenType, pReportParameter)
     ' The receivers are copied into this instance's own collection rather than keeping the
     ' caller's collection object, so later changes to the caller's collection are not seen here.
-    lEmailAddressInfos.m_EmailReceiverAddress.AddRange(pReceiverAddressInfo)
-    lEmailAddressInfos.m_EmailSenderAddress = pSenderAddress
-    lEmailAddressInfos.m_EmailSubject = pSubject
-    lEmailAddressInfos.m_EmailBody = pBody
-    lEmailAddressInfos.m_EmailReportAttachmentName = pReportAttachmentName
+    lParameter.m_EmailReceiverAddress.AddRange(pReceiverAddressInfo)
+    lParameter.m_EmailSenderAddress = pSenderAddress
+    lParameter.m_EmailSubject = pSubject
+    lParameter.m_EmailBody = pBody
+    lParameter.m_EmailReportAttachmentName = pReportAttachmentName
 
-    Return lEmailAddressInfos
+    Return lParameter
   End Function
   ''' <summary>
   ''' Wraps the single receiver in a new collection and uses the collection overload, so both

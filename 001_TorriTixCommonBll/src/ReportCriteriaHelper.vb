@@ -34,7 +34,7 @@ Public Class ReportCriteriaHelper
 
     Public Sub AddDateCriteria(ByVal pComparation As String, ByVal pDate1 As Object, ByVal pDate2 As Object)
 
-        Dim formattedCrierium As String = String.Empty
+        Dim formattedCriterion As String = String.Empty
 
         ' pComparation must be a numeric string, or CInt throws. An unknown operator or a
         ' missing date still adds an empty entry, which shows as an empty item between
@@ -44,59 +44,59 @@ Public Class ReportCriteriaHelper
                 ' Only Nothing counts as absent. A DBNull value reaches CDate, which throws.
                 If pDate1 IsNot Nothing Then
                     ' ToShortDateString follows the current culture.
-                    formattedCrierium = LanguageLib.GetGlossaryResText(GlossaryResKeys.Date) & " = " & CDate(pDate1).ToShortDateString
+                    formattedCriterion = LanguageLib.GetGlossaryResText(GlossaryResKeys.Date) & " = " & CDate(pDate1).ToShortDateString
                 End If
 
             Case LookupSystem.ComparativeOperatorsInDatabaseIntValues.LowerThan
                 If pDate1 IsNot Nothing Then
-                    formattedCrierium = LanguageLib.GetGlossaryResText(GlossaryResKeys.Date) & " < " & CDate(pDate1).ToShortDateString
+                    formattedCriterion = LanguageLib.GetGlossaryResText(GlossaryResKeys.Date) & " < " & CDate(pDate1).ToShortDateString
                 End If
 
             Case LookupSystem.ComparativeOperatorsInDatabaseIntValues.GreaterThan
                 If pDate1 IsNot Nothing Then
-                    formattedCrierium = LanguageLib.GetGlossaryResText(GlossaryResKeys.Date) & " > " & CDate(pDate1).ToShortDateString
+                    formattedCriterion = LanguageLib.GetGlossaryResText(GlossaryResKeys.Date) & " > " & CDate(pDate1).ToShortDateString
                 End If
 
             ' Between needs both dates; with only one, just the empty entry is added.
             Case LookupSystem.ComparativeOperatorsInDatabaseIntValues.Between
                 If pDate1 IsNot Nothing AndAlso pDate2 IsNot Nothing Then
-                    formattedCrierium = LanguageLib.GetGlossaryResText(GlossaryResKeys.Date) & " " & LanguageLib.GetGlossaryResText(GlossaryResKeys.Between) & " " & CDate(pDate1).ToShortDateString & " " & LanguageLib.GetGlossaryResText(GlossaryResKeys._And) & " " & CDate(pDate2).ToShortDateString
+                    formattedCriterion = LanguageLib.GetGlossaryResText(GlossaryResKeys.Date) & " " & LanguageLib.GetGlossaryResText(GlossaryResKeys.Between) & " " & CDate(pDate1).ToShortDateString & " " & LanguageLib.GetGlossaryResText(GlossaryResKeys._And) & " " & CDate(pDate2).ToShortDateString
                 End If
 
         End Select
 
-        Me.AddCriteria(formattedCrierium)
+        Me.AddCriteria(formattedCriterion)
     End Sub
 
     Public Sub AddTimeCriteria(ByVal pComparation As String, ByVal pTime1 As Object, ByVal pTime2 As Object)
 
-        Dim formattedCrierium As String = String.Empty
+        Dim formattedCriterion As String = String.Empty
 
         Select Case CInt(pComparation)
             Case LookupSystem.ComparativeOperatorsInDatabaseIntValues.Equal
                 If pTime1 IsNot Nothing Then
                     ' Only the time of day is shown, as in 14:30:00; the date part is dropped.
-                    formattedCrierium = LanguageLib.GetGlossaryResText(GlossaryResKeys.Time) & " = " & CDate(pTime1).TimeOfDay.ToString
+                    formattedCriterion = LanguageLib.GetGlossaryResText(GlossaryResKeys.Time) & " = " & CDate(pTime1).TimeOfDay.ToString
                 End If
 
             Case LookupSystem.ComparativeOperatorsInDatabaseIntValues.LowerThan
                 If pTime1 IsNot Nothing Then
-                    formattedCrierium = LanguageLib.GetGlossaryResText(GlossaryResKeys.Time) & " < " & CDate(pTime1).TimeOfDay.ToString
+                    formattedCriterion = LanguageLib.GetGlossaryResText(GlossaryResKeys.Time) & " < " & CDate(pTime1).TimeOfDay.ToString
                 End If
 
             Case LookupSystem.ComparativeOperatorsInDatabaseIntValues.GreaterThan
                 If pTime1 IsNot Nothing Then
-                    formattedCrierium = LanguageLib.GetGlossaryResText(GlossaryResKeys.Time) & " > " & CDate(pTime1).TimeOfDay.ToString
+                    formattedCriterion = LanguageLib.GetGlossaryResText(GlossaryResKeys.Time) & " > " & CDate(pTime1).TimeOfDay.ToString
                 End If
 
             Case LookupSystem.ComparativeOperatorsInDatabaseIntValues.Between
                 If pTime1 IsNot Nothing AndAlso pTime2 IsNot Nothing Then
-                    formattedCrierium &= LanguageLib.GetGlossaryResText(GlossaryResKeys.Time) & " " & LanguageLib.GetGlossaryResText(GlossaryResKeys.Between) & " " & CDate(pTime1).TimeOfDay.ToString & " " & LanguageLib.GetGlossaryResText(GlossaryResKeys._And) & " " & CDate(pTime2).TimeOfDay.ToString
+                    formattedCriterion &= LanguageLib.GetGlossaryResText(GlossaryResKeys.Time) & " " & LanguageLib.GetGlossaryResText(GlossaryResKeys.Between) & " " & CDate(pTime1).TimeOfDay.ToString & " " & LanguageLib.GetGlossaryResText(GlossaryResKeys._And) & " " & CDate(pTime2).TimeOfDay.ToString
                 End If
 
         End Select
 
-        Me.AddCriteria(formattedCrierium)
+        Me.AddCriteria(formattedCriterion)
     End Sub
 
     ''' <summary>

@@ -2,11 +2,11 @@ Public Class TaskDescriptionChangedEventArgs
     Inherits System.EventArgs
 
     Private m_TaskDescription As String
-    Private m_RealtiveProgress As Double
+    Private m_RelativeProgress As Double
 
     Public ReadOnly Property RelativeProgress() As Double
         Get
-            Return m_RealtiveProgress
+            Return m_RelativeProgress
         End Get
     End Property
 
@@ -31,6 +31,6 @@ Public Class TaskDescriptionChangedEventArgs
     ''' </summary>
     Public Sub New(ByVal pTaskDescription As String, ByVal pRelativeProgress As Double)
         Me.New(pTaskDescription)
-        Me.m_RealtiveProgress = pRelativeProgress
+        Me.m_RelativeProgress = pRelativeProgress
     End Sub
 End Class

@@ -57,8 +57,8 @@ Public Class TorriTixXtraGridHelper
             ' Cursor.Position is in screen coordinates and CalcHitInfo needs grid client
             ' coordinates. When the double-click misses every row, the handle passed on is not
             ' a data row, so subscribers must check it.
-            Dim rh As Integer = Me.getClickedRow(view, m_GridControl.PointToClient(Cursor.Position))
-            DoDoubleClickRow(view, rh, view.FocusedColumn)
+            Dim rowHandle As Integer = Me.getClickedRow(view, m_GridControl.PointToClient(Cursor.Position))
+            DoDoubleClickRow(view, rowHandle, view.FocusedColumn)
         Catch ex As Exception
             Throw
         End Try

@@ -659,7 +659,7 @@ Public Class TorritixDataBindingHelper
         ' are skipped. For example, a new TBL_DIAGNOSIS row with only col_ID and col_ISTERMINAL
         ' filled counts as empty. A record that is not new always gives False.
         Dim value As Boolean = False
-        Dim tmp As String = ""
+        Dim upperColumnName As String = ""
 
         If IsNewRecord() Then
 
@@ -669,19 +669,19 @@ Public Class TorritixDataBindingHelper
 
                 ' Column names are compared in upper case, so the checks below are not
                 ' case-sensitive.
-                tmp = col.ColumnName.ToUpper
+                upperColumnName = col.ColumnName.ToUpper
 
-                If tmp.Equals("COL_ID") Then
-                ElseIf tmp.Equals("COL_PVREFID") Then
+                If upperColumnName.Equals("COL_ID") Then
+                ElseIf upperColumnName.Equals("COL_PVREFID") Then
                     '2012-02-06 Added to handle newly created tables where PVREF is no longer in use
-                ElseIf tmp.Equals("COL_REFID") Then
-                ElseIf tmp.Equals("COL_PVREF") Then
+                ElseIf upperColumnName.Equals("COL_REFID") Then
+                ElseIf upperColumnName.Equals("COL_PVREF") Then
 
-                ElseIf tmp.Equals("COL_COLID") Then
+                ElseIf upperColumnName.Equals("COL_COLID") Then
                     'RiskNr. 291 flytta ut hårdkodad text
-                ElseIf tmp.Equals("COL_LANGUAGECODE") Then
-                ElseIf tmp.Equals("COL_USERID") Then
-                ElseIf Not LegalColumns(tmp) Then
+                ElseIf upperColumnName.Equals("COL_LANGUAGECODE") Then
+                ElseIf upperColumnName.Equals("COL_USERID") Then
+                ElseIf Not LegalColumns(upperColumnName) Then
                     If Not m_LastDataRow.IsNull(col.ColumnName) Then
                         Return False
                     End If
@@ -1410,10 +1410,10 @@ Public Class TorritixDataBindingHelper
                     ' True to have that handle focused again after it reloads the data; for
                     ' example, a new row at handle 7 is focused again after the refresh.
                     lastRow = m_XGridView.FocusedRowHandle
-                    Dim bla As New ValueUpdatedEventArgs(Nothing)
-                    bla.ReturnValue = False
-                    RaiseEvent RefreshData(Me, bla)
-                    If bla.ReturnValue Then
+                    Dim refreshArgs As New ValueUpdatedEventArgs(Nothing)
+                    refreshArgs.ReturnValue = False
+                    RaiseEvent RefreshData(Me, refreshArgs)
+                    If refreshArgs.ReturnValue Then
                         m_XGridView.FocusedRowHandle = lastRow
                     End If
                 End If

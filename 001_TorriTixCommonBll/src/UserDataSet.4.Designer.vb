@@ -29,9 +29,9 @@ Partial Public Class UserDataSet
             End If
         End Function
         
-        Private Sub CheckUnique(ByVal pAcocuntClientId As Integer, ByVal pDepartmentID As Integer, ByVal pRefUserId As Integer, ByVal row As tbl_UserAccountClientRow)
+        Private Sub CheckUnique(ByVal pAccountClientId As Integer, ByVal pDepartmentID As Integer, ByVal pRefUserId As Integer, ByVal row As tbl_UserAccountClientRow)
             Dim dataSet As UserDataSet = New UserDataSet()
-            Dim isDuplicated As Boolean = dataSet.CheckDuplicate(pAcocuntClientId, pDepartmentID, pRefUserId)
+            Dim isDuplicated As Boolean = dataSet.CheckDuplicate(pAccountClientId, pDepartmentID, pRefUserId)
             If isDuplicated Then
                 CommonValidate.SetRowError(row, col_DepartmentIDColumn.ColumnName, LanguageLib.GetText("UniqueUserPerDepartment", DevTypes.ResourcesType.Text))
                 CommonValidate.SetRowError(row, col_RefUserIDColumn.ColumnName, LanguageLib.GetText("UniqueUserPerDepartment", DevTypes.ResourcesType.Text))

@@ -83,12 +83,12 @@ Partial Public Class UserRoleDataSet
 
         Private m_SuspendValidation As Boolean = False
         Private m_Validator As CommonValidate
-        Private m_UseRoleNameID As Integer
+        Private m_UserRoleNameID As Integer
         ''' <summary>
         ''' Call this before rows are added; until then new rows get 0.
         ''' </summary>
         Public Sub SetUserRoleNameID(ByVal vUserRoleNameID As Integer)
-            m_UseRoleNameID = vUserRoleNameID
+            m_UserRoleNameID = vUserRoleNameID
         End Sub
 
         Sub XtraGrid_ColumnChange(ByVal columnName As String, ByVal valueToValidate As Object, ByVal row As DataRow, ByVal valueArg As ValueUpdatedEventArgs) Implements IXtraGridValidate.XtraGrid_ColumnChange
@@ -103,7 +103,7 @@ Partial Public Class UserRoleDataSet
         Public Sub UserRoleNewRow(ByVal sender As Object, ByVal e As System.Data.DataTableNewRowEventArgs) Handles Me.TableNewRow
 
             'Agregamos uno nuevo los datos de la columna de 
-            e.Row.Item(col_UserRoleNameIDColumn) = m_UseRoleNameID
+            e.Row.Item(col_UserRoleNameIDColumn) = m_UserRoleNameID
 
         End Sub
 

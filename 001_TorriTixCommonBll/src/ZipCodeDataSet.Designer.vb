@@ -288,10 +288,10 @@ Public Class ZipCodeDataSet
             If pTransaction IsNot Nothing Then
                 Adapter.JoinTransaction(pTransaction)
             End If
-            Dim tableCuty As tbl_ZipCodeDataTable = Adapter.GetDataByZipCodeID(pId)
+            Dim zipCodeTable As tbl_ZipCodeDataTable = Adapter.GetDataByZipCodeID(pId)
 
-            If tableCuty IsNot Nothing AndAlso tableCuty.Rows.Count > 0 Then
-                Return tableCuty(0)
+            If zipCodeTable IsNot Nothing AndAlso zipCodeTable.Rows.Count > 0 Then
+                Return zipCodeTable(0)
             End If
             Return Nothing
         End Using

@@ -111,7 +111,7 @@ Partial Public Class ChangeLogDataSet
             AddToListTable()
         Finally
             If lChangeLogAdapter IsNot Nothing Then
-                CType(lChangeLogAdapter, IDisposable).Dispose()
+                lChangeLogAdapter.Dispose()
             End If
         End Try
     End Sub

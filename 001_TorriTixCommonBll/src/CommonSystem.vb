@@ -119,25 +119,21 @@ Public Class CommonSystem
     ''' Get the name for The key invoice Fee
     ''' </summary>
     Public Shared Function GetInvoiceFee() As String
-        Dim lInvoiceFee As String = "InvoiceFee"
-        lInvoiceFee = LanguageLib.GetText("InvoiceFee", DevTypes.ResourcesType.Other)
-        Return lInvoiceFee
+        Return LanguageLib.GetText("InvoiceFee", DevTypes.ResourcesType.Other)
     End Function
 
     ''' <summary>
     ''' Get the name for The key invoice fee tax
     ''' </summary>
     Public Shared Function GetInvoiceFeeTax() As String
-        Dim lInvoiceFeeTax As String = "InvoiceFeeTax"
-        Return lInvoiceFeeTax
+        Return "InvoiceFeeTax"
     End Function
 
     ''' <summary>
     ''' Get the name for The key Obliterated
     ''' </summary>
     Public Shared Function GetObliterated() As String
-        Dim lObliterated As String = "Obliterated"
-        Return lObliterated
+        Return "Obliterated"
     End Function
 
     ''' <summary>

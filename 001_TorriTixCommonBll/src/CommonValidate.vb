@@ -608,28 +608,19 @@ Public Class CommonValidate
     (ByVal myEdit As Boolean, ByVal myLastDataRow As DataRow, ByVal myDelete As Boolean) _
       As Boolean
 
-        Dim vIsDirty As Boolean = False
-        Dim myEdit2 As Boolean
-        Dim myLastDataRow2 As DataRow
-        Dim myDelete2 As Boolean
-        myEdit2 = myEdit
-        myLastDataRow2 = myLastDataRow
-        myDelete2 = myDelete
-
-
         ' A missing row is never dirty, even when myEdit or myDelete is True. Otherwise an Added,
         ' Modified or Deleted row, or either flag, makes it dirty.
-        If Not myLastDataRow2 Is Nothing Then
-            If myLastDataRow2.RowState = DataRowState.Modified Or _
-            myLastDataRow2.RowState = DataRowState.Added Or _
-             myLastDataRow2.RowState = DataRowState.Deleted Or myDelete2 Then
+        If Not myLastDataRow Is Nothing Then
+            If myLastDataRow.RowState = DataRowState.Modified Or _
+            myLastDataRow.RowState = DataRowState.Added Or _
+             myLastDataRow.RowState = DataRowState.Deleted Or myDelete Then
                 Return True
             Else
-                If myEdit2 Then Return True
+                If myEdit Then Return True
             End If
         End If
 
-        Return vIsDirty
+        Return False
     End Function
 
     Public Shared Function HasError(ByVal myDataSet As DataSet) As Boolean

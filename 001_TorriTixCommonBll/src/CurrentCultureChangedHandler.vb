@@ -43,9 +43,9 @@ Public Class CurrentCultureChangedHandler
   ''' </summary>
   Private Shared Sub HandleComponents(ByVal pParent As Object, ByVal pResources As ComponentResourceManager)
     Dim components As IContainer = Nothing
-    Dim members As MemberInfo() = pParent.GetType().GetMember("components", CType((BindingFlags.NonPublic Or BindingFlags.Instance), Reflection.BindingFlags))
+    Dim members As MemberInfo() = pParent.GetType().GetMember("components", BindingFlags.NonPublic Or BindingFlags.Instance)
     If members.Length > 0 Then
-      Dim valueFromContainer As Object = pParent.GetType().InvokeMember("components", CType((BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.GetField), Reflection.BindingFlags), Nothing, pParent, Nothing)
+      Dim valueFromContainer As Object = pParent.GetType().InvokeMember("components", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.GetField, Nothing, pParent, Nothing)
       If TypeOf valueFromContainer Is IContainer Then
         components = valueFromContainer
       End If
@@ -233,7 +233,7 @@ Public Class CurrentCultureChangedHandler
       If String.IsNullOrEmpty(localizedText) = False Then
         Dim propertyInfo As PropertyInfo = pObject.GetType().GetProperty(pPropertyName)
         If propertyInfo IsNot Nothing Then
-          propertyInfo.SetValue(pObject, CObj(localizedText), Nothing)
+          propertyInfo.SetValue(pObject, localizedText, Nothing)
         End If
       End If
     Catch ex As System.Exception

@@ -62,8 +62,7 @@ Partial Public Class LanguageLib
   End Function
 
   Public Shared Function Translate(text As String, countryCode As String) As String
-    Dim returnString As String = ""
-    Return returnString
+    Return ""
 
   End Function
 
@@ -86,11 +85,7 @@ Partial Public Class LanguageLib
 
 #Region "ShowInput"
   Public Shared Function ShowInput(ByVal text As String, ByVal appName As String, ByVal ParamArray prmValue() As String) As String
-    Dim str As String = ""
-    Dim str2 As String = ""
-    str2 = InsertParameter(text, prmValue)
-    str = InputBox(str2, appName)
-    Return str
+    Return InputBox(InsertParameter(text, prmValue), appName)
   End Function
 
 
@@ -98,27 +93,19 @@ Partial Public Class LanguageLib
 
 #Region "ShowConfirm"
   Public Shared Function ShowConfirm(ByVal text As String, ByVal icon As MessageBoxIcon, ByVal appName As String, ByVal ParamArray prmValue() As String) As DialogResult
-    Dim str As DialogResult
-    str = Confirm(text, icon, appName, MessageBoxDefaultButton.Button1, prmValue)
-    Return str
+    Return Confirm(text, icon, appName, MessageBoxDefaultButton.Button1, prmValue)
   End Function
 
   Public Shared Function ShowConfirm(ByVal text As String, ByVal appName As String, ByVal ParamArray prmValue() As String) As DialogResult
-    Dim str As DialogResult
-    str = Confirm(text, MessageBoxIcon.Question, appName, MessageBoxDefaultButton.Button1, prmValue)
-    Return str
+    Return Confirm(text, MessageBoxIcon.Question, appName, MessageBoxDefaultButton.Button1, prmValue)
   End Function
 
   Public Shared Function ShowConfirm(ByVal text As String, ByVal icon As MessageBoxIcon, ByVal appName As String, ByVal defaultButton As MessageBoxDefaultButton, ByVal ParamArray prmValue() As String) As DialogResult
-    Dim str As DialogResult
-    str = Confirm(text, icon, appName, defaultButton, prmValue)
-    Return str
+    Return Confirm(text, icon, appName, defaultButton, prmValue)
   End Function
 
   Public Shared Function ShowConfirm(ByVal text As String, ByVal appName As String, ByVal defaultButton As MessageBoxDefaultButton, ByVal ParamArray prmValue() As String) As DialogResult
-    Dim str As DialogResult
-    str = Confirm(text, MessageBoxIcon.Question, appName, defaultButton, prmValue)
-    Return str
+    Return Confirm(text, MessageBoxIcon.Question, appName, defaultButton, prmValue)
   End Function
 
   Private Shared Function Confirm(ByVal text As String, ByVal icon As MessageBoxIcon, ByVal appName As String, ByVal defaultButton As MessageBoxDefaultButton, ByVal ParamArray prmValue() As String) As DialogResult

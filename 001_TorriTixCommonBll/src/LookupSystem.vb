@@ -1574,16 +1574,11 @@ Public Class LookupSystem
     ''' The field is inserted unquoted and unescaped, so it must be a column name or "*".
     ''' </summary>
     Private Shared Function GetSelect(ByVal [field] As String) As String
-        Dim scSQL As String = CSQL_SELECT
-        scSQL = scSQL.Replace(CFIELD, [field])
-        Return scSQL
+        Return CSQL_SELECT.Replace(CFIELD, [field])
     End Function
 
     Private Shared Function GetUpdateSql(ByVal [field] As String, ByVal value As String) As String
-        Dim scSQL As String = CSQL_UPDATE
-        scSQL = scSQL.Replace(CFIELD, [field])
-        scSQL = scSQL.Replace(CVALUE, value)
-        Return scSQL
+        Return CSQL_UPDATE.Replace(CFIELD, [field]).Replace(CVALUE, value)
     End Function
 
     ''' <summary>

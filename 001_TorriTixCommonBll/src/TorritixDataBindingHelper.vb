@@ -510,10 +510,7 @@ Public Class TorritixDataBindingHelper
         If Not bs.DataMember.Substring(0, 2) = "FK" Then
             Return bs.DataMember
         Else
-            Dim drel As DataRelation = ds.Relations(bs.DataMember)
-            Dim chrtbl As String = drel.ChildTable.TableName
-            drel = Nothing
-            Return chrtbl
+            Return ds.Relations(bs.DataMember).ChildTable.TableName
         End If
 
 
@@ -995,7 +992,7 @@ Public Class TorritixDataBindingHelper
                 For i = aSelected.Length - 1 To 0 Step -1
 
                     Try
-                        m_LastDataRow = CType(CType(m_XGridView.GetRow(aSelected(i)), DataRowView).Row, DataRow)
+                        m_LastDataRow = CType(m_XGridView.GetRow(aSelected(i)), DataRowView).Row
 
                         ' RiskNr. 4403
                         Dim delID As Integer = 0

@@ -297,18 +297,18 @@ Public Class EnterKeyHelper
                         m_SkipThisControlName = ""
                         Exit Sub
                     Else
-                        Dim tmopGrid As DevExpress.XtraGrid.GridControl = CType(sender, DevExpress.XtraGrid.GridControl)
-                        Dim ViewX As DevExpress.XtraGrid.Views.Grid.GridView = CType(tmopGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+                        Dim lGrid As DevExpress.XtraGrid.GridControl = CType(sender, DevExpress.XtraGrid.GridControl)
+                        Dim lView As DevExpress.XtraGrid.Views.Grid.GridView = CType(lGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
 
-                        ViewX.OptionsSelection.EnableAppearanceFocusedCell = True
-                        ViewX.OptionsNavigation.EnterMoveNextColumn = True
-                        ViewX.OptionsNavigation.UseTabKey = True
-                        ViewX.OptionsSelection.EnableAppearanceFocusedRow = False
-                        ViewX.Appearance.FocusedCell.BackColor = m_EnterColor
+                        lView.OptionsSelection.EnableAppearanceFocusedCell = True
+                        lView.OptionsNavigation.EnterMoveNextColumn = True
+                        lView.OptionsNavigation.UseTabKey = True
+                        lView.OptionsSelection.EnableAppearanceFocusedRow = False
+                        lView.Appearance.FocusedCell.BackColor = m_EnterColor
                         ' Removing first keeps a single subscription even though the grid is
                         ' entered many times.
-                        RemoveHandler ViewX.KeyDown, AddressOf XtraGridView_KeyDown
-                        AddHandler ViewX.KeyDown, AddressOf XtraGridView_KeyDown
+                        RemoveHandler lView.KeyDown, AddressOf XtraGridView_KeyDown
+                        AddHandler lView.KeyDown, AddressOf XtraGridView_KeyDown
                         Exit Sub
                     End If
                 End If
@@ -390,10 +390,10 @@ Public Class EnterKeyHelper
         Next
     End Sub
 
-    Private Sub LoopControlCollection(ByVal pCtrl As Control, ByRef pFirtsControl As Control)
+    Private Sub LoopControlCollection(ByVal pCtrl As Control, ByRef pFirstControl As Control)
         If IsDevExpress(pCtrl) Then
 
-            If pFirtsControl Is Nothing Then pFirtsControl = pCtrl
+            If pFirstControl Is Nothing Then pFirstControl = pCtrl
 
             Dim vProps As TextExtendedProperties = addPropertyValue(pCtrl, True)
             vProps.EnterIdx = pCtrl.TabIndex
@@ -421,7 +421,7 @@ Public Class EnterKeyHelper
         ' table.
         If Not TypeOf (pCtrl) Is DevExpress.XtraGrid.GridControl Then
             For Each ctrl As Control In pCtrl.Controls
-                LoopControlCollection(ctrl, pFirtsControl)
+                LoopControlCollection(ctrl, pFirstControl)
             Next
         End If
     End Sub
@@ -436,19 +436,19 @@ Public Class EnterKeyHelper
         ' inside the grid is left to EnterMoveNextColumn.
         If e.KeyCode = Keys.Tab Then
             If e.Shift Then
-                If Me.IsFirstCellInGrid(CType(xGrid, DevExpress.XtraGrid.Views.Grid.GridView)) Then
+                If Me.IsFirstCellInGrid(xGrid) Then
                     e.Handled = True
-                    ValidateKey(CType(sender, GridView).GridControl)
+                    ValidateKey(xGrid.GridControl)
                 End If
             Else
                 Me.m_vShift = False
-                If Me.IsLastCellInGrid(CType(xGrid, DevExpress.XtraGrid.Views.Grid.GridView)) Then
-                    CType(sender, GridView).CloseEditor()
+                If Me.IsLastCellInGrid(xGrid) Then
+                    xGrid.CloseEditor()
                     ' Tab is released from the grid so that it can leave. tbEnter turns UseTabKey
                     ' back on when the grid is entered again.
-                    CType(sender, GridView).OptionsNavigation.UseTabKey = False
+                    xGrid.OptionsNavigation.UseTabKey = False
                     e.Handled = True
-                    ValidateKey(CType(sender, GridView).GridControl)
+                    ValidateKey(xGrid.GridControl)
                 End If
             End If
         End If
@@ -473,7 +473,6 @@ Public Class EnterKeyHelper
     End Function
 
     Private Function IsLastCellInGrid(ByVal pGView As DevExpress.XtraGrid.Views.Grid.GridView) As Boolean
-        Dim rowIdx As Integer = 0
         Dim maxIdx As Integer = -1
         Dim columnHasValue As Boolean = False
 
@@ -609,14 +608,13 @@ Public Class EnterKeyHelper
         If m_isEnabled Then
             Try
 
-                If e.KeyChar = ChrW(13) Then
+                If e.KeyChar = ControlChars.Cr Then
                     Dim ctrl As Control = CType(sender, Control)
 
                     ' Enter inside grids is left to the grid's own navigation.
                     If TypeOf (ctrl) Is DataGridView Or TypeOf (ctrl) Is DevExpress.XtraGrid.GridControl Then
                         Exit Sub
                     Else
-                        Dim msgstr As String
 
                         If TypeOf (ctrl) Is TaldaVo Then
                             Dim cmbB As TaldaVo = CType(ctrl, TaldaVo)
@@ -624,7 +622,7 @@ Public Class EnterKeyHelper
                             m_SelectedTaldaVo = cmbB
                         End If
 
-                        msgstr = ValidateKey(ctrl, e)
+                        ValidateKey(ctrl, e)
                         ' Marking the key as handled stops the editor from receiving the Enter
                         ' character.
                         e.Handled = True
@@ -674,7 +672,7 @@ Public Class EnterKeyHelper
 
         Dim txtprop As TextExtendedProperties = CType(htTextProps(ctrl), TextExtendedProperties)
         Dim ctrlNext As Control
-        Dim m_vCount As Long
+        Dim lCount As Long
         Dim ldir As Integer
         Dim vPos, vNewPos As Long
         Dim lMax As Integer
@@ -728,8 +726,8 @@ Public Class EnterKeyHelper
             ' The scan runs from two steps away up to the end of the range and never wraps. The
             ' step after the neighbour is skipped by starting at vNewPos. Gaps in the numbering
             ' are passed over because missing keys give Nothing.
-            For m_vCount = vNewPos To lMax Step ldir
-                newCtrl = CType(htControls("E" & m_vCount), Control)
+            For lCount = vNewPos To lMax Step ldir
+                newCtrl = CType(htControls("E" & lCount), Control)
                 If Me.ControlCanGetFocus(newCtrl) Then
                     newCtrl.Focus()
 
@@ -759,33 +757,33 @@ Public Class EnterKeyHelper
     Private Function MoveFocusUserCtrl(ByVal ctrl As Control, ByVal e As System.Windows.Forms.KeyPressEventArgs) As String
         Dim txtprop As TextExtendedProperties = CType(m_htTextPropsUserCtrl(ctrl), TextExtendedProperties)
         Dim newctrl As Control
-        Dim m_vDir As Integer
-        Dim m_vCountPos As Long = txtprop.EnterIdx
+        Dim lDir As Integer
+        Dim lPos As Long = txtprop.EnterIdx
 
         If m_vShift Then
-            m_vDir = -1
+            lDir = -1
         Else
-            m_vDir = 1
+            lDir = 1
         End If
 
         ' At the inner ends, focus leaves to the outer control with index m_IndexUserCtrl plus or
         ' minus 1. No disabled controls are skipped there. The flag is cleared first so the next
         ' Enter uses the outer table.
-        If m_vCountPos = Me.m_MaxIdxUserCtrl And m_vDir = 1 Then
+        If lPos = Me.m_MaxIdxUserCtrl And lDir = 1 Then
             m_FocusInUserCtrl = False
-            newctrl = CType(htControls("E" & CType(m_IndexUserCtrl + 1, String)), Control)
+            newctrl = CType(htControls("E" & (m_IndexUserCtrl + 1)), Control)
             If Not newctrl Is Nothing Then newctrl.Focus()
             Return String.Empty
-        ElseIf m_vCountPos = Me.m_MinIdxUserCtrl And m_vDir = -1 Then
+        ElseIf lPos = Me.m_MinIdxUserCtrl And lDir = -1 Then
             m_FocusInUserCtrl = False
-            newctrl = CType(htControls("E" & CType(m_IndexUserCtrl - 1, String)), Control)
+            newctrl = CType(htControls("E" & (m_IndexUserCtrl - 1)), Control)
             If Not newctrl Is Nothing Then newctrl.Focus()
             Return String.Empty
         End If
 
         ' Inner moves go exactly one TabIndex at a time. If no control holds that index, focus
         ' stays where it is.
-        newctrl = CType(m_htControlsUserCtrl("E" & CType(m_vCountPos + m_vDir, String)), Control)
+        newctrl = CType(m_htControlsUserCtrl("E" & (lPos + lDir)), Control)
         If Not newctrl Is Nothing Then newctrl.Focus()
         Return String.Empty
     End Function

@@ -240,16 +240,16 @@ Public Class CryptHelper
 
    Public Shared Function PviRijndaelDecrypt(ByVal vText As String) As String
       Dim Rijndael As New System.Security.Cryptography.RijndaelManaged
-      Dim EncryptorTransform As ICryptoTransform = Rijndael.CreateDecryptor(_RijndaelKey, _RijndaelInitializationVector)
+      Dim DecryptorTransform As ICryptoTransform = Rijndael.CreateDecryptor(_RijndaelKey, _RijndaelInitializationVector)
       Dim vBuf() As Byte = System.Convert.FromBase64String(vText)
       Dim retVal As String
-      Using MSEncrypt As New MemoryStream
-         Using CSEncrypt As New CryptoStream(MSEncrypt, EncryptorTransform, CryptoStreamMode.Write)
-            CSEncrypt.Write(vBuf, 0, vBuf.Length())
-            CSEncrypt.FlushFinalBlock()
+      Using MSDecrypt As New MemoryStream
+         Using CSDecrypt As New CryptoStream(MSDecrypt, DecryptorTransform, CryptoStreamMode.Write)
+            CSDecrypt.Write(vBuf, 0, vBuf.Length())
+            CSDecrypt.FlushFinalBlock()
          End Using
 
-         retVal = Encoding.UTF8.GetString(MSEncrypt.ToArray)
+         retVal = Encoding.UTF8.GetString(MSDecrypt.ToArray)
       End Using
       Return retVal
    End Function

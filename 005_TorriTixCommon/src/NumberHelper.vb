@@ -4,8 +4,8 @@ Public Class NumberHelper
     End Function
 
     Public Shared Function IsDecimalEqual(value1 As Double, value2 As Double, Optional precision As Integer = 2) As Boolean
-        Dim valueDiff1 As Double = (1 / (Math.Pow(10, precision)))
-        IsDecimalEqual = (Math.Abs(value1 - value2) < valueDiff1)
+        Dim tolerance As Double = (1 / (Math.Pow(10, precision)))
+        IsDecimalEqual = (Math.Abs(value1 - value2) < tolerance)
     End Function
 
     Public Shared Function DecimalPositive(pDecimal As Decimal) As Decimal
@@ -34,8 +34,7 @@ Public Class NumberHelper
 
     Public Shared Function GetWholeNumber(pAmount As Decimal, ByRef pDigits As Decimal) As Int32
         Dim WholeNumberValue As Int32 = Convert.ToInt32(Math.Floor(pAmount))
-        Dim DigitsPart As Decimal = (pAmount - WholeNumberValue)
-        pDigits = DigitsPart
+        pDigits = pAmount - WholeNumberValue
         Return WholeNumberValue
     End Function
 End Class

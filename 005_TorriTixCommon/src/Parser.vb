@@ -165,7 +165,7 @@ Public Class Parser
         Dim dTmp As Double
         dTmp = Val(pValue)
         If dTmp >= 0 AndAlso dTmp <= 4 Then
-            parsedValue = Val(pValue)
+            parsedValue = dTmp
         Else
             parsedValue = 0
         End If
@@ -176,8 +176,8 @@ Public Class Parser
         Dim brush As System.Drawing.Brush = Nothing
         If value.Contains(","c) Then
             Dim intList As New System.Collections.Generic.List(Of Integer)
-            For Each access As String In value.Split(New Char() {","c})
-                intList.Add(TryParseInteger(Common.StringHelper.GetNumberPartOnly(access)))
+            For Each item As String In value.Split(New Char() {","c})
+                intList.Add(TryParseInteger(Common.StringHelper.GetNumberPartOnly(item)))
             Next
             If intList.Count = 4 Then
                 brush = New System.Drawing.SolidBrush(Global.System.Drawing.Color.FromArgb(intList(0), intList(1), intList(2), intList(3)))

@@ -191,9 +191,9 @@ Public Class SQL
     End Function
 
     Public Shared Function fDateAndTime(ByVal vDate As Date) As String
-        Dim VisitDate As String = Format(vDate, "MM/dd/yyyy")
-        Dim VisitTime As String = Format(vDate, "HH:mm:ss")
-        Return "'" & VisitDate & " " & VisitTime & "'"
+        Dim lDatePart As String = Format(vDate, "MM/dd/yyyy")
+        Dim lTimePart As String = Format(vDate, "HH:mm:ss")
+        Return "'" & lDatePart & " " & lTimePart & "'"
     End Function
 
     Public Shared Function fTimeColumn(ByVal vColumn As String) As String
@@ -260,8 +260,7 @@ Then_:
 
 
     Public Shared Function BuildSelect(ByVal pFromTable As String) As String
-        Dim sqlSelect As String = fSELECT() & fSTAR() & fFROM() & pFromTable
-        Return sqlSelect
+        Return fSELECT() & fSTAR() & fFROM() & pFromTable
     End Function
 
     Public Shared Function BuildSelect(ByVal pFromTable As String, ParamArray pColumns() As String) As String
@@ -287,10 +286,10 @@ Then_:
     End Function
 
     Public Shared Function BuildUpdate(pTableName As String, pColumns As String(), pValues As String(), pWhere As String) As String
-      Dim sbSqlInsert As New System.Text.StringBuilder(128)
-      sbSqlInsert.Append(fUPDATE())
-      sbSqlInsert.Append(pTableName)
-      sbSqlInsert.Append(fSET())
+      Dim sbSqlUpdate As New System.Text.StringBuilder(128)
+      sbSqlUpdate.Append(fUPDATE())
+      sbSqlUpdate.Append(pTableName)
+      sbSqlUpdate.Append(fSET())
       Dim sb As New System.Text.StringBuilder(128)
       Dim i As Integer
       For i = 0 To pColumns.Length - 1
@@ -301,10 +300,10 @@ Then_:
         sb.Append(fEQUALS())
         sb.Append(pValues(i))
       Next
-      sbSqlInsert.Append(sb)
-      sbSqlInsert.Append(pWhere)
+      sbSqlUpdate.Append(sb)
+      sbSqlUpdate.Append(pWhere)
 
-      Return sbSqlInsert.ToString()
+      Return sbSqlUpdate.ToString()
     End Function
 
     Public Shared Function BuildDelete(ByVal pTableName As String, ByVal pWhere As String) As String

@@ -18,8 +18,7 @@ Public Class StdLib
     ''' has Name Nothing and always gives False.
     ''' </summary>
     Public Shared Function IsMainGuiThread() As Boolean
-        Dim lIsMainGuiThread As Boolean = String.Equals(Thread.CurrentThread.Name, cMainGuiThreadName)
-        Return lIsMainGuiThread
+        Return String.Equals(Thread.CurrentThread.Name, cMainGuiThreadName)
     End Function
 
     ''' <summary>
@@ -101,11 +100,9 @@ Public Class StdLib
     ''' </summary>
     Public Shared Function MakeNumbersList(ByVal vFromNo As Integer, ByVal vToNo As Integer) As List(Of EnumerationValue)
         Dim vNumbersList As New List(Of EnumerationValue)
-        Dim vId As Integer = vFromNo
         For i As Integer = vFromNo To vToNo
-            Dim vVal As New EnumerationValue(vId, i)
+            Dim vVal As New EnumerationValue(i, i)
             vNumbersList.Add(vVal)
-            vId = vId + 1
         Next
         Return vNumbersList
     End Function
@@ -115,27 +112,23 @@ Public Class StdLib
     ''' changes which value an Id selects.
     ''' </summary>
     Public Shared Function MakePercentList() As List(Of EnumerationValue)
-        Dim vRadiiList As New List(Of EnumerationValue)
+        Dim vPercentList As New List(Of EnumerationValue)
 
-        vRadiiList.Add(New EnumerationValue(0, 1))
-        vRadiiList.Add(New EnumerationValue(1, 10))
-        vRadiiList.Add(New EnumerationValue(2, 20))
-        vRadiiList.Add(New EnumerationValue(3, 50))
-        vRadiiList.Add(New EnumerationValue(4, 75))
+        vPercentList.Add(New EnumerationValue(0, 1))
+        vPercentList.Add(New EnumerationValue(1, 10))
+        vPercentList.Add(New EnumerationValue(2, 20))
+        vPercentList.Add(New EnumerationValue(3, 50))
+        vPercentList.Add(New EnumerationValue(4, 75))
 
-        Return vRadiiList
+        Return vPercentList
     End Function
 
     Public Shared Function GetComputerName()
-        Dim vComputerName As String
-
-        vComputerName = My.Computer.Name
-        Return vComputerName
+        Return My.Computer.Name
     End Function
 
     Public Shared Function fsysAdminRoleName() As String
-        Dim vRole = "PV_sysadmin_jada"
-        Return vRole
+        Return "PV_sysadmin_jada"
     End Function
 
     ''' <summary>
@@ -146,14 +139,14 @@ Public Class StdLib
         Dim vDiskList As ArrayList = New ArrayList()
         Dim vDiskData As String
         ' Indexes follow System.IO.DriveType values.
-        Dim DriveType(6) As String
-        DriveType(0) = "Unknown"
-        DriveType(1) = "NoRootDirectory"
-        DriveType(2) = "Removable"
-        DriveType(3) = "Harddisk(local)"
-        DriveType(4) = "Nettdisk"
-        DriveType(5) = "CD/DVD"
-        DriveType(6) = "RAM Disk"
+        Dim vDriveTypeNames(6) As String
+        vDriveTypeNames(0) = "Unknown"
+        vDriveTypeNames(1) = "NoRootDirectory"
+        vDriveTypeNames(2) = "Removable"
+        vDriveTypeNames(3) = "Harddisk(local)"
+        vDriveTypeNames(4) = "Nettdisk"
+        vDriveTypeNames(5) = "CD/DVD"
+        vDriveTypeNames(6) = "RAM Disk"
 
         ' Zero-based index into the array contain disk types.
         Dim iType As Integer
@@ -168,7 +161,7 @@ Public Class StdLib
                 iType = Drive.DriveType
                 ' Each entry has the form "Name;Type;Label", for example
                 ' "C:\;Harddisk(local);System".
-                vDiskData = Drive.Name & ";" & DriveType(iType) & ";" & Drive.VolumeLabel
+                vDiskData = Drive.Name & ";" & vDriveTypeNames(iType) & ";" & Drive.VolumeLabel
                 vDiskList.Add(vDiskData)
             End If
         Next
@@ -302,7 +295,6 @@ Public Class StdLib
     End Function
 
     Public Shared Function pvShortDate(ByVal pDate As Object) As Date
-        Dim vDate As Date = Date.Today
         ' Anything IsDate rejects, including DBNull and Nothing, gives today's date. The time
         ' of day is always dropped.
         If IsDate(pDate) Then

@@ -30,8 +30,8 @@ Public Class StringHelper
     Public Shared Function IsOnlyDigits(ByVal str As String) As Boolean
         ' An empty string contains no non-digit and returns True, so callers must reject empty
         ' input first, as pvCInt does. "-10", "2,5" and "(3)" return False.
-        Dim vDigitsOnly As New Regex("[^0-9]")
-        Return Not vDigitsOnly.IsMatch(str)
+        Dim vNonDigit As New Regex("[^0-9]")
+        Return Not vNonDigit.IsMatch(str)
     End Function
 
     ''' <summary>
@@ -84,21 +84,21 @@ Public Class StringHelper
             str = str.Replace("Æ", "")
             str = str.Replace("Ø", "")
             str = str.Replace("Å", "")
-            Dim vDigitsOnly As Regex
+            Dim vInvalidChar As Regex
             If includeUnderscore Then
-                vDigitsOnly = New Regex("[^a-zA-Z0-9_]")
+                vInvalidChar = New Regex("[^a-zA-Z0-9_]")
             Else
-                vDigitsOnly = New Regex("[^a-zA-Z0-9]")
+                vInvalidChar = New Regex("[^a-zA-Z0-9]")
             End If
-            vIsMatch = Not vDigitsOnly.IsMatch(str)
+            vIsMatch = Not vInvalidChar.IsMatch(str)
         Else
-            Dim vDigitsOnly As Regex
+            Dim vInvalidChar As Regex
             If includeUnderscore Then
-                vDigitsOnly = New Regex("[^a-zA-Z0-9_]")
+                vInvalidChar = New Regex("[^a-zA-Z0-9_]")
             Else
-                vDigitsOnly = New Regex("[^a-zA-Z0-9]")
+                vInvalidChar = New Regex("[^a-zA-Z0-9]")
             End If
-            vIsMatch = Not vDigitsOnly.IsMatch(str)
+            vIsMatch = Not vInvalidChar.IsMatch(str)
         End If
         Return vIsMatch
     End Function
@@ -123,16 +123,16 @@ Public Class StringHelper
     ''' True when any of æøåÆØÅ occurs. str must not be Nothing.
     ''' </summary>
     Public Shared Function HasNorwegianLetters(ByVal str As String) As Boolean
-        Dim vValid As Boolean = False
+        Dim vHasNorwegianLetter As Boolean = False
 
         If str.Contains("æ") Or str.Contains("Æ") Then
-            vValid = True
+            vHasNorwegianLetter = True
         ElseIf str.Contains("ø") Or str.Contains("Ø") Then
-            vValid = True
+            vHasNorwegianLetter = True
         ElseIf str.Contains("å") Or str.Contains("Å") Then
-            vValid = True
+            vHasNorwegianLetter = True
         End If
-        Return vValid
+        Return vHasNorwegianLetter
     End Function
 
     ''' <summary>
@@ -221,12 +221,6 @@ Public Class StringHelper
                     Dim lRegexMatches As List(Of String) = GetRegexGroupsIfMatch(lRegexSearchText, lTmpRichText, 3)
 
                     If lRegexMatches.Count = 1 Then
-                        Dim lFirstNumber As Boolean
-                        If lRegexMatches(0).Length > 0 Then
-                            lFirstNumber = Char.IsNumber(lRegexMatches(0).Substring(0, 1).ToCharArray()(0))
-
-                        End If
-
                         ' RTF escapes literal braces, so the placeholder appears in RTF source
                         ' as \{n\}.
                         lText = lText.Replace("\{" & lParamIndex & "\}", lRegexMatches(0))
@@ -359,10 +353,10 @@ Public Class StringHelper
         ' Groups are taken from the first match only, and group 0 is the whole match. A group
         ' number the pattern lacks gives an empty string. No match gives an empty list.
         Dim lResultList As New List(Of String)
-        Dim lRegexPattern As New Regex(pRegexPattern)
+        Dim lRegex As New Regex(pRegexPattern)
 
-        If lRegexPattern.IsMatch(pInput) Then
-            Dim vGroups As GroupCollection = lRegexPattern.Match(pInput).Groups
+        If lRegex.IsMatch(pInput) Then
+            Dim vGroups As GroupCollection = lRegex.Match(pInput).Groups
             If vGroups.Count > 0 Then
                 For Each i As Integer In pGroupNumbers
                     lResultList.Add(vGroups(i).Value)
@@ -382,10 +376,10 @@ Public Class StringHelper
                                                    ByVal ParamArray pGroupNumbers() As Integer) _
         As List(Of List(Of String))
         Dim lResultGroupList As New List(Of List(Of String))
-        Dim lRegexPattern As New Regex(pRegexPattern)
+        Dim lRegex As New Regex(pRegexPattern)
 
-        If lRegexPattern.IsMatch(pInput) Then
-            For Each lMatch As Match In lRegexPattern.Matches(pInput)
+        If lRegex.IsMatch(pInput) Then
+            For Each lMatch As Match In lRegex.Matches(pInput)
                 Dim lResultList As New List(Of String)
                 Dim vGroups As GroupCollection = lMatch.Groups
                 If vGroups.Count > 0 Then

@@ -24,8 +24,7 @@ Public Class WsServiceKeyHelper
     Public Shared Function ParseServiceKey(ByVal pServiceKeyString As String) As WsServiceKeys
         ' The parse is case-sensitive, so "SentrLab" or an unknown name throws
         ' ArgumentException. Numeric strings parse even when undefined, so "9" gives 9.
-        Dim lServiceKey As WsServiceKeys = [Enum].Parse(GetType(WsServiceKeys), pServiceKeyString)
-        Return lServiceKey
+        Return [Enum].Parse(GetType(WsServiceKeys), pServiceKeyString)
     End Function
 
     ''' <summary>

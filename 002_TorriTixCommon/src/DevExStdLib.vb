@@ -165,10 +165,10 @@ Public Class DevExStdLib
             Next
         ElseIf vCtr.GetType.Equals(GetType(GridControl)) Then
             ' MainView must be a GridView; any other view type makes DirectCast throw.
-            Dim v As GridView = DirectCast(DirectCast(vCtr, GridControl).MainView, GridView)
+            Dim vView As GridView = DirectCast(DirectCast(vCtr, GridControl).MainView, GridView)
             ' Only editing is switched; the grid itself stays enabled, so rows can still be
             ' scrolled and selected.
-            v.OptionsBehavior.Editable = vEnable
+            vView.OptionsBehavior.Editable = vEnable
         End If
     End Sub
 

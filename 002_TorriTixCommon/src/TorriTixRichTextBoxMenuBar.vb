@@ -374,18 +374,18 @@ Public Class TorriTixRichTextBoxMenuBar
 
         ' The result is never Nothing here, because of the guards above and the fallback to
         ' the box's Font.
-        Dim oldStyle As FontStyle = Me.GetFontToBeModified().Style
+        Dim lStyle As FontStyle = Me.GetFontToBeModified().Style
         If pActivate = True Then
-            oldStyle = oldStyle Or pFontStyle
+            lStyle = lStyle Or pFontStyle
         Else
             ' Xor clears pFontStyle only when the bit is already set. This relies on the
             ' button's Down state having been copied from the same selection style by
             ' UpdateBarItemsForSelectedText.
-            oldStyle = oldStyle Xor pFontStyle
+            lStyle = lStyle Xor pFontStyle
         End If
         ' This Font constructor keeps the prototype's family and size and replaces only the
         ' style.
-        Me.SetFontToBeModified(New Font(Me.GetFontToBeModified, oldStyle))
+        Me.SetFontToBeModified(New Font(Me.GetFontToBeModified, lStyle))
     End Sub
 
     Private Sub CreateNewFont(ByVal pFontFamily As String)
@@ -590,19 +590,19 @@ Public Class TorriTixRichTextBoxMenuBar
     ''' <summary>
     ''' Fills a PopupControlContainer with three tabs of colours: custom cells, web and system.
     ''' Picking a colour hides the popup and applies it to rtPad, as fore colour or back colour
-    ''' according to m_FontColor. It also paints the colour as a strip on the item's glyphs.
+    ''' according to m_IsFontColor. It also paints the colour as a strip on the item's glyphs.
     ''' </summary>
     Private Class ColorPopup
         Dim tabControl As XtraTabControl
         Dim fResultColor As Color
-        Dim itemFontColor As BarItem
+        Dim colorItem As BarItem
         Dim container As PopupControlContainer
         ''' <summary>
         ''' May be Nothing until the RichTextBox property is set, and OnEnterColor then only
         ''' hides the popup.
         ''' </summary>
         Dim rtPad As RichTextBox
-        Dim m_FontColor As Boolean
+        Dim m_IsFontColor As Boolean
 
         Public Property RichTextBox() As RichTextBox
             Get
@@ -615,10 +615,10 @@ Public Class TorriTixRichTextBoxMenuBar
         End Property
 
         Public Sub New(ByVal container As PopupControlContainer, ByVal item As BarItem, ByVal rtPad As RichTextBox, ByVal pFontColor As Boolean)
-            m_FontColor = pFontColor
+            m_IsFontColor = pFontColor
             Me.rtPad = rtPad
             Me.container = container
-            Me.itemFontColor = item
+            Me.colorItem = item
             fResultColor = Color.Empty
 
             Me.tabControl = CreateTabControl()
@@ -677,8 +677,8 @@ Public Class TorriTixRichTextBoxMenuBar
             basectrl.BorderStyle = BorderStyles.NoBorder
             ' Manager is Nothing while the item belongs to no bar manager, and the control
             ' then keeps its own look and feel.
-            If Not itemFontColor.Manager Is Nothing Then
-                basectrl.LookAndFeel.ParentLookAndFeel = itemFontColor.Manager.GetController().LookAndFeel
+            If Not colorItem.Manager Is Nothing Then
+                basectrl.LookAndFeel.ParentLookAndFeel = colorItem.Manager.GetController().LookAndFeel
             End If
             tabPage.Controls.Add(basectrl)
         End Sub
@@ -693,7 +693,7 @@ Public Class TorriTixRichTextBoxMenuBar
             Me.container.HidePopup()
             If rtPad Is Nothing Then Return
 
-            If m_FontColor Then
+            If m_IsFontColor Then
                 rtPad.SelectionColor = clr
             Else
                 rtPad.SelectionBackColor = clr
@@ -704,7 +704,7 @@ Public Class TorriTixRichTextBoxMenuBar
         End Sub
 
         Private Sub SetColor(ByVal pColor As Color, ByVal pIsLargeGlyph As Boolean)
-            Dim glyph As Image = IIf(pIsLargeGlyph, itemFontColor.LargeGlyph, itemFontColor.Glyph)
+            Dim glyph As Image = IIf(pIsLargeGlyph, colorItem.LargeGlyph, colorItem.Glyph)
 
             If Not glyph Is Nothing Then
                 Using g As Graphics = Graphics.FromImage(glyph)

@@ -205,15 +205,15 @@ Public Class SmoHelper
     Public Shared Function ListServers(ByVal localOnly As Boolean) As List(Of String)
         Dim l_list As New List(Of String)
         Dim l_DataTable As DataTable = SmoApplication.EnumAvailableSqlServers(localOnly)
-        Dim l_connectionString As String
+        Dim l_serverName As String
         For Each l_row As DataRow In l_DataTable.Rows
-            l_connectionString = l_row("Server").ToString
+            l_serverName = l_row("Server").ToString
             ' A missing instance comes back as DBNull, whose ToString is empty, so the length
             ' test yields the plain server name.
             If Not l_row("Instance") Is Nothing AndAlso l_row("Instance").ToString.Length > 0 Then
-                l_connectionString &= "\" & l_row("Instance").ToString
+                l_serverName &= "\" & l_row("Instance").ToString
             End If
-            l_list.Add(l_connectionString)
+            l_list.Add(l_serverName)
         Next
 
         Return l_list

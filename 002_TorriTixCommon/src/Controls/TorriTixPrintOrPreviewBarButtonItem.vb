@@ -67,13 +67,13 @@ Namespace Controls
         Public ReadOnly Property OpenReportType() As DevTypes.OpenReportType
             Get
                 ' Any choice other than Print maps to Preview.
-                Dim m_OpenReportType As DevTypes.OpenReportType = DevTypes.OpenReportType.Print
+                Dim lOpenReportType As DevTypes.OpenReportType = DevTypes.OpenReportType.Print
                 If Me.CurrentChoice = PrintOrPreview.Print Then
-                    m_OpenReportType = DevTypes.OpenReportType.Print
+                    lOpenReportType = DevTypes.OpenReportType.Print
                 Else
-                    m_OpenReportType = DevTypes.OpenReportType.Preview
+                    lOpenReportType = DevTypes.OpenReportType.Preview
                 End If
-                Return m_OpenReportType
+                Return lOpenReportType
             End Get
         End Property
 
@@ -152,35 +152,35 @@ Namespace Controls
                                                             , New LinkPersistInfo(m_PrintBarItem) _
                                                             })
                 'preview bar item
-                Dim m_PreviewCaption As String = GlossaryRes.GetString("Preview")
+                Dim lPreviewCaption As String = GlossaryRes.GetString("Preview")
                 m_PreviewBarItem.Glyph = My.Resources.previewIcon
                 ' The Preview caption always ends in "..." and Print does not. For example, with
                 ' "Invoice" the captions are "Preview Invoice..." and "Print Invoice".
                 If m_PopupMenuItemText = String.Empty Then
-                    m_PreviewBarItem.Caption = m_PreviewCaption & "..."
+                    m_PreviewBarItem.Caption = lPreviewCaption & "..."
                 Else
-                    m_PreviewBarItem.Caption = m_PreviewCaption & " " & m_PopupMenuItemText & "..."
+                    m_PreviewBarItem.Caption = lPreviewCaption & " " & m_PopupMenuItemText & "..."
                 End If
 
                 'print bar item
-                Dim m_PrintCaption As String = GlossaryRes.GetString("Print")
+                Dim lPrintCaption As String = GlossaryRes.GetString("Print")
                 m_PrintBarItem.Glyph = My.Resources.printIcon
-                m_PrintBarItem.Caption = m_PrintCaption & " " & m_PopupMenuItemText
+                m_PrintBarItem.Caption = lPrintCaption & " " & m_PopupMenuItemText
             End If
         End Sub
 
         Private Sub GetChoiceFromRegistry()
             '//Open registry in HKCU\Software\TorriTix\Clinic and get RegistryKey value
             Try
-                Dim m_KeyName As String = m_RegistryKey
+                Dim lKeyName As String = m_RegistryKey
                 ' In VB, Nothing compares equal to String.Empty, so an unset key also falls back
                 ' to the default name.
-                If m_KeyName = String.Empty Then m_KeyName = cDefaultChoiceRegistryKey
+                If lKeyName = String.Empty Then lKeyName = cDefaultChoiceRegistryKey
                 Dim regKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser.OpenSubKey("Software\TorriTix\Clinic", False)
                 ' Preview is used when neither the subkey nor the value exists.
                 Dim value As String = "Preview"
                 If Not regKey Is Nothing Then
-                    value = CStr(regKey.GetValue(m_KeyName, "Preview"))
+                    value = CStr(regKey.GetValue(lKeyName, "Preview"))
                     regKey.Close()
                 End If
                 '//convert to enum-value
@@ -199,12 +199,12 @@ Namespace Controls
         Private Sub SaveChoiceToRegistry()
             '/save user's current choice in registry
             Try
-                Dim m_KeyName As String = m_RegistryKey
-                If m_KeyName = String.Empty Then m_KeyName = cDefaultChoiceRegistryKey
+                Dim lKeyName As String = m_RegistryKey
+                If lKeyName = String.Empty Then lKeyName = cDefaultChoiceRegistryKey
                 ' CreateSubKey opens the key for writing and creates it if it is missing.
                 Dim regKey As Microsoft.Win32.RegistryKey = My.Computer.Registry.CurrentUser.CreateSubKey("Software\TorriTix\Clinic")
                 ' Stored as the enum name so GetChoiceFromRegistry can parse it back.
-                regKey.SetValue(m_KeyName, Me.m_CurrentChoice.ToString, RegistryValueKind.String)
+                regKey.SetValue(lKeyName, Me.m_CurrentChoice.ToString, RegistryValueKind.String)
                 regKey.Close()
             Catch ex As Exception
             End Try
@@ -222,14 +222,14 @@ Namespace Controls
         Protected Sub OnPoupMenuItemTextChanged()
             ' At design time the popup items are not created, so the captions cannot be set.
             If Not m_DesignMode Then
-                Dim m_PreviewCaption As String = GlossaryRes.GetString("Preview")
+                Dim lPreviewCaption As String = GlossaryRes.GetString("Preview")
                 If Me.m_PopupMenuItemText = String.Empty Then
-                    m_PreviewBarItem.Caption = m_PreviewCaption & "..."
+                    m_PreviewBarItem.Caption = lPreviewCaption & "..."
                 Else
-                    m_PreviewBarItem.Caption = m_PreviewCaption & " " & m_PopupMenuItemText & "..."
+                    m_PreviewBarItem.Caption = lPreviewCaption & " " & m_PopupMenuItemText & "..."
                 End If
-                Dim m_PrintCaption As String = GlossaryRes.GetString("Print")
-                m_PrintBarItem.Caption = m_PrintCaption & " " & m_PopupMenuItemText
+                Dim lPrintCaption As String = GlossaryRes.GetString("Print")
+                m_PrintBarItem.Caption = lPrintCaption & " " & m_PopupMenuItemText
                 Me.SetToolTip()
                 RaiseEvent PopupMenuItemTextChanged(Me, EventArgs.Empty)
             End If
@@ -243,18 +243,18 @@ Namespace Controls
         Protected Sub SetToolTip()
             If Not m_DesignMode Then
                 'preview
-                Dim m_Text As String = String.Empty
+                Dim lText As String = String.Empty
                 If m_CurrentChoice = PrintOrPreview.Preview Then
-                    m_Text = GlossaryRes.GetString("Preview")
+                    lText = GlossaryRes.GetString("Preview")
                 ElseIf m_CurrentChoice = PrintOrPreview.Print Then
-                    m_Text = GlossaryRes.GetString("Print")
+                    lText = GlossaryRes.GetString("Print")
                 End If
                 ' Example: Print with "Invoice" gives the hint "Print Invoice". With empty text
                 ' the hint is just "Print".
                 If m_PopupMenuItemText <> String.Empty Then
-                    m_Text &= " " & m_PopupMenuItemText
+                    lText &= " " & m_PopupMenuItemText
                 End If
-                Me.Hint = m_Text
+                Me.Hint = lText
             End If
         End Sub
 

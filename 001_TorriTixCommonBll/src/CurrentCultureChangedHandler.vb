@@ -43,9 +43,9 @@ Public Class CurrentCultureChangedHandler
   ''' </summary>
   Private Shared Sub HandleComponents(ByVal pParent As Object, ByVal pResources As ComponentResourceManager)
     Dim components As IContainer = Nothing
-    Dim members As MemberInfo() = pParent.GetType().GetMember("components", CType((BindingFlags.NonPublic Or BindingFlags.Instance), Reflection.BindingFlags))
+    Dim members As MemberInfo() = pParent.GetType().GetMember("components", BindingFlags.NonPublic Or BindingFlags.Instance)
     If members.Length > 0 Then
-      Dim valueFromContainer As Object = pParent.GetType().InvokeMember("components", CType((BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.GetField), Reflection.BindingFlags), Nothing, pParent, Nothing)
+      Dim valueFromContainer As Object = pParent.GetType().InvokeMember("components", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.GetField, Nothing, pParent, Nothing)
       If TypeOf valueFromContainer Is IContainer Then
         components = valueFromContainer
       End If
@@ -105,7 +105,7 @@ Public Class CurrentCultureChangedHandler
     HandleComponents(pUserControl, objResources)
   End Sub
 
-  Private Shared Sub HandleDevExpressControlWithRepositoryItem(ByVal pResouces As ComponentResourceManager, ByVal pControl As Control)
+  Private Shared Sub HandleDevExpressControlWithRepositoryItem(ByVal pResources As ComponentResourceManager, ByVal pControl As Control)
     Dim repositoryItem As RepositoryItem = Nothing
 
     If TypeOf pControl Is CheckEdit Then
@@ -118,10 +118,10 @@ Public Class CurrentCultureChangedHandler
     End If
 
     If repositoryItem IsNot Nothing Then
-      ApplyStringPropertyIfExists(pResouces, repositoryItem, pControl.Name & ".Properties", "Caption")
-      ApplyStringPropertyIfExists(pResouces, repositoryItem, pControl.Name & ".Properties", "Text")
-      ApplyStringPropertyIfExists(pResouces, repositoryItem, pControl.Name & ".Properties", "Hint")
-      ApplyStringPropertyIfExists(pResouces, repositoryItem, pControl.Name & ".Properties", "ToolTip")
+      ApplyStringPropertyIfExists(pResources, repositoryItem, pControl.Name & ".Properties", "Caption")
+      ApplyStringPropertyIfExists(pResources, repositoryItem, pControl.Name & ".Properties", "Text")
+      ApplyStringPropertyIfExists(pResources, repositoryItem, pControl.Name & ".Properties", "Hint")
+      ApplyStringPropertyIfExists(pResources, repositoryItem, pControl.Name & ".Properties", "ToolTip")
     End If
   End Sub
 
@@ -200,8 +200,8 @@ Public Class CurrentCultureChangedHandler
   End Sub
 
   Private Shared Sub HandleSplitContainer(ByVal pResources As ComponentResourceManager, ByVal pSplitContainer As SplitContainer)
-    ApplyCommonResources(pResources, pSplitContainer.Panel1, pSplitContainer.Name & "Panel1")
-    ApplyCommonResources(pResources, pSplitContainer.Panel2, pSplitContainer.Name & "Panel2")
+    ApplyCommonResources(pResources, pSplitContainer.Panel1, pSplitContainer.Name & ".Panel1")
+    ApplyCommonResources(pResources, pSplitContainer.Panel2, pSplitContainer.Name & ".Panel2")
   End Sub
 
 #End Region
@@ -233,7 +233,7 @@ Public Class CurrentCultureChangedHandler
       If String.IsNullOrEmpty(localizedText) = False Then
         Dim propertyInfo As PropertyInfo = pObject.GetType().GetProperty(pPropertyName)
         If propertyInfo IsNot Nothing Then
-          propertyInfo.SetValue(pObject, CObj(localizedText), Nothing)
+          propertyInfo.SetValue(pObject, localizedText, Nothing)
         End If
       End If
     Catch ex As System.Exception

@@ -340,7 +340,7 @@ Public Class TorritixDataBindingHelper
                 value = CType(sender, TextEdit).Text
             Else
                 dataProp = "Text"
-                value = CType(sender, TextEdit).Text
+                value = CType(sender, Control).Text
             End If
 
 
@@ -510,10 +510,7 @@ Public Class TorritixDataBindingHelper
         If Not bs.DataMember.Substring(0, 2) = "FK" Then
             Return bs.DataMember
         Else
-            Dim drel As DataRelation = ds.Relations(bs.DataMember)
-            Dim chrtbl As String = drel.ChildTable.TableName
-            drel = Nothing
-            Return chrtbl
+            Return ds.Relations(bs.DataMember).ChildTable.TableName
         End If
 
 
@@ -659,7 +656,7 @@ Public Class TorritixDataBindingHelper
         ' are skipped. For example, a new TBL_DIAGNOSIS row with only col_ID and col_ISTERMINAL
         ' filled counts as empty. A record that is not new always gives False.
         Dim value As Boolean = False
-        Dim tmp As String = ""
+        Dim upperColumnName As String = ""
 
         If IsNewRecord() Then
 
@@ -669,19 +666,19 @@ Public Class TorritixDataBindingHelper
 
                 ' Column names are compared in upper case, so the checks below are not
                 ' case-sensitive.
-                tmp = col.ColumnName.ToUpper
+                upperColumnName = col.ColumnName.ToUpper
 
-                If tmp.Equals("COL_ID") Then
-                ElseIf tmp.Equals("COL_PVREFID") Then
+                If upperColumnName.Equals("COL_ID") Then
+                ElseIf upperColumnName.Equals("COL_PVREFID") Then
                     '2012-02-06 Added to handle newly created tables where PVREF is no longer in use
-                ElseIf tmp.Equals("COL_REFID") Then
-                ElseIf tmp.Equals("COL_PVREF") Then
+                ElseIf upperColumnName.Equals("COL_REFID") Then
+                ElseIf upperColumnName.Equals("COL_PVREF") Then
 
-                ElseIf tmp.Equals("COL_COLID") Then
+                ElseIf upperColumnName.Equals("COL_COLID") Then
                     'RiskNr. 291 flytta ut hårdkodad text
-                ElseIf tmp.Equals("COL_LANGUAGECODE") Then
-                ElseIf tmp.Equals("COL_USERID") Then
-                ElseIf Not LegalColumns(tmp) Then
+                ElseIf upperColumnName.Equals("COL_LANGUAGECODE") Then
+                ElseIf upperColumnName.Equals("COL_USERID") Then
+                ElseIf Not LegalColumns(upperColumnName) Then
                     If Not m_LastDataRow.IsNull(col.ColumnName) Then
                         Return False
                     End If
@@ -995,7 +992,7 @@ Public Class TorritixDataBindingHelper
                 For i = aSelected.Length - 1 To 0 Step -1
 
                     Try
-                        m_LastDataRow = CType(CType(m_XGridView.GetRow(aSelected(i)), DataRowView).Row, DataRow)
+                        m_LastDataRow = CType(m_XGridView.GetRow(aSelected(i)), DataRowView).Row
 
                         ' RiskNr. 4403
                         Dim delID As Integer = 0
@@ -1011,7 +1008,7 @@ Public Class TorritixDataBindingHelper
                         Me.Delete(True, delID) 'Skip DELETE ROW DOESNT TRIGGER DELETING EVENT IF IT IS PROGRAMMED, ONLY RELATION DELETES IT NOT ONE SELECTED IN XTRAGRID
 
                     Catch ex As Exception
-
+                        ExceptionHandler.ShowMessage(ex)
                     End Try
 
                 Next
@@ -1118,7 +1115,7 @@ Public Class TorritixDataBindingHelper
         ' A grid sitting on its new-row placeholder already counts as a new record, so no second
         ' one is added.
         If dgv IsNot Nothing Then
-            If dgv.CurrentRow.Index = dgv.NewRowIndex Then
+            If dgv.CurrentRow IsNot Nothing AndAlso dgv.CurrentRow.Index = dgv.NewRowIndex Then
                 m_NewInProgress = True
             End If
         End If
@@ -1130,7 +1127,7 @@ Public Class TorritixDataBindingHelper
             Try
 
                 'RiskNr. 1206
-                CType(ds.Tables(bs.DataMember), _
+                CType(ds.Tables(m_TableName), _
                     ITableValidate).SuspendValidation = True
                 ' RiskNr. 1206
 
@@ -1156,7 +1153,7 @@ Public Class TorritixDataBindingHelper
                 value = False
             Finally
                 If bs.DataMember IsNot Nothing Then
-                    CType(ds.Tables(bs.DataMember), ITableValidate).SuspendValidation = False
+                    CType(ds.Tables(m_TableName), ITableValidate).SuspendValidation = False
                 End If
             End Try
 
@@ -1193,6 +1190,7 @@ Public Class TorritixDataBindingHelper
         Dim currControl As Control = Nothing
         Dim previousControl As Control = Nothing
         Dim last As Boolean = False
+        Dim saveStarted As Boolean = False
 
         Try
 
@@ -1312,6 +1310,7 @@ Public Class TorritixDataBindingHelper
                 ' checks it, so writing col_UserID below does not mark the row as edited again.
                 ' InitSave and dgv_RowValidated check it so they do not start a second save.
                 m_SaveInProgress = True
+                saveStarted = True
 
                 ' Validate if true
                 If m_ValidateActiveEditor And Not m_XGridView Is Nothing Then
@@ -1319,19 +1318,6 @@ Public Class TorritixDataBindingHelper
                     ret = ValidateActiveEditor()
                     If ret = False Then Return False
                 End If
-
-                ' RiskNr. 3703 Loggar delete
-                If Not pDeleteID = 0 Then
-
-                    ' A non-zero pDeleteID is written to the change log with the table name, user
-                    ' and time. Only Delete passes one.
-                    Dim insertChange As ChangeLogDataSet = New ChangeLogDataSet
-                    insertChange.InsertChangeLogHelp(pDeleteID, m_TableName, User.UserId, DateTime.Now)
-
-                    insertChange.Dispose()
-
-                End If
-                'RiskNr. 3703
 
 
                 If m_LastDataRow IsNot Nothing Then
@@ -1375,10 +1361,24 @@ Public Class TorritixDataBindingHelper
                     ElseIf m_LastDataRow.RowState = DataRowState.Deleted AndAlso m_LastDataRow.HasErrors Then
                         'RiskNr. 1746 
                         CancelEdit()
+                        Return False
                     End If
 
                 End If
                 ' RiskNr. 635
+
+                ' RiskNr. 3703 Loggar delete
+                If Not pDeleteID = 0 Then
+
+                    ' A non-zero pDeleteID is written to the change log with the table name, user
+                    ' and time. Only Delete passes one.
+                    Dim insertChange As ChangeLogDataSet = New ChangeLogDataSet
+                    insertChange.InsertChangeLogHelp(pDeleteID, m_TableName, User.UserId, DateTime.Now)
+
+                    insertChange.Dispose()
+
+                End If
+                'RiskNr. 3703
 
                 m_NewInProgress = False
                 m_Edit = False
@@ -1407,10 +1407,10 @@ Public Class TorritixDataBindingHelper
                     ' True to have that handle focused again after it reloads the data; for
                     ' example, a new row at handle 7 is focused again after the refresh.
                     lastRow = m_XGridView.FocusedRowHandle
-                    Dim bla As New ValueUpdatedEventArgs(Nothing)
-                    bla.ReturnValue = False
-                    RaiseEvent RefreshData(Me, bla)
-                    If bla.ReturnValue Then
+                    Dim refreshArgs As New ValueUpdatedEventArgs(Nothing)
+                    refreshArgs.ReturnValue = False
+                    RaiseEvent RefreshData(Me, refreshArgs)
+                    If refreshArgs.ReturnValue Then
                         m_XGridView.FocusedRowHandle = lastRow
                     End If
                 End If
@@ -1461,6 +1461,8 @@ Public Class TorritixDataBindingHelper
 
             End If
 
+        Finally
+            If saveStarted Then m_SaveInProgress = False
         End Try
 
         Return ret

@@ -68,8 +68,8 @@ Public Class DevExStdLib
         For Each ctrIterator As Control In vCtr.Controls
             ' Check that the control should not be skipped
             If vDoNotClearControlList Is Nothing OrElse Not vDoNotClearControlList.Contains(ctrIterator.Name) Then
-                ' Indicate to the recrusive call not to check the "vDoNotClearControlList" because it must be check BEFORE the recursive call
-                ClearControl(ctrIterator)
+                ' Pass the "vDoNotClearControlList" on to the recursive call so controls at deeper levels are checked as well
+                ClearControl(ctrIterator, vDoNotClearControlList)
             End If
         Next
     End Sub
@@ -165,10 +165,10 @@ Public Class DevExStdLib
             Next
         ElseIf vCtr.GetType.Equals(GetType(GridControl)) Then
             ' MainView must be a GridView; any other view type makes DirectCast throw.
-            Dim v As GridView = DirectCast(DirectCast(vCtr, GridControl).MainView, GridView)
+            Dim vView As GridView = DirectCast(DirectCast(vCtr, GridControl).MainView, GridView)
             ' Only editing is switched; the grid itself stays enabled, so rows can still be
             ' scrolled and selected.
-            v.OptionsBehavior.Editable = vEnable
+            vView.OptionsBehavior.Editable = vEnable
         End If
     End Sub
 

@@ -140,9 +140,11 @@ Public Class SmoHelper
             If m_UseWindowsAuthentication Then
                 l_ConnectionString.Append("Integrated Security=SSPI;")
             Else
-                l_ConnectionString.Append("Password=" & m_Password & ";")
+                System.Data.Common.DbConnectionStringBuilder.AppendKeyValuePair(l_ConnectionString, "Password", m_Password)
+                l_ConnectionString.Append(";")
                 l_ConnectionString.Append("Persist Security Info=True;")
-                l_ConnectionString.Append("User ID=" & m_UserName & ";")
+                System.Data.Common.DbConnectionStringBuilder.AppendKeyValuePair(l_ConnectionString, "User ID", m_UserName)
+                l_ConnectionString.Append(";")
 
                 ' The checks run after the text is built, so a blank user name (SQL
                 ' authentication only) or a blank server still throws before anything is
@@ -203,15 +205,15 @@ Public Class SmoHelper
     Public Shared Function ListServers(ByVal localOnly As Boolean) As List(Of String)
         Dim l_list As New List(Of String)
         Dim l_DataTable As DataTable = SmoApplication.EnumAvailableSqlServers(localOnly)
-        Dim l_connectionString As String
+        Dim l_serverName As String
         For Each l_row As DataRow In l_DataTable.Rows
-            l_connectionString = l_row("Server").ToString
+            l_serverName = l_row("Server").ToString
             ' A missing instance comes back as DBNull, whose ToString is empty, so the length
             ' test yields the plain server name.
             If Not l_row("Instance") Is Nothing AndAlso l_row("Instance").ToString.Length > 0 Then
-                l_connectionString &= "\" & l_row("Instance").ToString
+                l_serverName &= "\" & l_row("Instance").ToString
             End If
-            l_list.Add(l_connectionString)
+            l_list.Add(l_serverName)
         Next
 
         Return l_list

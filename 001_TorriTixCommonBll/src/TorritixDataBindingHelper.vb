@@ -1354,7 +1354,6 @@ Public Class TorritixDataBindingHelper
                        Not (m_LastDataRow.RowState = DataRowState.Detached) Then
                         If m_LastDataRow.HasErrors Then
                             'RiskNr. 4249
-                            m_SaveInProgress = False
                             Return False
                         End If
                         'RiskNr. 1746

@@ -552,8 +552,8 @@ Public Class CommonSystem
     Private Shared Function OpenWithoutAccessCheck(ByVal name As String) As Integer
         Select Case name
             Case DevTypes.TorriTixForm.InfoBox.ToString,
-                  DevTypes.TorriTixForm.ClinicTimeLineForm,
-                  DevTypes.TorriTixForm.PrintLineupForm, DevTypes.TorriTixForm.BaseForm
+                  DevTypes.TorriTixForm.ClinicTimeLineForm.ToString,
+                  DevTypes.TorriTixForm.PrintLineupForm.ToString, DevTypes.TorriTixForm.BaseForm.ToString
 
                 Return 0
             Case DevTypes.TorriTixForm.SystemMessageForm.ToString,

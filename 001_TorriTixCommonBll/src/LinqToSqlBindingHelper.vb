@@ -185,9 +185,7 @@ Public Class LinqToSqlBindingHelper
 					RaiseEvent SaveFinished()
 				Catch ex As System.Data.SqlClient.SqlException
 					ShowMsg(GetErrorResText(ErrorsResKeys.CannotDeleteBecauseOfRelatedRecords), AppName, MessageBoxIcon.Error)
-					' After a failed delete, later Save calls skip validation and submission
-					' but still raise SaveFinished and return True.
-					IgnoreSave = True
+					TakeBackFailedDelete()
 				End Try
 			End If
 		End If
@@ -217,12 +215,23 @@ Public Class LinqToSqlBindingHelper
 					Return True
 				Catch ex As System.Data.SqlClient.SqlException
 					ShowMsg(GetErrorResText(ErrorsResKeys.CannotDeleteBecauseOfRelatedRecords), AppName, MessageBoxIcon.Error)
+					TakeBackFailedDelete()
 				End Try
 			End If
 		End If
 
 		Return False
 	End Function
+
+	''' <summary>
+	''' The deletes that the database refused are taken back, so later saves submit only the
+	''' other edits.
+	''' </summary>
+	Private Sub TakeBackFailedDelete()
+		For Each pDeleted As Object In m_DataContext.GetChangeSet().Deletes
+			m_DataContext.GetTable(pDeleted.GetType).InsertOnSubmit(pDeleted)
+		Next
+	End Sub
 
 	''' <summary>
 	''' For use with a bindingsource. Put it as the handler for deleting
@@ -253,6 +262,7 @@ Public Class LinqToSqlBindingHelper
 				m_DataContext.SubmitChanges()
 			Catch ex As System.Data.SqlClient.SqlException
 				ShowMsg(GetErrorResText(ErrorsResKeys.CannotDeleteBecauseOfRelatedRecords), AppName, MessageBoxIcon.Error)
+				TakeBackFailedDelete()
 			End Try
 		End If
 	End Sub

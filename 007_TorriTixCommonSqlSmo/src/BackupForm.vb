@@ -157,7 +157,7 @@ Public Class BackupForm : Inherits DevExpress.XtraEditors.XtraForm : Implements 
     Private Sub m_SmoHelper_BackupComplete(ByVal sender As System.Object, ByVal e As Microsoft.SqlServer.Management.Common.ServerMessageEventArgs) Handles m_SmoHelper.BackupComplete
         ' The SMO events are raised by the async backup. Invoke runs the handler on the UI thread
         ' and waits for it to finish.
-        Me.Invoke(New EventHandler(AddressOf BackupComplete))
+        Me.Invoke(New EventHandler(AddressOf BackupComplete), sender, e)
     End Sub
 
 
@@ -170,6 +170,14 @@ Public Class BackupForm : Inherits DevExpress.XtraEditors.XtraForm : Implements 
     Private Sub BackupComplete(ByVal sender As Object, ByVal e As System.EventArgs)
         'Display backup complete info.
         ProgressbarBarEditItem.EditValue = 0
+        ' A server error ends the backup with its message; the databases left are not backed up.
+        Dim lError As SqlClient.SqlError = CType(e, Microsoft.SqlServer.Management.Common.ServerMessageEventArgs).Error
+        If lError IsNot Nothing AndAlso lError.Class > 10 Then
+            BackupInProgress = False
+            InfoBarStaticItem.Caption = lError.Message
+            TorriTix.Common.Bll.LanguageLib.ShowMsg(lError.Message, TorriTix.Common.Bll.LanguageLib.AppName, MessageBoxIcon.Error)
+            Return
+        End If
         InfoBarStaticItem.Caption = TorriTix.Common.Bll.LanguageLib.GetText("BackupCompleted", TorriTix.Common.DevTypes.ResourcesType.Messages)
 
         Try

@@ -71,7 +71,7 @@ Namespace Smo
 
         Private m_Command As SqlCommand
         Private m_Aborted As Boolean
-        Private m_Errors As List(Of String)
+        Private m_Errors As List(Of SqlError)
 
         ''' <summary>
         ''' Runs the backup and returns when it is done. The server's "N percent processed."
@@ -79,7 +79,7 @@ Namespace Smo
         ''' </summary>
         Public Sub SqlBackup(ByVal pServer As Server)
             m_Aborted = False
-            m_Errors = New List(Of String)
+            m_Errors = New List(Of SqlError)
             Using connection As SqlConnection = pServer.ConnectionContext.OpenConnection()
                 ' The messages then come one by one while the backup runs (the server's errors
                 ' among them), not all together at its end.
@@ -93,20 +93,20 @@ Namespace Smo
                 Next
                 m_Command.ExecuteNonQuery()
             End Using
-            If m_Errors.Count > 0 Then Throw New InvalidOperationException(String.Join(Environment.NewLine, m_Errors))
+            If m_Errors.Count > 0 Then Throw New InvalidOperationException(String.Join(Environment.NewLine, m_Errors.Select(Function(err) err.Message)))
             RaiseEvent Complete(Me, New ServerMessageEventArgs)
         End Sub
 
         ''' <summary>
         ''' Starts the backup on another thread and returns. The events come from that thread;
-        ''' the Complete event also comes when the backup fails, but not after Abort.
+        ''' the Complete event also comes when the backup fails, with the server's first error, but not after Abort.
         ''' </summary>
         Public Sub SqlBackupAsync(ByVal pServer As Server)
             Dim worker As New Thread(Sub()
                                          Try
                                              SqlBackup(pServer)
                                          Catch ex As Exception
-                                             If Not m_Aborted Then RaiseEvent Complete(Me, New ServerMessageEventArgs)
+                                             If Not m_Aborted Then RaiseEvent Complete(Me, New ServerMessageEventArgs(If(m_Errors.FirstOrDefault(), TryCast(ex, SqlException)?.Errors(0))))
                                          End Try
                                      End Sub)
             worker.IsBackground = True
@@ -135,7 +135,7 @@ Namespace Smo
         Private Sub Connection_InfoMessage(ByVal sender As Object, ByVal e As SqlInfoMessageEventArgs)
             If m_Aborted Then Return
             For Each err As SqlError In e.Errors
-                If err.Class > 10 Then m_Errors.Add(err.Message)
+                If err.Class > 10 Then m_Errors.Add(err)
                 Dim m As Match = Regex.Match(err.Message, "^(\d+) percent processed")
                 If m.Success Then RaiseEvent PercentComplete(Me, New PercentCompleteEventArgs(CInt(m.Groups(1).Value)))
             Next

@@ -82,6 +82,20 @@ Namespace Common
 
     Public Class ServerMessageEventArgs
         Inherits EventArgs
+
+        Private m_Error As SqlError
+
+        Public Sub New(Optional ByVal pError As SqlError = Nothing)
+            m_Error = pError
+        End Sub
+
+        ''' <summary>The server's message; Nothing when the server sent none.</summary>
+        Public ReadOnly Property [Error]() As SqlError
+            Get
+                Return m_Error
+            End Get
+        End Property
+
     End Class
 
     Public Delegate Sub ServerMessageEventHandler(ByVal sender As Object, ByVal e As ServerMessageEventArgs)

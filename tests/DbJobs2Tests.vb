@@ -341,6 +341,8 @@ Public Class DbJobs2Tests
             TorriTix.Security.User.UserId = 1
             TorriTix.Security.User.UserRoleNameID = lRole
             Assert.Equal({"GranteWriteAccess", "GranteWriteAccess read-only", "NoAccess"}, {lOpen("AgriaForm"), lOpen("AdvancedSearchForm"), lOpen("BonusProgramForm")})
+            ' Some forms open for all, without the check.
+            Assert.Equal("GranteAccess", lOpen("ClinicTimeLineForm"))
             Using lForm As New Form With {.Name = "AdvancedSearchForm"}
                 Assert.False(CommonSystem.UserHasWriteAccess(lForm))
                 CommonSystem.FormOpen(lForm)
@@ -486,7 +488,47 @@ Public Class DbJobs2Tests
             End Using
             Assert.Equal(0, Scalar(m_Server.Clinic, "SELECT count(*) FROM tbl_TestComputerName WHERE col_ComputerName = @p0", "B10-PC"))
         End Using
+        ' A delete that related records refuse, in the grid or by Delete, leaves later edits to be saved.
+        Dim lUsed = {"B10 used", "B10 used too"}.Select(Function(n) CInt(Scalar(m_Server.Clinic, "INSERT INTO tbl_UserFormGroupName (col_FormGroupName) VALUES (@p0); SELECT SCOPE_IDENTITY()", n))).ToArray()
+        Scalar(m_Server.Clinic, "INSERT INTO tbl_UserFormGroupName (col_FormGroupName) VALUES (N'B10 free'); INSERT INTO tbl_UserFormGroupForms (col_UserFrmGroupID, col_FormID) VALUES (@p0, 1), (@p1, 1)", lUsed(0), lUsed(1))
+        Using lForm As New Form, lContext As New Data.Linq.DataContext(New SqlClient.SqlConnection(m_Server.Clinic))
+            Dim lSource As New BindingSource With {.DataSource = lContext.GetTable(Of TestFormGroup)()}
+            Dim lGrid As New DevExpress.XtraGrid.GridControl With {.Dock = DockStyle.Fill, .DataSource = lSource}
+            lForm.Controls.Add(lGrid)
+            lForm.Show()
+            Dim lHelper As New LinqToSqlBindingHelper(lSource, lContext, CType(lGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView))
+            Dim lGroups = Function() lSource.List.Cast(Of TestFormGroup).ToList()
+            Dim lRows = AllControls(lGrid).OfType(Of DataGridView).First()
+            lRows.Rows(lGroups().FindIndex(Function(g) g.col_ID = lUsed(0))).Selected = True
+            Using lBox As New DialogCloser(DialogResult.Yes, pBoxes:=2)
+                GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(lRows, {New KeyEventArgs(Keys.Delete)})
+                Assert.Contains(LanguageLib.GetErrorResText(ErrorsResKeys.CannotDeleteBecauseOfRelatedRecords), lBox.AllText)
+            End Using
+            lGroups().Single(Function(g) g.col_FormGroupName = "B10 free").col_FormGroupName = "B10 renamed"
+            Assert.True(lHelper.Save())
+            lSource.Position = lGroups().FindIndex(Function(g) g.col_ID = lUsed(1))
+            Using New DialogCloser(DialogResult.Yes, pBoxes:=2)
+                Assert.False(lHelper.Delete())
+            End Using
+            lGroups().Single(Function(g) g.col_FormGroupName = "B10 renamed").col_FormGroupName = "B10 renamed twice"
+            Using New DialogCloser(DialogResult.OK)
+                Assert.True(lHelper.Save())
+            End Using
+        End Using
+        Assert.Equal(1, Scalar(m_Server.Clinic, "SELECT count(*) FROM tbl_UserFormGroupName WHERE col_FormGroupName = N'B10 renamed twice'"))
+        Assert.Equal(2, Scalar(m_Server.Clinic, "SELECT count(*) FROM tbl_UserFormGroupName WHERE col_ID IN (@p0, @p1)", lUsed(0), lUsed(1)))
     End Sub
+
+    <Data.Linq.Mapping.Table(Name:="tbl_UserFormGroupName")>
+    Public Class TestFormGroup
+        Inherits LinqToSqlBase
+        Implements ILinqToSqlValidate
+        <Data.Linq.Mapping.Column(IsPrimaryKey:=True, IsDbGenerated:=True)> Public Property col_ID As Integer
+        <Data.Linq.Mapping.Column> Public Property col_FormGroupName As String
+
+        Public Sub Validate() Implements ILinqToSqlValidate.Validate
+        End Sub
+    End Class
 End Class
 
 ' Stands in for an interface the code under test calls (such as IFormControl): records each call and answers it with the type's default.

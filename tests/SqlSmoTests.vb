@@ -121,6 +121,17 @@ Public Class SqlSmoTests
             End Using
             File.Delete(Path.Combine(m_Server.DataFolder, lName(0) & "Restored.db"))
         Next
+        ' A backup that the server refuses ends with the server's error, not as completed.
+        Using lForm As New BackupForm({New BackupParameter With {.Database = "Missing", .ServerName = ServerName, .ConnectionString = m_Server.ConnectionString("Clinic")}}.ToList())
+            lForm.Show()
+            CType(Field(lForm, "DatabaseListBoxControl"), ListBox).SetSelected(0, True)
+            Field(lForm, "BackupFolderTextEdit").Text = m_Folder
+            Using lCloser As New DialogCloser(DialogResult.OK)
+                ClickBarItem(lForm, "Start backup")
+                Pump(3000)
+                Assert.Contains("Database 'Missing' does not exist.", lCloser.AllText)
+            End Using
+        End Using
     End Sub
 
     <Fact>

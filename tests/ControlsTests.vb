@@ -3,6 +3,9 @@ Public Class ControlsTests
     ''' <summary>Enter (with Shift if asked) on the form's focused control: its KeyDown, then its KeyPress.</summary>
     Private Shared Sub PressEnter(pForm As Form, pShift As Boolean)
         Dim lFocused As Control = pForm.ActiveControl
+        While TypeOf lFocused Is UserControl
+            lFocused = CType(lFocused, UserControl).ActiveControl
+        End While
         Dim lFlags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
         GetType(Control).GetMethod("OnKeyDown", lFlags).Invoke(lFocused, {New KeyEventArgs(Keys.Enter Or If(pShift, Keys.Shift, Keys.None))})
         GetType(Control).GetMethod("OnKeyPress", lFlags).Invoke(lFocused, {New KeyPressEventArgs(ChrW(13))})
@@ -41,6 +44,34 @@ Public Class ControlsTests
             Assert.True(lBox.Focused)
             PressEnter(f, True)
             Assert.True(lFirst.ContainsFocus)
+        End Using
+        ' In a user control, editors in two panels, each panel numbering its own from 0, are all
+        ' reached in tab order, then the field after the user control.
+        Using f As New Form() With {.Size = New Size(300, 300)}
+            Dim lUserControl As New DevExpress.XtraEditors.XtraUserControl() With {.Size = New Size(280, 200)}
+            Dim lEdits As New List(Of TextEdit)
+            For lPanelIndex As Integer = 0 To 1
+                Dim lPanel As New Panel() With {.Top = lPanelIndex * 100, .Size = New Size(280, 90), .TabIndex = lPanelIndex}
+                For lIndex As Integer = 0 To 1
+                    Dim lEdit As New TextEdit() With {.Top = lIndex * 40, .TabIndex = lIndex}
+                    lPanel.Controls.Add(lEdit)
+                    lEdits.Add(lEdit)
+                Next
+                lUserControl.Controls.Add(lPanel)
+            Next
+            Dim lAfter As New TextEdit() With {.Top = 220}
+            f.Controls.AddRange(New Control() {lUserControl, lAfter})
+            Dim lHelper As New EnterKeyHelper() With {.EnterColor = Color.Yellow}
+            lHelper.SetEnterIndex(lUserControl, 1)
+            lHelper.SetEnterIndex(lAfter, 2)
+            f.Show()
+            f.Activate()
+            lEdits(0).Focus()
+            Application.DoEvents()
+            For Each lNext As Control In lEdits.Skip(1).Concat({lAfter})
+                PressEnter(f, False)
+                Assert.True(lNext.ContainsFocus)
+            Next
         End Using
     End Sub
 

@@ -323,7 +323,7 @@ Public Class EnterKeyHelper
                 End If
 
                 ' Entering a user control switches to nested navigation. The inner tables are
-                ' rebuilt from TabIndex on every entry. The user control must be registered
+                ' rebuilt in tab order on every entry. The user control must be registered
                 ' through SetEnterIndex, because its own index is read here to know where to go on
                 ' exit.
                 If TypeOf (sender) Is DevExpress.XtraEditors.XtraUserControl And Not CType(sender, Control).GetType.Equals(GetType(TorriTix.Common.TorriTixUpDownUC)) Then
@@ -334,9 +334,8 @@ Public Class EnterKeyHelper
                     Dim firstCtrl As Control = Nothing
                     Try
                         LoopAllControls(CType(sender, DevExpress.XtraEditors.XtraUserControl), firstCtrl)
-                        ' The first DevExpress editor in Controls order gets focus, not the one
-                        ' with the lowest TabIndex. If the walk throws, the error is swallowed and
-                        ' the colouring code below runs instead.
+                        ' The first DevExpress editor in tab order gets focus. If the walk throws,
+                        ' the error is swallowed and the colouring code below runs instead.
                         If Not firstCtrl Is Nothing Then firstCtrl.Focus()
                         Exit Sub
                     Catch ex As Exception
@@ -383,7 +382,7 @@ Public Class EnterKeyHelper
     End Sub
 
     Private Sub LoopAllControls(ByVal pCtrl As DevExpress.XtraEditors.XtraUserControl, ByRef pFirstControl As Control)
-        For Each ctrl As Control In pCtrl.Controls
+        For Each ctrl As Control In pCtrl.Controls.Cast(Of Control).OrderBy(Function(c) c.TabIndex)
             If Not TypeOf (ctrl) Is TorriTix.Common.TorriTixShowMoreLessUC Then
                 LoopControlCollection(ctrl, pFirstControl)
             End If
@@ -396,22 +395,23 @@ Public Class EnterKeyHelper
             If pFirstControl Is Nothing Then pFirstControl = pCtrl
 
             Dim vProps As TextExtendedProperties = addPropertyValue(pCtrl, True)
-            vProps.EnterIdx = pCtrl.TabIndex
+            ' Editors are numbered in tab order across the whole user control, because a
+            ' TabIndex counts only within its own container.
+            vProps.EnterIdx = m_htControlsUserCtrl.Count
 
-            m_htControlsUserCtrl.Remove("E" & pCtrl.TabIndex)
-            m_htControlsUserCtrl.Add("E" & pCtrl.TabIndex, pCtrl)
+            m_htControlsUserCtrl.Remove("E" & vProps.EnterIdx)
+            m_htControlsUserCtrl.Add("E" & vProps.EnterIdx, pCtrl)
 
-            If pCtrl.TabIndex >= 0 Then
-                If pCtrl.TabIndex > m_MaxIdxUserCtrl Then
-                    m_MaxIdxUserCtrl = pCtrl.TabIndex
+            If vProps.EnterIdx >= 0 Then
+                If vProps.EnterIdx > m_MaxIdxUserCtrl Then
+                    m_MaxIdxUserCtrl = vProps.EnterIdx
                 End If
-                ' The first editor met sets the minimum. Example: TabIndexes met in the order
-                ' 0, 2, 5 give a minimum of 0 and a maximum of 5.
+                ' The first editor met sets the minimum.
                 If m_htControlsUserCtrl.Count = 1 Then
-                    m_MinIdxUserCtrl = pCtrl.TabIndex
+                    m_MinIdxUserCtrl = vProps.EnterIdx
                 Else
-                    If pCtrl.TabIndex < m_MinIdxUserCtrl Then
-                        m_MinIdxUserCtrl = pCtrl.TabIndex
+                    If vProps.EnterIdx < m_MinIdxUserCtrl Then
+                        m_MinIdxUserCtrl = vProps.EnterIdx
                     End If
                 End If
             End If
@@ -420,7 +420,7 @@ Public Class EnterKeyHelper
         ' Grid children are not walked, so a grid's inner editors never enter the user-control
         ' table.
         If Not TypeOf (pCtrl) Is DevExpress.XtraGrid.GridControl Then
-            For Each ctrl As Control In pCtrl.Controls
+            For Each ctrl As Control In pCtrl.Controls.Cast(Of Control).OrderBy(Function(c) c.TabIndex)
                 LoopControlCollection(ctrl, pFirstControl)
             Next
         End If
@@ -781,8 +781,7 @@ Public Class EnterKeyHelper
             Return String.Empty
         End If
 
-        ' Inner moves go exactly one TabIndex at a time. If no control holds that index, focus
-        ' stays where it is.
+        ' Inner moves go one editor at a time in tab order.
         newctrl = CType(m_htControlsUserCtrl("E" & (lPos + lDir)), Control)
         If Not newctrl Is Nothing Then newctrl.Focus()
         Return String.Empty

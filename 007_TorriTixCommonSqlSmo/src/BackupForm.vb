@@ -192,6 +192,8 @@ Public Class BackupForm : Inherits DevExpress.XtraEditors.XtraForm : Implements 
         End Try
     End Sub
     Private Sub UpdateUI(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' Progress that was on its way when the user cancelled does not overwrite the cancel.
+        If Not BackupInProgress Then Return
         ProgressbarBarEditItem.EditValue = ProgressPercent
         InfoBarStaticItem.Caption = String.Format(TorriTix.Common.Bll.LanguageLib.GetText("BackupDatabaseStatusInfo", TorriTix.Common.DevTypes.ResourcesType.Messages), DatabaseList(WorkStack.Peek()).Database, ProgressPercent)
     End Sub

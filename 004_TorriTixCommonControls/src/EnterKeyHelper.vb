@@ -396,25 +396,11 @@ Public Class EnterKeyHelper
 
             Dim vProps As TextExtendedProperties = addPropertyValue(pCtrl, True)
             ' Editors are numbered in tab order across the whole user control, because a
-            ' TabIndex counts only within its own container.
+            ' TabIndex counts only within its own container. The numbers start at
+            ' m_MinIdxUserCtrl (0), and the last editor met holds the maximum.
             vProps.EnterIdx = m_htControlsUserCtrl.Count
-
-            m_htControlsUserCtrl.Remove("E" & vProps.EnterIdx)
             m_htControlsUserCtrl.Add("E" & vProps.EnterIdx, pCtrl)
-
-            If vProps.EnterIdx >= 0 Then
-                If vProps.EnterIdx > m_MaxIdxUserCtrl Then
-                    m_MaxIdxUserCtrl = vProps.EnterIdx
-                End If
-                ' The first editor met sets the minimum.
-                If m_htControlsUserCtrl.Count = 1 Then
-                    m_MinIdxUserCtrl = vProps.EnterIdx
-                Else
-                    If vProps.EnterIdx < m_MinIdxUserCtrl Then
-                        m_MinIdxUserCtrl = vProps.EnterIdx
-                    End If
-                End If
-            End If
+            m_MaxIdxUserCtrl = vProps.EnterIdx
 
         End If
         ' Grid children are not walked, so a grid's inner editors never enter the user-control
